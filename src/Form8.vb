@@ -1,0 +1,735 @@
+Imports System.Drawing.Printing
+Imports System.Runtime.InteropServices
+
+''' <summary>
+''' Prints one page per row of Form5.DataGridView1 through the PrintPage handler of PrintDocument1,
+''' and shows the result in PrintPreviewControl1. SiraTut is the shared cursor into that grid:
+''' PrintPage reads it and advances it, and every handler that starts a new print or preview pass
+''' resets it with SayfaNo and Toplam first. The hidden Cesitler grid is scratch space.
+''' Detay_Icin_Tabloya_Dagit fills it with per-weekday counts for each lesson and class pair, and
+''' PrintPage reads it back to draw the summary table. All schedule data, hour times and header
+''' fields are read from Form5, so Form5 must already hold its data. WndProc turns mouse-wheel input
+''' into page scrolling of the preview.
+''' </summary>
+Public Class Form8
+    ''' <summary>
+    ''' Zero-based index of the row in Form5.DataGridView1 being printed. It must be 0 when a pass
+    ''' starts, or output begins mid-list or reads past the last row.
+    ''' </summary>
+    Public SiraTut As Integer
+    ''' <summary>
+    ''' Counts the pages rendered in the current pass. On the last page PrintPage copies it into
+    ''' PrintPreviewControl1.Rows.
+    ''' </summary>
+    Public SayfaNo As Integer
+    ''' <summary>
+    ''' Handlers reset this field, but PrintPage declares its own local Toplam for the grand total,
+    ''' so the field is not what gets printed.
+    ''' </summary>
+    Public Toplam As Integer
+    ''' <summary>
+    ''' These values are copied from Form5 once, at Load, so later edits in Form5 are not seen until
+    ''' the form loads again.
+    ''' </summary>
+    Public ilce, kurumadi, mudur As String
+    ''' <summary>
+    ''' Win32 SendMessage, used by WndProc to send scroll commands straight to the preview control's
+    ''' window handle.
+    ''' </summary>
+    Private Declare Auto Function SendMessage Lib "user32.dll" Alias "SendMessage" (ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wp As IntPtr, ByVal lp As IntPtr) As IntPtr
+    ''' <summary>
+    ''' Standard Win32 message and scroll-bar codes; WndProc uses the wheel message, WM_VSCROLL,
+    ''' page up/down and end-scroll.
+    ''' </summary>
+    Const WM_MOUSEWHEEL As Integer = &H20A
+    Const WM_VSCROLL As Integer = &H115
+    Const SB_LINEUP As Integer = 0
+    Const SB_LINEDOWN As Integer = 1
+    Const SB_PAGEUP As Integer = 2
+    Const SB_PAGEDOWN As Integer = 3
+    Const SB_ENDSCROLL As Integer = 8
+
+    Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' kurumadi is drawn centred in upper case and mudur in the signature block of every page.
+        ilce = Form5.TextBox2.Text
+        kurumadi = Form5.TextBox3.Text
+        mudur = Form5.TextBox4.Text
+        SayfaNo = 1
+        ' Zoom 1 matches the TrackBar default of 100, so the slider and the "%100" label agree at
+        ' start.
+        PrintPreviewControl1.Zoom = 1
+
+        ' Reparenting the transparent labels onto the picture boxes lets the bar image show behind
+        ' the text; Left and Top become offsets inside the picture box.
+        Label9.Parent = PictureBox19
+        Label9.Left = 0
+        Label9.Top = 0
+        Label8.Parent = PictureBox23
+        Label8.Left = 0
+        Label8.Top = 0
+
+        TrackBar1.BackColor = Color.FromArgb(217, 217, 217)
+        BeklePanel.Visible = False
+
+    End Sub
+
+    ''' <summary>
+    ''' The counters are reset before the document is reassigned, so any new rendering pass starts
+    ''' with the first teacher and page 1.
+    ''' </summary>
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        Toplam = 0
+        SiraTut = 0
+        SayfaNo = 1
+        PrintPreviewControl1.UseAntiAlias = CheckBox1.Checked
+        PrintPreviewControl1.Document = Me.PrintDocument1
+    End Sub
+
+    Private Sub TrackBar1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
+        ' VB's / returns a Double, so slider values in 25..500 become zooms of 0.25..5.0; for
+        ' example 125 gives 1.25, not 1.
+        PrintPreviewControl1.Zoom = TrackBar1.Value / 100
+        Label8.Text = "Zoom : %" & TrackBar1.Value
+    End Sub
+
+    ''' <summary>
+    ''' The label buttons highlight on MouseEnter and go back to the designer's 242 grey on
+    ''' MouseLeave; keep both colours in step with the designer.
+    ''' </summary>
+    Private Sub Label7_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.MouseEnter
+        Label7.BackColor = Color.FromArgb(CType(193, Byte), CType(208, Byte), CType(227, Byte))
+    End Sub
+
+    Private Sub Label7_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.MouseLeave
+        Label7.BackColor = Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label11_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.MouseEnter
+        Label11.BackColor = Color.FromArgb(CType(193, Byte), CType(208, Byte), CType(227, Byte))
+    End Sub
+
+    Private Sub Label11_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.MouseLeave
+        Label11.BackColor = Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label12_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label12.MouseEnter
+        Label12.BackColor = Color.FromArgb(CType(193, Byte), CType(208, Byte), CType(227, Byte))
+    End Sub
+
+    Private Sub Label12_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label12.MouseLeave
+        Label12.BackColor = Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label13_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.MouseEnter
+        Label13.BackColor = Color.FromArgb(CType(193, Byte), CType(208, Byte), CType(227, Byte))
+    End Sub
+
+    Private Sub Label13_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.MouseLeave
+        Label13.BackColor = Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+    End Sub
+
+    Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.Click
+        ' The counters are reset whatever the dialog returns; the document is reassigned only on
+        ' OK, so the preview is rebuilt with the new page settings.
+        Dim Sonuc As DialogResult = PageSetupDialog1.ShowDialog()
+        Toplam = 0
+        SiraTut = 0
+        SayfaNo = 1
+        If Sonuc = System.Windows.Forms.DialogResult.OK Then
+            PrintPreviewControl1.Document = Me.PrintDocument1
+        End If
+    End Sub
+
+    Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label12.Click
+        ' The reset must come before Print, because an earlier preview pass leaves SiraTut past
+        ' the last row. The dialog is bound to PrintDocument1, so the chosen printer applies to
+        ' this Print call.
+        Toplam = 0
+        SiraTut = 0
+        SayfaNo = 1
+        PrintDialog1.AllowSomePages = True
+        PrintDialog1.ShowHelp = True
+        Dim Sonuc As DialogResult
+
+        Sonuc = PrintDialog1.ShowDialog
+
+        If Sonuc = System.Windows.Forms.DialogResult.OK Then
+            PrintDocument1.Print()
+        End If
+    End Sub
+
+    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
+        ' Prints at once with the current settings; the reset makes printing start again from the
+        ' first teacher.
+        Toplam = 0
+        SiraTut = 0
+        SayfaNo = 1
+        PrintDocument1.Print()
+
+    End Sub
+
+    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
+        ' Dispose closes the form and releases its controls and components.
+        Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' A wheel notch scrolls the preview a whole page rather than a line. The message is still
+    ''' passed to the base WndProc afterwards.
+    ''' </summary>
+    Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
+        If m.Msg = WM_MOUSEWHEEL Then
+            ' The high word of WParam is the signed wheel delta, and >> on an Int32 keeps the
+            ' sign. For example, a high word of -120 (wheel turned toward the user) gives iDelta
+            ' -120 and a page down.
+            Dim iDelta As Integer = CType((m.WParam.ToInt32 >> 16), Integer)
+            If iDelta < 0 Then
+                SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, SB_PAGEDOWN, IntPtr.Zero)
+            Else
+                SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, SB_PAGEUP, IntPtr.Zero)
+            End If
+            ' End-scroll closes the scroll sequence that the page command began.
+            SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, SB_ENDSCROLL, IntPtr.Zero)
+        End If
+        MyBase.WndProc(m)
+    End Sub
+
+    ''' <summary>
+    ''' Tallies one lesson in Cesitler: it finds the row whose column 0 equals Sinif_Ders and adds 1
+    ''' to column Gunu. Gunu 1..7 indexes the Monday..Sunday columns, because column 0 holds the
+    ''' key. A new key gets a row of seven zeros before the increment. For example, "MAT|9A" counted
+    ''' twice on day 3 gives the row [MAT|9A,0,0,2,0,0,0,0]. It always returns 1, and the caller
+    ''' ignores the result.
+    ''' </summary>
+    Function Detay_Icin_Tabloya_Dagit(ByVal Sinif_Ders As String, ByVal Gunu As Integer)
+
+        Dim i, Gosterimsay As Integer
+        Dim Var As Boolean
+
+
+        ' AllowUserToAddRows is False, so Rows.Count - 1 is the row just added and not an empty
+        ' new-row placeholder.
+        If Cesitler.Rows.Count = 0 Then
+            Cesitler.Rows.Add(Sinif_Ders, 0, 0, 0, 0, 0, 0, 0)
+            Gosterimsay = Cesitler.Rows(Cesitler.Rows.Count - 1).Cells(Gunu).Value
+            Gosterimsay = Gosterimsay + 1
+            Cesitler.Rows(Cesitler.Rows.Count - 1).Cells(Gunu).Value = Gosterimsay
+        Else
+
+            Var = False
+
+            ' The loop does not stop at a match. Keys stay unique because a row is added only when
+            ' none matched. The stored key is trimmed but Sinif_Ders is not, so the caller passes
+            ' trimmed parts.
+            For i = 0 To Me.Cesitler.Rows.Count - 1
+                If Sinif_Ders = Trim(Me.Cesitler.Rows(i).Cells(0).Value) Then
+                    Var = True
+                    ' The cell value is converted implicitly to Integer; new rows are seeded with
+                    ' Integer zeros.
+                    Gosterimsay = Cesitler.Rows(i).Cells(Gunu).Value
+                    Gosterimsay = Gosterimsay + 1
+                    Cesitler.Rows(i).Cells(Gunu).Value = Gosterimsay
+                End If
+            Next
+
+            If Var = False Then
+                Cesitler.Rows.Add(Sinif_Ders, 0, 0, 0, 0, 0, 0, 0)
+                Gosterimsay = Cesitler.Rows(Cesitler.Rows.Count - 1).Cells(Gunu).Value
+                Gosterimsay = Gosterimsay + 1
+                Cesitler.Rows(Cesitler.Rows.Count - 1).Cells(Gunu).Value = Gosterimsay
+            End If
+        End If
+        Detay_Icin_Tabloya_Dagit = 1
+
+    End Function
+
+    ''' <summary>
+    ''' Returns the full lesson name for a short code. It takes column 0 of the first row in
+    ''' Form5.TABLO_DERSDataGridView whose trimmed column 1 equals kisa. When nothing matches, the
+    ''' code itself comes back. Either way the result is proper-cased, so "MATEMATIK" becomes
+    ''' "Matematik".
+    ''' </summary>
+    Function dersadi(ByVal kisa As String)
+        Dim i As Integer
+        Dim Adi As String = kisa
+
+        For i = 0 To Form5.TABLO_DERSDataGridView.Rows.Count - 1
+            If Trim(Form5.TABLO_DERSDataGridView.Rows(i).Cells(1).Value) = kisa Then
+
+                Adi = Trim(Form5.TABLO_DERSDataGridView.Rows(i).Cells(0).Value)
+                Exit For
+
+            End If
+
+        Next
+
+        dersadi = StrConv(Adi, VbStrConv.ProperCase)
+
+    End Function
+
+    ''' <summary>
+    ''' Runs once per page and draws the teacher at row SiraTut. The page holds a header, a grid of
+    ''' hour times, one row per weekday, the lessons placed into that grid, a signature block, and a
+    ''' summary of counts per lesson and class. It then advances SiraTut and decides whether another
+    ''' page follows. Form5.DataGridView1 must have at least one row.
+    ''' </summary>
+    Protected Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+
+        Dim baslık, font As Font
+
+        Dim G3, H3, I3 As String
+
+        Dim Genislik, Yukseklik As Integer
+
+        Dim SaatXIlkTutx As Integer
+        Dim XAno As Single
+        Dim YAno As Integer
+
+        Dim XAyrac As Single
+
+        Dim str() As String
+
+        Dim YYazi1 As Integer
+
+        Dim PT, SL, CRS, PRS, CM, CTS, PZ, SaatiToplami, HS As Integer
+        Dim PTYazi, SLYazi, CRSYazi, PRSYazi, CMYazi, CTSYazi, PZYazi As String
+
+        Dim i As Integer
+
+        Dim SatirBasiY As Integer
+
+        Dim Myfont, Myfont1, Myfont2, Myfont3, MyFont4 As Font
+        Dim Brush As SolidBrush
+        Dim Rect As Rectangle
+
+        Dim PB As Single
+        Dim PL As Single
+        Dim PR As Single
+        Dim PT1 As Single
+        Dim PTo As Single
+
+
+        PB = e.MarginBounds.Bottom
+        PL = e.MarginBounds.Left - 67
+        PR = e.MarginBounds.Right
+        PT1 = e.MarginBounds.Top - 60
+        PTo = e.MarginBounds.Bottom + 75
+
+
+        XAno = Math.Round(e.PageBounds.Width / 2, 0)
+
+        font = New System.Drawing.Font("Arial", 16, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        baslık = New System.Drawing.Font("Arial", 12, FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Myfont = New System.Drawing.Font("Arial", 10, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Myfont1 = New System.Drawing.Font("Arial", 10, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Myfont2 = New System.Drawing.Font("Arial", 7, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Myfont3 = New System.Drawing.Font("Arial", 8, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        MyFont4 = New System.Drawing.Font("Arial", 10, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+
+        Brush = New SolidBrush(Color.Black)
+        Rect = New Rectangle(10, 10, 100, 20)
+
+        ' A fixed footer line in the small font, starting 40 units left of the page centre.
+        e.Graphics.DrawString("www.evrivex.com", Myfont3, Brush, XAno - 40, PTo)
+
+        ' Genislik is the width of the day-label column and Yukseklik the width of each hour
+        ' column; every day row is 28 high. With max_saat 10 the grid is 68 + 440 = 508 wide.
+        Genislik = 68 'gun kutuları için
+        Yukseklik = 44 'saat kısmı için
+
+        SaatiToplami = 0
+
+
+        ' G3, the key in column 0 of the current row, selects this teacher's rows in the schedule
+        ' grid; column 1 is printed as the addressee.
+        G3 = Form5.DataGridView1.Rows(SiraTut).Cells(0).Value
+
+
+
+        ' The tally grid and the per-day counters are cleared for each page, so every summary
+        ' covers only one teacher.
+        Cesitler.Rows.Clear()
+
+        PT = 0
+        SL = 0
+        CRS = 0
+        PRS = 0
+        CM = 0
+        CTS = 0
+        PZ = 0
+
+        'BAŞLIKLAR TASARLANIR.
+        PT1 = PT1 + 15
+
+        ' Centres the institution name: half the page width minus half the measured text width.
+        XAyrac = (e.PageBounds.Width / 2) - (e.Graphics.MeasureString(UCase(kurumadi), Myfont).Width / 2)
+
+        e.Graphics.DrawString(UCase(kurumadi), Myfont, Brush, XAyrac, PT1)
+
+        PT1 = PT1 + 15
+        e.Graphics.DrawString("Sayı: " + Form5.TextBox1.Text, Myfont, Brush, PL, PT1)
+
+        PT1 = PT1 + 18
+        e.Graphics.DrawString("Konu: Haftalık Ders Programı", Myfont, Brush, PL, PT1)
+
+        PT1 = PT1 + 18
+
+        e.Graphics.DrawString("Sayın: " & UCase(Form5.DataGridView1.Rows(SiraTut).Cells(1).Value), Myfont1, Brush, PL, PT1)
+
+        PT1 = PT1 + 30
+        ' The picker text is parsed to a Date and turned back into text in the current culture's
+        ' short date format.
+        e.Graphics.DrawString(CType(Form5.DateTimePicker1.Text, Date) & " Tarihinde Başlayan Ders Programınız Aşağıdaki Gibidir.", MyFont, Brush, PL, PT1)
+        e.Graphics.DrawString(Form1.programadi, Myfont3, Brush, PR - 30, PT1)
+
+        ' The logo is read from logo.jpg in the current working directory. It is drawn 100 by 100
+        ' and ends at the top of the sentence line, so it sits above it. Image.FromFile throws if
+        ' the file is missing.
+        If Form1.logovar = True Then
+
+            e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory() _
+           & "\logo.jpg"), PR - 35, PT1 - 100, CInt(100), CInt(100))
+
+        End If
+
+        PT1 = PT1 + 20
+
+
+        ' The column header has three bands: hour numbers (15 high), weekday times (30) and
+        ' weekend times (30). Together they are 75, which is why PT1 later moves down by 75.
+        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 15)
+        e.Graphics.DrawString("Ders", MyFont, Brush, PL + 20, PT1 - 1)
+
+        e.Graphics.DrawRectangle(Pens.Black, PL, PT1 + 15, Genislik, 30)
+        e.Graphics.DrawString("H.İçi", MyFont, Brush, PL + 20, PT1 + 23)
+
+        e.Graphics.DrawString("H.Sonu", MyFont, Brush, PL + 12, PT1 + 50)
+        e.Graphics.DrawRectangle(Pens.Black, PL, PT1 + 45, Genislik, 30)
+
+        For i = 1 To Form5.max_saat
+
+            ' x of hour column i is PL + 68 + (i - 1) * 44; for example, i = 3 with PL = 33 gives
+            ' 189. Form5.hi and Form5.hs each need at least max_saat rows, holding start and end
+            ' times in cells 0 and 1.
+            SaatXIlkTutx = PL + Genislik + ((i - 1) * Yukseklik)
+
+            e.Graphics.DrawRectangle(Pens.Black, SaatXIlkTutx, PT1, Yukseklik, 15)
+            e.Graphics.DrawString(i, MyFont, Brush, SaatXIlkTutx + 12, PT1 - 1)
+
+            e.Graphics.DrawRectangle(Pens.Black, SaatXIlkTutx, PT1 + 15, Yukseklik, 30)
+            e.Graphics.DrawString(Form5.hi.Rows(i - 1).Cells(0).Value, Myfont2, Brush, SaatXIlkTutx + 6, PT1 + 20)
+            e.Graphics.DrawString(Form5.hi.Rows(i - 1).Cells(1).Value, Myfont2, Brush, SaatXIlkTutx + 6, PT1 + 34)
+            e.Graphics.DrawRectangle(Pens.Black, SaatXIlkTutx, PT1 + 45, Yukseklik, 30)
+            e.Graphics.DrawString(Form5.hs.Rows(i - 1).Cells(0).Value, Myfont2, Brush, SaatXIlkTutx + 6, PT1 + 50)
+            e.Graphics.DrawString(Form5.hs.Rows(i - 1).Cells(1).Value, Myfont2, Brush, SaatXIlkTutx + 6, PT1 + 64)
+
+        Next
+
+        PT1 = PT1 + 75
+
+        ' The top of the Monday row is kept so lesson rows can be placed from it later.
+        SatirBasiY = PT1
+
+        ' The first hour cell is drawn outside the loop, and the loop from 2 adds the rest. So
+        ' even a max_saat below 1 still gives each day one hour cell.
+        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+
+        For i = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+        Next
+
+        ' Days are drawn Monday to Sunday. This order matches the day numbers 1..7 in the schedule
+        ' grid, which place each lesson at SatirBasiY + (day - 1) * 28.
+        e.Graphics.DrawString("Pazartesi", MyFont2, Brush, PL + 7, PT1 + 8)
+
+        PT1 = PT1 + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+
+        For i = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+        Next
+
+        e.Graphics.DrawString("Salı", MyFont2, Brush, PL + 7, PT1 + 8)
+
+        PT1 = PT1 + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+
+        For i = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+        Next
+
+        e.Graphics.DrawString("Çarşamba", MyFont2, Brush, PL + 7, PT1 + 8)
+
+        PT1 = PT1 + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+
+        For i = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+        Next
+        e.Graphics.DrawString("Perşembe", MyFont2, Brush, PL + 7, PT1 + 8)
+
+        PT1 = PT1 + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+
+        For i = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+        Next
+        e.Graphics.DrawString("Cuma", MyFont2, Brush, PL + 7, PT1 + 8)
+
+        PT1 = PT1 + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+
+        For i = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+        Next
+        e.Graphics.DrawString("Cumartesi", MyFont2, Brush, PL + 7, PT1 + 8)
+
+        PT1 = PT1 + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+
+        For i = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+        Next
+
+        e.Graphics.DrawString("Pazar", MyFont2, Brush, PL + 7, PT1 + 8)
+        PT1 = PT1 + 28
+
+        ' YAno marks the bottom of the seven day rows (SatirBasiY + 196). PT1 goes back to the
+        ' Monday row so lessons can be placed.
+        YAno = PT1
+        PT1 = SatirBasiY
+
+
+
+
+        'YUKARIYA GIRILEN VERILER CAGIRILARAK YAZDIRILIR
+        For i = 0 To Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows.Count - 1
+
+            ' Only rows whose trimmed column 0 equals G3 belong to this teacher. Cell 1 is the day
+            ' number; for example, day 3 gives Monday top + 56, the Wednesday row. Cell 34 adds to
+            ' the weekly hour total.
+            If Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(0).Value) = G3 Then
+
+
+                YYazi1 = PT1 + ((Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(1).Value - 1) * 28)
+                SaatiToplami = SaatiToplami + Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(34).Value
+                Dim GunXV As Integer = Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(1).Value)
+
+
+                ' Cells 2..33 hold 16 hour slots as pairs: an even cell holds the lesson code (H3)
+                ' and the next cell the class (I3). Pair j is hour (j - 2) / 2 + 1, at x offset 68
+                ' + 44 * (j - 2) / 2; j = 6 is hour 3, at 68 + 88. Empty slots are skipped.
+                For j As Integer = 2 To 32 Step 2
+
+                    If Len(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(j).Value)) > 0 Then
+
+                        H3 = Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(j).Value)
+                        I3 = Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(j + 1).Value)
+
+                        ' The class goes on the upper line of the cell and the lesson code 11
+                        ' units below it.
+                        e.Graphics.DrawString(StrConv(I3, VbStrConv.ProperCase), MyFont2, Brush, PL + Genislik + ((Yukseklik * (j - 2)) / 2), YYazi1 + 3)
+                        e.Graphics.DrawString(StrConv(H3, VbStrConv.ProperCase), MyFont2, Brush, PL + Genislik + ((Yukseklik * (j - 2)) / 2), YYazi1 + 14)
+
+                        ' The tally key is "lesson|class", and the summary splits it on "|", so
+                        ' neither part may contain that character.
+                        Detay_Icin_Tabloya_Dagit(H3 & "|" & I3, GunXV)
+
+
+                        ' Every tallied slot also raises its day counter, so these counters equal
+                        ' the column sums of Cesitler and fill the TOTAL row.
+                        If GunXV = 1 Then PT = PT + 1
+                        If GunXV = 2 Then SL = SL + 1
+                        If GunXV = 3 Then CRS = CRS + 1
+                        If GunXV = 4 Then PRS = PRS + 1
+                        If GunXV = 5 Then CM = CM + 1
+                        If GunXV = 6 Then CTS = CTS + 1
+                        If GunXV = 7 Then PZ = PZ + 1
+
+                    End If
+
+                Next j
+
+            End If
+
+        Next
+
+
+
+        ' The printed weekly total comes from cell 34, not from counting filled slots, so it can
+        ' differ from the summary grand total.
+        e.Graphics.DrawString("Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " + CStr(SaatiToplami), Myfont2, Brush, PL, YAno + 5)
+
+        YAno = YAno + 35
+
+        e.Graphics.DrawString("Aslını Aldım", MyFont, Brush, PL + 50, YAno)
+        e.Graphics.DrawString(mudur, MyFont, Brush, PR - 100, YAno)
+
+        YAno = YAno + 20
+        e.Graphics.DrawString("..... / ..... / .....", MyFont, Brush, PL + 40, YAno)
+        e.Graphics.DrawString("Okul Müdürü", MyFont, Brush, PR - 100, YAno)
+
+        YAno = YAno + 50
+        ' The summary columns are class 90, code 80, name 200, then seven day columns and a total
+        ' column of 50 each, 770 in all. Header text positions are tuned by hand inside these
+        ' boxes.
+        e.Graphics.DrawRectangle(Pens.Black, PL, YAno, 90, 15)
+        e.Graphics.DrawString("SINIF", MyFont, Brush, PL + 25, YAno)
+
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90, YAno, 80, 15)
+        e.Graphics.DrawString("DERS", MyFont, Brush, PL + 105, YAno)
+
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80, YAno, 200, 15)
+        e.Graphics.DrawString("DERS ADI", MyFont, Brush, PL + 230, YAno)
+
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200, YAno, 50, 15)
+        e.Graphics.DrawString("PTS", MyFont, Brush, PL + 380, YAno)
+
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50, YAno, 50, 15)
+        e.Graphics.DrawString("SALI", MyFont, Brush, PL + 426, YAno)
+
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50, YAno, 50, 15)
+        e.Graphics.DrawString("ÇRŞ", MyFont, Brush, PL + 478, YAno)
+
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50, YAno, 50, 15)
+        e.Graphics.DrawString("PRŞ", MyFont, Brush, PL + 528, YAno)
+
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, YAno, 50, 15)
+        e.Graphics.DrawString("CUM", MyFont, Brush, PL + 578, YAno)
+
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
+        e.Graphics.DrawString("CTS", MyFont, Brush, PL + 628, YAno)
+
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
+        e.Graphics.DrawString("PZR", MyFont, Brush, PL + 678, YAno)
+
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
+        e.Graphics.DrawString("HS", MyFont, Brush, PL + 732, YAno)
+
+
+        ' With no lessons tallied, only the summary header row is printed.
+        If Cesitler.Rows.Count > 0 Then
+
+            YAno = YAno + 15
+
+            ' This local hides the Toplam field and sums HS over all rows. Since each tally also
+            ' raised one day counter, it equals PT + SL + CRS + PRS + CM + CTS + PZ.
+            Dim Toplam As Integer
+            Toplam = 0
+
+
+            For i = 0 To Cesitler.Rows.Count - 1
+
+
+                PTYazi = Cesitler.Rows(i).Cells(1).Value
+                SLYazi = Cesitler.Rows(i).Cells(2).Value
+                CRSYazi = Cesitler.Rows(i).Cells(3).Value
+                PRSYazi = Cesitler.Rows(i).Cells(4).Value
+                CMYazi = Cesitler.Rows(i).Cells(5).Value
+                CTSYazi = Cesitler.Rows(i).Cells(6).Value
+                PZYazi = Cesitler.Rows(i).Cells(7).Value
+                ' HS is the row total and is computed before zeros are blanked. For example,
+                ' Monday 2 and Wednesday 1 give HS 3 and leave the other day cells empty.
+                HS = Val(PTYazi) + Val(SLYazi) + Val(CRSYazi) + Val(PRSYazi) + Val(CMYazi) + Val(CTSYazi) + Val(PZYazi)
+                Toplam = Toplam + HS
+
+
+                If Val(PTYazi) = 0 Then PTYazi = ""
+                If Val(SLYazi) = 0 Then SLYazi = ""
+                If Val(CRSYazi) = 0 Then CRSYazi = ""
+                If Val(PRSYazi) = 0 Then PRSYazi = ""
+                If Val(CMYazi) = 0 Then CMYazi = ""
+                If Val(CTSYazi) = 0 Then CTSYazi = ""
+                If Val(PZYazi) = 0 Then PZYazi = ""
+
+                ' str(0) is the lesson code and str(1) the class. The row shows the class, the
+                ' proper-cased code and the full name from dersadi.
+                str = Split(Trim(Cesitler.Rows(i).Cells(0).Value), "|")
+
+                e.Graphics.DrawRectangle(Pens.Black, PL, YAno, 90, 15)
+                e.Graphics.DrawString(str(1), MyFont, Brush, PL, YAno)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90, YAno, 80, 15)
+                e.Graphics.DrawString(StrConv(str(0), VbStrConv.ProperCase), MyFont, Brush, PL + 90, YAno)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80, YAno, 200, 15)
+                e.Graphics.DrawString(dersadi(Trim(str(0))), MyFont, Brush, PL + 90 + 80, YAno)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200, YAno, 50, 15)
+                e.Graphics.DrawString(PTYazi, MyFont, Brush, PL + 90 + 80 + 200, YAno)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50, YAno, 50, 15)
+                e.Graphics.DrawString(SLYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50, YAno)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50, YAno, 50, 15)
+                e.Graphics.DrawString(CRSYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50, YAno)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50, YAno, 50, 15)
+                e.Graphics.DrawString(PRSYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50, YAno)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, YAno, 50, 15)
+                e.Graphics.DrawString(CMYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, YAno)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
+                e.Graphics.DrawString(CTSYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, YAno)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
+                e.Graphics.DrawString(PZYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, YAno)
+
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
+                e.Graphics.DrawString(HS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, YAno)
+                YAno = YAno + 15
+
+            Next
+
+            ' The label box spans 370 (90 + 80 + 200), covering the class, code and name columns.
+            e.Graphics.DrawRectangle(Pens.Black, PL, YAno, 370, 15)
+            e.Graphics.DrawString("TOPLAM", MyFont, Brush, PL, YAno)
+
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200, YAno, 50, 15)
+            e.Graphics.DrawString(PT, MyFont, Brush, PL + 90 + 80 + 200, YAno)
+
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50, YAno, 50, 15)
+            e.Graphics.DrawString(SL, MyFont, Brush, PL + 90 + 80 + 200 + 50, YAno)
+
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50, YAno, 50, 15)
+            e.Graphics.DrawString(CRS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50, YAno)
+
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50, YAno, 50, 15)
+            e.Graphics.DrawString(PRS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50, YAno)
+
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, YAno, 50, 15)
+            e.Graphics.DrawString(CM, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, YAno)
+
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
+            e.Graphics.DrawString(CTS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, YAno)
+
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
+            e.Graphics.DrawString(PZ, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, YAno)
+
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
+            e.Graphics.DrawString(Toplam, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, YAno)
+
+
+        End If
+
+        ' Moves to the next teacher. While rows remain, another page is requested. On the last
+        ' page the preview's Rows is set to the page count, so all pages appear in one column;
+        ' with 3 teachers SayfaNo reaches 3. Preview and printing share this cursor, which is why
+        ' every pass must start from a reset.
+        SiraTut = SiraTut + 1
+
+
+        If SiraTut <= Form5.DataGridView1.Rows.Count - 1 Then
+            e.HasMorePages = True
+            PT1 = e.MarginBounds.Top - 60
+            SayfaNo = SayfaNo + 1
+
+        Else
+            PrintPreviewControl1.Rows = SayfaNo
+            e.HasMorePages = False
+
+        End If
+
+    End Sub
+
+End Class

@@ -15,6 +15,9 @@ lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/p
 lpoptions -d PDF >/dev/null
 dotnet build src/kasifrapor.vbproj
 out=src/bin/Debug/net48
+# The stand-in for the main timetable program: the sample school, loaded into peryod.db next to the exe.
+rm -f "$out/peryod.db"
+cat src/peryod.sql stubs/okul.sql | sqlite3 "$out/peryod.db"
 case "$1" in
   test) xvfb-run -a -s "-screen 0 1600x1000x24" dotnet test tests/kasifrapor.Tests ;;
   start)

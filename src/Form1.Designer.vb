@@ -21,6 +21,11 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Panel4 = New System.Windows.Forms.FlowLayoutPanel()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button11 = New System.Windows.Forms.Button()
+        Me.Button12 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label10
@@ -40,6 +45,51 @@ Partial Class Form1
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Padding = New System.Windows.Forms.Padding(6)
         Me.Panel4.Size = New System.Drawing.Size(262, 330)
+        Me.Panel4.Controls.Add(Me.Button2)
+        Me.Panel4.Controls.Add(Me.Button3)
+        Me.Panel4.Controls.Add(Me.Button4)
+        Me.Panel4.Controls.Add(Me.Button11)
+        Me.Panel4.Controls.Add(Me.Button12)
+        '
+        'Button2
+        '
+        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(243, 34)
+        Me.Button2.Text = "Öğretmen Listesi"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button3
+        '
+        Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(243, 34)
+        Me.Button3.Text = "Öğretmenin Vereceği Dersler"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
+        'Button4
+        '
+        Me.Button4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(243, 34)
+        Me.Button4.Text = "Sınıfların Aldığı Dersler"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'Button11
+        '
+        Me.Button11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Button11.Name = "Button11"
+        Me.Button11.Size = New System.Drawing.Size(243, 34)
+        Me.Button11.Text = "Öğretmen Çarşaf"
+        Me.Button11.UseVisualStyleBackColor = True
+        '
+        'Button12
+        '
+        Me.Button12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Button12.Name = "Button12"
+        Me.Button12.Size = New System.Drawing.Size(243, 34)
+        Me.Button12.Text = "Sınıf Çarşaf"
+        Me.Button12.UseVisualStyleBackColor = True
         '
         'Form1
         '
@@ -59,4 +109,9 @@ Partial Class Form1
     End Sub
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Panel4 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
 End Class

@@ -77,6 +77,7 @@ Public Class Form2
         SayfaNo = 1
         PrintPreviewControl1.UseAntiAlias = CheckBox1.Checked
         PrintPreviewControl1.Document = PrintDocument1
+        PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
     End Sub
     Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
         ' The track bar ranges from 25 to 500, so the zoom runs from 0.25 to 5.0; for example, 150
@@ -136,6 +137,7 @@ Public Class Form2
         ' with the new paper and margins on OK.
         If sPrintSetDialogCevap = DialogResult.OK Then
             PrintPreviewControl1.Document = PrintDocument1
+            PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
         End If
     End Sub
     Private Sub Label12_Click(sender As Object, e As EventArgs) Handles Label12.Click
@@ -149,6 +151,7 @@ Public Class Form2
         sPrintDialogCevap = PrintDialog1.ShowDialog
 
         If sPrintDialogCevap = DialogResult.OK Then
+            PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
             PrintDocument1.Print()
         End If
     End Sub
@@ -157,6 +160,7 @@ Public Class Form2
         SiraTut = 0
         SayfaNo = 1
         ' Prints at once with the document's current printer and page settings, with no dialog.
+        PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
         PrintDocument1.Print()
     End Sub
     Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click

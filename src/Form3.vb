@@ -76,6 +76,7 @@ Public Class Form3
 
         PrintPreviewControl1.UseAntiAlias = CheckBox1.Checked
         PrintPreviewControl1.Document = PrintDocument1
+        PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
     End Sub
 
     Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
@@ -140,6 +141,7 @@ Public Class Form3
 
         If SonucPrinter = Windows.Forms.DialogResult.OK Then
             PrintPreviewControl1.Document = PrintDocument1
+            PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
         End If
     End Sub
 
@@ -158,6 +160,7 @@ Public Class Form3
         If SonucPrinter = Windows.Forms.DialogResult.OK Then
             ' Printing runs PrintPage once per teacher, starting from SiraTut 0, which was set
             ' above.
+            PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
             PrintDocument1.Print()
         End If
     End Sub
@@ -168,6 +171,7 @@ Public Class Form3
         SayfaNo = 1
         ' Prints at once with the current printer settings and shows no dialog; the counters must
         ' be reset first for the same reason as in the preview.
+        PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
         PrintDocument1.Print()
     End Sub
 

@@ -111,6 +111,7 @@ Public Class Form4
         ' Re-assigning the document makes the preview re-render, which calls PrintPage again from
         ' the reset position.
         PrintPreviewControl1.Document = PrintDocument1
+        PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
     End Sub
 
 
@@ -164,6 +165,7 @@ Public Class Form4
         SayfaNo = 1
         If DialogResult__1 = Windows.Forms.DialogResult.OK Then
             PrintPreviewControl1.Document = PrintDocument1
+            PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
         End If
     End Sub
 
@@ -178,6 +180,7 @@ Public Class Form4
         If DialogResult__1 = Windows.Forms.DialogResult.OK Then
             ' Prints through the same PrintPage handler as the preview, so the printed pages match
             ' the preview pages.
+            PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
             PrintDocument1.Print()
         End If
     End Sub
@@ -186,6 +189,7 @@ Public Class Form4
         SiraTut = 0
         SayfaNo = 1
         ' Prints straight to the document's current printer without showing a dialog.
+        PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
         PrintDocument1.Print()
     End Sub
 

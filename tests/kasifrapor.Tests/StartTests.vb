@@ -1,15 +1,25 @@
 Public Class StartTests
     <Fact>
     Public Sub ProgramStartsOnForm1()
-        Dim shown As Form = Nothing
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick, Sub()
-                                   timer.Stop()
-                                   shown = Application.OpenForms(0)
-                                   shown.Close()
-                               End Sub
-        timer.Start()
-        kasif_rapor.My.MyApplication.Main(New String() {})
+        Dim shown As Form = AcilanPencere(Sub() kasif_rapor.My.MyApplication.Main(New String() {}))
         Assert.IsType(Of kasif_rapor.Form1)(shown)
+    End Sub
+End Class
+
+Public Class MenuTests
+    Public Sub New()
+        Hazirla()
+    End Sub
+
+    <Fact>
+    Public Sub EachButtonOpensItsWindow()
+        Dim menu As kasif_rapor.Form1 = kasif_rapor.My.MyProject.Forms.Form1
+        Goster(menu)
+        For Each dugme As Button In menu.Panel4.Controls
+            Dim acilan As Form = AcilanPencere(Sub() dugme.PerformClick())
+            Assert.Equal("Form" & dugme.Name.Substring(6), acilan.Name)
+            acilan.Dispose()
+        Next
+        menu.Close()
     End Sub
 End Class

@@ -1,0 +1,129 @@
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests share: a working folder with the sample school's database, clicks on the
+''' windows' controls, answers to the windows they open, and the PDF printer's output.
+''' </summary>
+Public Module Ortam
+    Private hazir As Boolean
+
+    ''' <summary>
+    ''' The repository's root, found from the test assembly's folder.
+    ''' </summary>
+    Public ReadOnly Property Kok As String
+        Get
+            Dim klasor As String = AppDomain.CurrentDomain.BaseDirectory
+            Do Until File.Exists(Path.Combine(klasor, "src", "peryod.sql"))
+                klasor = Path.GetDirectoryName(klasor.TrimEnd("/"c))
+            Loop
+            Return klasor
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Makes the current folder a fresh working folder holding peryod.db with the sample school,
+    ''' as run.sh does next to the exe. Runs once per test run.
+    ''' </summary>
+    Public Sub Hazirla()
+        If hazir Then Return
+        Dim klasor As String = Path.Combine(Path.GetTempPath(), "kasifrapor-testleri")
+        If Directory.Exists(klasor) Then Directory.Delete(klasor, True)
+        Directory.CreateDirectory(klasor)
+        Environment.CurrentDirectory = klasor
+        Using baglanti As New SqliteConnection("Data Source=peryod.db")
+            baglanti.Open()
+            For Each dosya In {"src/peryod.sql", "stubs/okul.sql"}
+                Using komut As New SqliteCommand(File.ReadAllText(Path.Combine(Kok, dosya)), baglanti)
+                    komut.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+        hazir = True
+    End Sub
+
+    ''' <summary>
+    ''' Raises a control's event as the user's action would, for example "Click" or "Scroll".
+    ''' </summary>
+    Public Sub Tetikle(kontrol As Control, olay As String)
+        kontrol.GetType().GetMethod("On" & olay, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(kontrol, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs islem. When it opens a window, yanit gets it (and should close it); without yanit the
+    ''' window is closed. Returns the window, or Nothing when none opened.
+    ''' </summary>
+    Public Function AcilanPencere(islem As Action, Optional yanit As Action(Of Form) = Nothing) As Form
+        Dim onceki As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim acilan As Form = Nothing
+        Dim zaman As New Timer With {.Interval = 200}
+        AddHandler zaman.Tick, Sub()
+                                   Dim yeni As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso Not onceki.Contains(f))
+                                   If yeni Is Nothing Then Return
+                                   zaman.Stop()
+                                   acilan = yeni
+                                   If yanit Is Nothing Then yeni.Close() Else yanit(yeni)
+                               End Sub
+        zaman.Start()
+        islem()
+        zaman.Stop()
+        Return acilan
+    End Function
+
+    ''' <summary>
+    ''' Presses the button with this text in a window opened by AcilanPencere.
+    ''' </summary>
+    Public Sub Bas(pencere As Form, yazi As String)
+        Kontroller(pencere).OfType(Of Button)().First(Function(c) c.Text.Replace("&", "") = yazi).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Every control inside a control, at any depth.
+    ''' </summary>
+    Public Function Kontroller(kap As Control) As IEnumerable(Of Control)
+        Return kap.Controls.Cast(Of Control)().SelectMany(Function(c) Kontroller(c).Concat({c}))
+    End Function
+
+    ''' <summary>
+    ''' Runs islem, waits for the file that the PDF printer writes for it and returns that file,
+    ''' or Nothing when none comes within the given seconds.
+    ''' </summary>
+    Public Function Yazdir(islem As Action, Optional saniye As Integer = 60) As String
+        Dim klasor As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Directory.CreateDirectory(klasor)
+        Dim onceki As String() = Directory.GetFiles(klasor)
+        islem()
+        For deneme As Integer = 1 To saniye * 2
+            Dim yeni As String = Directory.GetFiles(klasor).Except(onceki).FirstOrDefault()
+            If yeni IsNot Nothing AndAlso New FileInfo(yeni).Length > 0 Then
+                Threading.Thread.Sleep(1000)
+                Return yeni
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The output of a poppler tool (pdftotext, pdfinfo) for a PDF file.
+    ''' </summary>
+    Public Function Pdf(arac As String, dosya As String, Optional secenek As String = "") As String
+        Dim bilgi As New ProcessStartInfo(arac, secenek & " """ & dosya & """" & If(arac = "pdftotext", " -", "")) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using islem As Process = Process.Start(bilgi)
+            Return islem.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Shows a window and lets it load and paint its preview.
+    ''' </summary>
+    Public Sub Goster(pencere As Form)
+        pencere.Show()
+        For i As Integer = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(25)
+        Next
+    End Sub
+End Module

@@ -15,6 +15,9 @@ lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/p
 lpoptions -d PDF >/dev/null
 dotnet build src/kasifrapor.vbproj
 out=src/bin/Debug/net48
+# The Excel stand-in: CreateObject("Excel.Application") finds it next to the exe.
+dotnet build stubs/Excel/Excel.vbproj
+cp stubs/Excel/bin/Debug/net48/Excel.dll "$out/"
 # The stand-in for the main timetable program: the sample school, loaded into peryod.db next to the exe.
 rm -f "$out/peryod.db"
 cat src/peryod.sql stubs/okul.sql | sqlite3 "$out/peryod.db"

@@ -552,7 +552,7 @@ Public Class Form3
                 If Trim(OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(SatirDizisi).Cells(0).Value) = YazilacakKelime Then
                     For SatirNumarasi = 2 To 32 Step 2
                         'DataGridView1 ÖĞRETMENİN SINIF VE DERS LİSTESİNİ OLUŞTURUR
-                        DersUzunAdi = Trim(OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(SatirDizisi).Cells(SatirNumarasi).Value)
+                        DersUzunAdi = uzun_ad_bul(Trim(OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(SatirDizisi).Cells(SatirNumarasi).Value))
                         If Len(DersUzunAdi) > 0 Then 'BOŞ DERSLERİ YAZDIRMIYORUM
                             yerlestir(DersUzunAdi, Trim(OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(SatirDizisi).Cells(SatirNumarasi + 1).Value))
                         End If

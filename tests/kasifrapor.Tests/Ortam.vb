@@ -126,4 +126,20 @@ Public Module Ortam
             Threading.Thread.Sleep(25)
         Next
     End Sub
+
+    ''' <summary>
+    ''' Runs an export twice, checks that both files of the Excel stand-in are the same and returns the
+    ''' sheet's rows, each split into its cells.
+    ''' </summary>
+    Public Function Aktar(islem As Action) As String()()
+        Dim dosyalar As New List(Of String)
+        For i As Integer = 1 To 2
+            Dim onceki As String() = Directory.GetFiles(".", "Kitap*.tsv")
+            islem()
+            dosyalar.Add(Directory.GetFiles(".", "Kitap*.tsv").Except(onceki).Single())
+        Next
+        Dim metin As String = File.ReadAllText(dosyalar(0))
+        Assert.Equal(metin, File.ReadAllText(dosyalar(1)))
+        Return metin.TrimEnd(ChrW(10)).Split(ChrW(10)).Select(Function(s) s.Split(ChrW(9))).ToArray()
+    End Function
 End Module

@@ -23,6 +23,10 @@ Public Class Form1
         Form4.ShowDialog()
     End Sub
 
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Form5.ShowDialog()
+    End Sub
+
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Form11.ShowDialog()
     End Sub

@@ -59,6 +59,7 @@ Public Class Form6
         SayfaNo = 1
         PrintPreviewControl1.UseAntiAlias = CheckBox1.Checked
         PrintPreviewControl1.Document = PrintDocument1
+        PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
 
     End Sub
 
@@ -121,6 +122,7 @@ Public Class Form6
 
         If result = Windows.Forms.DialogResult.OK Then
             PrintPreviewControl1.Document = PrintDocument1
+            PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
 
         End If
 
@@ -143,6 +145,7 @@ Public Class Form6
 
         If result = Windows.Forms.DialogResult.OK Then
 
+            PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
             PrintDocument1.Print()
 
         End If
@@ -156,13 +159,15 @@ Public Class Form6
         Toplam = 0
         SiraTut = 0
         SayfaNo = 1
+        PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
         PrintDocument1.Print()
     End Sub
 
     ''' <summary>
     ''' Disposing the form also disposes its components container, which holds the binding source.
+    ''' Closing the window disposes it too, so the next opening starts again from Form5's ticks.
     ''' </summary>
-    Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click
+    Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click, MyBase.FormClosed
         Dispose()
     End Sub
 

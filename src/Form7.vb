@@ -80,6 +80,7 @@ Public Class Form7
         SayfaNo = 1
         PrintPreviewControl1.UseAntiAlias = CheckBox1.Checked
         PrintPreviewControl1.Document = PrintDocument1
+        PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
     End Sub
 
     ''' <summary>
@@ -139,6 +140,7 @@ Public Class Form7
             ' Reassigning the same document makes the preview regenerate with the new page
             ' settings.
             PrintPreviewControl1.Document = PrintDocument1
+            PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
 
         End If
 
@@ -157,6 +159,7 @@ Public Class Form7
         PrintDialog1.ShowHelp = True
         Dim yeniDiyalog As DialogResult = PrintDialog1.ShowDialog()
         If yeniDiyalog = System.Windows.Forms.DialogResult.OK Then
+            PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
             PrintDocument1.Print()
         End If
 
@@ -170,13 +173,15 @@ Public Class Form7
         Toplam = 0
         SiraTut = 0
         SayfaNo = 1
+        PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
         PrintDocument1.Print()
 
     End Sub
     ''' <summary>
     ''' Disposing closes the form and releases the designer components through the Dispose override.
+    ''' Closing the window disposes it too, so the next opening starts again from Form5's ticks.
     ''' </summary>
-    Private Sub Label7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label7.Click
+    Private Sub Label7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label7.Click, MyBase.FormClosed
         Me.Dispose()
     End Sub
     ''' <summary>

@@ -84,6 +84,7 @@ Public Class Form8
         SayfaNo = 1
         PrintPreviewControl1.UseAntiAlias = CheckBox1.Checked
         PrintPreviewControl1.Document = Me.PrintDocument1
+        PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
     End Sub
 
     Private Sub TrackBar1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
@@ -138,6 +139,7 @@ Public Class Form8
         SayfaNo = 1
         If Sonuc = System.Windows.Forms.DialogResult.OK Then
             PrintPreviewControl1.Document = Me.PrintDocument1
+            PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
         End If
     End Sub
 
@@ -155,6 +157,7 @@ Public Class Form8
         Sonuc = PrintDialog1.ShowDialog
 
         If Sonuc = System.Windows.Forms.DialogResult.OK Then
+            PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
             PrintDocument1.Print()
         End If
     End Sub
@@ -165,12 +168,14 @@ Public Class Form8
         Toplam = 0
         SiraTut = 0
         SayfaNo = 1
+        PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
         PrintDocument1.Print()
 
     End Sub
 
-    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
+    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click, MyBase.FormClosed
         ' Dispose closes the form and releases its controls and components.
+        ' Closing the window disposes it too, so the next opening starts again from Form5's ticks.
         Dispose()
     End Sub
 

@@ -117,6 +117,28 @@ Public Module Ortam
     End Function
 
     ''' <summary>
+    ''' The words on a page of a PDF, each with the top left corner of its box.
+    ''' </summary>
+    Public Function Kelimeler(dosya As String, sayfa As Integer) As List(Of (Yazi As String, X As Double, Y As Double))
+        Dim kutular = Text.RegularExpressions.Regex.Matches(Pdf("pdftotext", dosya, "-bbox -f " & sayfa & " -l " & sayfa), "<word xMin=""([\d.]+)"" yMin=""([\d.]+)""[^>]*>([^<]*)</word>")
+        Return kutular.Cast(Of Text.RegularExpressions.Match)().Select(Function(m) (Net.WebUtility.HtmlDecode(m.Groups(3).Value), Val(m.Groups(1).Value), Val(m.Groups(2).Value))).ToList()
+    End Function
+
+    ''' <summary>
+    ''' The words in a cell of a weekly programme letter: gun 1-7 is a day's row and 0 the band of
+    ''' period numbers and times, saat the period's column. The grid is found from the kopya'th
+    ''' "Pazartesi" on the page: the letters draw it 7 right and 8 down from its row's corner, with
+    ''' a 68 wide label column, 44 wide periods and 28 high rows.
+    ''' </summary>
+    Public Function Hucre(kelimeler As List(Of (Yazi As String, X As Double, Y As Double)), gun As Integer, saat As Integer, Optional kopya As Integer = 0) As String
+        Dim pazartesi = kelimeler.Where(Function(k) k.Yazi = "Pazartesi").OrderBy(Function(k) k.Y).ElementAt(kopya)
+        Dim sol As Double = pazartesi.X - 7 + 68 + (saat - 1) * 44
+        Dim ust As Double = pazartesi.Y - 8 + (gun - 1) * 28 - If(gun = 0, 47, 0)
+        Dim alt As Double = ust + If(gun = 0, 75, 20)
+        Return String.Join(" ", kelimeler.Where(Function(k) k.X > sol - 2 AndAlso k.X < sol + 40 AndAlso k.Y >= ust - 4 AndAlso k.Y < alt).OrderBy(Function(k) k.Y).Select(Function(k) k.Yazi))
+    End Function
+
+    ''' <summary>
     ''' Shows a window and lets it load and paint its preview.
     ''' </summary>
     Public Sub Goster(pencere As Form)

@@ -27,6 +27,10 @@ Public Class Form1
         Form5.ShowDialog()
     End Sub
 
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        Form9.ShowDialog()
+    End Sub
+
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Form11.ShowDialog()
     End Sub

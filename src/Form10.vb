@@ -71,6 +71,7 @@ Public Class Form10
         SayfaNo = 1
         PrintPreviewControl1.UseAntiAlias = CheckBox1.Checked
         PrintPreviewControl1.Document = PrintDocument1
+        PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
 
     End Sub
 
@@ -134,6 +135,7 @@ Public Class Form10
         SayfaNo = 1
         If (sonuc = DialogResult.OK) Then
             Me.PrintPreviewControl1.Document = Me.PrintDocument1
+            Me.PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
         End If
     End Sub
     ''' <summary>
@@ -148,6 +150,7 @@ Public Class Form10
         Me.PrintDialog1.ShowHelp = True
         Dim sonuc As DialogResult = Me.PrintDialog1.ShowDialog
         If (sonuc = DialogResult.OK) Then
+            Me.PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
             Me.PrintDocument1.Print()
         End If
 
@@ -161,6 +164,7 @@ Public Class Form10
         Toplam = 0
         SiraTut = 0
         SayfaNo = 1
+        Me.PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
         Me.PrintDocument1.Print()
 
     End Sub
@@ -170,7 +174,15 @@ Public Class Form10
     ''' Disposing closes the form and releases the designer's component container.
     ''' </summary>
     Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
-        Me.Dispose()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Closing, by Çıkış or the close box, disposes the window, so the next opening starts afresh.
+    ''' Under Mono a dialog disposed before it closes leaves the window that opened it disabled.
+    ''' </summary>
+    Private Sub Form10_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Dispose()
     End Sub
 
 

@@ -176,8 +176,15 @@ Public Class Form3
     End Sub
 
     Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click
-        ' Disposing the form closes the window.
-        Me.Dispose()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Closing, by Çıkış or the close box, disposes the window, so the next opening starts afresh.
+    ''' Under Mono a dialog disposed before it closes leaves the window that opened it disabled.
+    ''' </summary>
+    Private Sub Form3_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Dispose()
     End Sub
 
     ''' <summary>

@@ -194,7 +194,15 @@ Public Class Form4
     End Sub
 
     Private Sub Label7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label7.Click
-        Me.Dispose()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Closing, by Çıkış or the close box, disposes the window, so the next opening starts afresh.
+    ''' Under Mono a dialog disposed before it closes leaves the window that opened it disabled.
+    ''' </summary>
+    Private Sub Form4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Dispose()
     End Sub
 
 #End Region

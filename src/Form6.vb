@@ -165,9 +165,16 @@ Public Class Form6
 
     ''' <summary>
     ''' Disposing the form also disposes its components container, which holds the binding source.
-    ''' Closing the window disposes it too, so the next opening starts again from Form5's ticks.
     ''' </summary>
-    Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click, MyBase.FormClosed
+    Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Closing, by Çıkış or the close box, disposes the window, so the next opening starts afresh.
+    ''' Under Mono a dialog disposed before it closes leaves the window that opened it disabled.
+    ''' </summary>
+    Private Sub Form6_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Dispose()
     End Sub
 

@@ -179,10 +179,17 @@ Public Class Form7
     End Sub
     ''' <summary>
     ''' Disposing closes the form and releases the designer components through the Dispose override.
-    ''' Closing the window disposes it too, so the next opening starts again from Form5's ticks.
     ''' </summary>
-    Private Sub Label7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label7.Click, MyBase.FormClosed
-        Me.Dispose()
+    Private Sub Label7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label7.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Closing, by Çıkış or the close box, disposes the window, so the next opening starts afresh.
+    ''' Under Mono a dialog disposed before it closes leaves the window that opened it disabled.
+    ''' </summary>
+    Private Sub Form7_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Dispose()
     End Sub
     ''' <summary>
     ''' Intercepts wheel messages reaching the form and turns each wheel notch into one page scroll

@@ -47,8 +47,8 @@ Public Module Ortam
     ''' <summary>
     ''' Raises a control's event as the user's action would, for example "Click" or "Scroll".
     ''' </summary>
-    Public Sub Tetikle(kontrol As Control, olay As String)
-        kontrol.GetType().GetMethod("On" & olay, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(kontrol, {EventArgs.Empty})
+    Public Sub Tetikle(kontrol As Control, olay As String, Optional bilgi As EventArgs = Nothing)
+        kontrol.GetType().GetMethod("On" & olay, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(kontrol, {If(bilgi, EventArgs.Empty)})
     End Sub
 
     ''' <summary>

@@ -96,19 +96,30 @@ Public Class SinifDersleriTests
 
     <Fact>
     Public Sub ZoomAntiAliasAndExitWork()
-        Dim dersler As New kasif_rapor.Form4()
-        Goster(dersler)
-        dersler.TrackBar1.Value = 150
-        Tetikle(dersler.TrackBar1, "Scroll")
-        Assert.Equal(1.5, dersler.PrintPreviewControl1.Zoom)
-        Assert.Equal("Zoom : %150", dersler.Label8.Text)
-        dersler.PrintPreviewControl1.Rows = 0
-        dersler.CheckBox1.Checked = True
-        Goster(dersler)
-        Assert.True(dersler.PrintPreviewControl1.UseAntiAlias)
-        Assert.Equal(4, dersler.PrintPreviewControl1.Rows)
-        Tetikle(dersler.Label7, "Click")
+        Dim menu As kasif_rapor.Form1 = kasif_rapor.My.MyProject.Forms.Form1
+        Goster(menu)
+        Dim zoom As Double, yazi As String = Nothing, yumusak As Boolean, sayfalar As Integer
+        Dim dersler As kasif_rapor.Form4 = AcilanPencere(Sub() menu.Button4.PerformClick(), Sub(d)
+                                                                                                 Dim pencere = CType(d, kasif_rapor.Form4)
+                                                                                                 Goster(pencere)
+                                                                                                 pencere.TrackBar1.Value = 150
+                                                                                                 Tetikle(pencere.TrackBar1, "Scroll")
+                                                                                                 zoom = pencere.PrintPreviewControl1.Zoom
+                                                                                                 yazi = pencere.Label8.Text
+                                                                                                 pencere.PrintPreviewControl1.Rows = 0
+                                                                                                 pencere.CheckBox1.Checked = True
+                                                                                                 Goster(pencere)
+                                                                                                 yumusak = pencere.PrintPreviewControl1.UseAntiAlias
+                                                                                                 sayfalar = pencere.PrintPreviewControl1.Rows
+                                                                                                 Tetikle(pencere.Label7, "Click")
+                                                                                             End Sub)
+        Assert.Equal(1.5, zoom)
+        Assert.Equal("Zoom : %150", yazi)
+        Assert.True(yumusak)
+        Assert.Equal(4, sayfalar)
         Assert.True(dersler.IsDisposed)
+        Assert.True(menu.Enabled)
+        menu.Close()
     End Sub
 End Class
 

@@ -18,6 +18,8 @@ out=src/bin/Debug/net48
 # The Excel stand-in: CreateObject("Excel.Application") finds it next to the exe.
 dotnet build stubs/Excel/Excel.vbproj
 cp stubs/Excel/bin/Debug/net48/Excel.dll "$out/"
+# The other timetable program's stand-in writes its four files next to the exe.
+dotnet build stubs/Progmatic/Progmatic.vbproj
 # The stand-in for the main timetable program: the sample school, loaded into peryod.db next to the exe.
 rm -f "$out/peryod.db"
 cat src/peryod.sql stubs/okul.sql | sqlite3 "$out/peryod.db"
@@ -25,6 +27,7 @@ case "$1" in
   test) xvfb-run -a -s "-screen 0 1600x1000x24" dotnet test tests/kasifrapor.Tests ;;
   start)
     cd "$out"
+    mono ../../../../stubs/Progmatic/bin/Debug/net48/Progmatic.exe
     if [ -n "$DISPLAY" ]; then mono kasifrapor.exe; else xvfb-run -a -s "-screen 0 1600x1000x24" mono kasifrapor.exe; fi ;;
   *) echo "usage: bash run.sh test|start"; exit 2 ;;
 esac

@@ -28,6 +28,7 @@ Partial Class Form1
         Me.Button9 = New System.Windows.Forms.Button()
         Me.Button11 = New System.Windows.Forms.Button()
         Me.Button12 = New System.Windows.Forms.Button()
+        Me.Button14 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label10
@@ -46,7 +47,7 @@ Partial Class Form1
         Me.Panel4.Location = New System.Drawing.Point(12, 35)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Padding = New System.Windows.Forms.Padding(6)
-        Me.Panel4.Size = New System.Drawing.Size(262, 330)
+        Me.Panel4.Size = New System.Drawing.Size(262, 340)
         Me.Panel4.Controls.Add(Me.Button2)
         Me.Panel4.Controls.Add(Me.Button3)
         Me.Panel4.Controls.Add(Me.Button4)
@@ -54,6 +55,7 @@ Partial Class Form1
         Me.Panel4.Controls.Add(Me.Button9)
         Me.Panel4.Controls.Add(Me.Button11)
         Me.Panel4.Controls.Add(Me.Button12)
+        Me.Panel4.Controls.Add(Me.Button14)
         '
         'Button2
         '
@@ -111,12 +113,20 @@ Partial Class Form1
         Me.Button9.Text = "Sınıf Haftalık Ders Programı"
         Me.Button9.UseVisualStyleBackColor = True
         '
+        'Button14
+        '
+        Me.Button14.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Button14.Name = "Button14"
+        Me.Button14.Size = New System.Drawing.Size(243, 34)
+        Me.Button14.Text = "Progmatic Programından Al"
+        Me.Button14.UseVisualStyleBackColor = True
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(229, Byte), Integer), CType(CType(229, Byte), Integer), CType(CType(229, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(286, 377)
+        Me.ClientSize = New System.Drawing.Size(286, 387)
         Me.Controls.Add(Me.Panel4)
         Me.Controls.Add(Me.Label10)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -136,4 +146,5 @@ Partial Class Form1
     Friend WithEvents Button9 As System.Windows.Forms.Button
     Friend WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
 End Class

@@ -38,4 +38,8 @@ Public Class Form1
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         Form12.ShowDialog()
     End Sub
+
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        Form14.ShowDialog()
+    End Sub
 End Class

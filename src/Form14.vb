@@ -49,6 +49,7 @@ Partial Public Class Form14
     ''' Each of the four files is opened only to prove it can be opened; any failure shows a warning
     ''' and stops the whole load. Files 2 to 4 are closed again at once, and file 1 stays open for
     ''' the lesson loop.
+    ''' A failure closes every file, so the next press can open file 1 again.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim ders As New Dersler
@@ -61,6 +62,8 @@ Partial Public Class Form14
         DataGridView3.Rows.Clear()
         DataGridView4.Rows.Clear()
         Try
+            ' Random mode makes a missing file, so the file's absence is what raises the warning.
+            If Not File.Exists("C:\alfabe\Progmatic\01\lesson.prg") Then Throw New FileNotFoundException()
             FileOpen(1, "C:\alfabe\Progmatic\01\lesson.prg", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ders))
         Catch ex As Exception
             MsgBox("          Progmatic Programı Bilgisayarınızda Bulunamadı veya 'lessons.prg' Dosyası Silinmiş. C:\alfabe\Progmatic\01\lesson.prg Dosyası Bilgisayarınızda Olmalıdır.", MsgBoxStyle.OkOnly, "UYARI")
@@ -69,24 +72,27 @@ Partial Public Class Form14
         End Try
 
         Try
+            If Not File.Exists("C:\alfabe\Progmatic\01\teacher.prg") Then Throw New FileNotFoundException()
             FileOpen(2, "C:\alfabe\Progmatic\01\teacher.prg", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ders))
         Catch ex As Exception
             MsgBox("          Progmatic Programı Bilgisayarınızda Bulunamadı veya 'teacher.prg' Dosyası Silinmiş. C:\alfabe\Progmatic\01\teacher.prg Dosyası Bilgisayarınızda Olmalıdır.", MsgBoxStyle.OkOnly, "UYARI")
-            FileClose(2)
+            FileClose()
             Return
         End Try
         Try
+            If Not File.Exists("C:\alfabe\Progmatic\01\common.prg") Then Throw New FileNotFoundException()
             FileOpen(3, "C:\alfabe\Progmatic\01\common.prg", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ders))
         Catch ex As Exception
             MsgBox("          Progmatic Programı Bilgisayarınızda Bulunamadı veya 'common.prg' Dosyası Silinmiş. C:\alfabe\Progmatic\01\common.prg Dosyası Bilgisayarınızda Olmalıdır.", MsgBoxStyle.OkOnly, "UYARI")
-            FileClose(3)
+            FileClose()
             Return
         End Try
         Try
+            If Not File.Exists("C:\alfabe\Progmatic\01\clss.prg") Then Throw New FileNotFoundException()
             FileOpen(4, "C:\alfabe\Progmatic\01\clss.prg", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ders))
         Catch ex As Exception
             MsgBox("          Progmatic Programı Bilgisayarınızda Bulunamadı veya 'clss.prg' Dosyası Silinmiş. C:\alfabe\Progmatic\01\clss.prg Dosyası Bilgisayarınızda Olmalıdır.", MsgBoxStyle.OkOnly, "UYARI")
-            FileClose(4)
+            FileClose()
             Return
         End Try
 

@@ -15,7 +15,6 @@ Namespace My
         '''  The timetable database: a SQLite file, by default peryod.db in the current folder.
         '''</summary>
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=peryod.db")> _
         Public ReadOnly Property peryodConnectionString() As String
             Get

@@ -211,7 +211,7 @@ Public Class Form10
         If m.Msg = WM_MOUSEWHEEL Then
 
             ' mouse düğmesinin hangi yöne kaydırıldığını bulalım
-            Dim hi As Int32 = m.WParam.ToInt32() >> 16
+            Dim hi As Int32 = CInt(m.WParam.ToInt64 << 32 >> 48)
 
             If hi < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, CType(SB_PAGEDOWN, IntPtr), IntPtr.Zero)
@@ -289,6 +289,19 @@ Public Class Form10
         ByVal sender As System.Object, _
         ByVal e As System.Drawing.Printing.PrintPageEventArgs) _
         Handles PrintDocument1.PrintPage
+        ' A page range chosen in the print dialog: the pages before it are laid out on a scratch
+        ' page and dropped, and the run stops after its last page. The preview shows every page.
+        If sender IsNot Nothing AndAlso PrintDocument1.PrinterSettings.PrintRange = Printing.PrintRange.SomePages AndAlso Not PrintDocument1.PrintController.IsPreview Then
+            Using resim As New Bitmap(1, 1), bos As Graphics = Graphics.FromImage(resim)
+                Dim atla As New Printing.PrintPageEventArgs(bos, e.MarginBounds, e.PageBounds, e.PageSettings) With {.HasMorePages = True}
+                Do While SayfaNo < PrintDocument1.PrinterSettings.FromPage AndAlso atla.HasMorePages
+                    PrintDocument1_PrintPage(Nothing, atla)
+                Loop
+                If atla.HasMorePages Then PrintDocument1_PrintPage(Nothing, e)
+            End Using
+            If SayfaNo > PrintDocument1.PrinterSettings.ToPage Then e.HasMorePages = False
+            Return
+        End If
 
         Dim Oran As Single
 
@@ -381,6 +394,7 @@ Public Class Form10
         If Form1.logovar = True Then
             my_pictr = Image.FromFile(My.Computer.FileSystem.CurrentDirectory + "\logo.jpg")
             e.Graphics.DrawImage(my_pictr, rightMargin - 15, alttopMargin - 70, 70, 70)
+            my_pictr.Dispose()
         End If
 
 

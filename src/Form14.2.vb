@@ -17,11 +17,11 @@ Partial Public Class Form14
             Dim degers As Integer
             While (pos < length)
                 degers = readf.ReadInt32()
-                ' Only the first Int32 of a record is taken as its id. A record whose id is 0 or
-                ' less is skipped and uses no row, so ids fill rows 0, 1, 2 and so on. Rows are
-                ' indexed, not added, so each row must already exist.
-                If pos Mod 7060 = 0 And degers > 0 Then
-                    DataGridView1.Rows(irow).Cells(0).Value = degers
+                ' Only the first Int32 of a record is taken as its id. Every record uses its own
+                ' row, as in the second pass; a record whose id is 0 or less leaves the row's id
+                ' blank. Rows are indexed, not added, so each row must already exist.
+                If pos Mod 7060 = 0 Then
+                    If degers > 0 Then DataGridView1.Rows(irow).Cells(0).Value = degers
                     irow = irow + 1
                 End If
                 ' pos tracks the byte offset by hand and must grow by exactly the number of bytes
@@ -587,7 +587,7 @@ Partial Public Class Form14
         Dim icrow As Integer
         Dim adi As String = ""
         For icrow = 0 To DataGridView1.Rows.Count - 1
-            If Trim(DataGridView1.Rows(icrow).Cells(0).Value) = ogretmenid Then
+            If Trim(DataGridView1.Rows(icrow).Cells(0).Value) = CStr(ogretmenid) Then
                 adi = Trim(DataGridView1.Rows(icrow).Cells(1).Value)
                 Exit For
             End If
@@ -602,7 +602,7 @@ Partial Public Class Form14
         Dim icrow As Integer
         Dim dersadi As String = ""
         For icrow = 0 To DataGridView2.Rows.Count - 1
-            If Trim(DataGridView2.Rows(icrow).Cells(0).Value) = dersid Then
+            If Trim(DataGridView2.Rows(icrow).Cells(0).Value) = CStr(dersid) Then
                 dersadi = Trim(DataGridView2.Rows(icrow).Cells(1).Value)
                 Exit For
             End If
@@ -617,7 +617,7 @@ Partial Public Class Form14
         Dim icrow As Integer
         Dim sinifadi As String = ""
         For icrow = 0 To DataGridView3.Rows.Count - 1
-            If Trim(DataGridView3.Rows(icrow).Cells(0).Value) = sinifid Then
+            If Trim(DataGridView3.Rows(icrow).Cells(0).Value) = CStr(sinifid) Then
                 sinifadi = Trim(DataGridView3.Rows(icrow).Cells(1).Value)
                 Exit For
             End If
@@ -633,7 +633,7 @@ Partial Public Class Form14
         Dim icrow As Integer
         Dim topahds As Integer
         For icrow = 0 To DataGridView1.Rows.Count - 1
-            If Trim(DataGridView1.Rows(icrow).Cells(0).Value) = ogretmenid Then
+            If Trim(DataGridView1.Rows(icrow).Cells(0).Value) = CStr(ogretmenid) Then
                 topahds = DataGridView1.Rows(icrow).Cells(7).Value
                 topahds = topahds + hds
                 DataGridView1.Rows(icrow).Cells(7).Value = topahds

@@ -212,6 +212,8 @@ Partial Public Class Form14
                     DataGridView2.Rows(j).Cells(4).Value = dersgrupadi
                     j = j + 1
                     dersgrupadi = ""
+                    tckimlik = ""
+                    nicebir = ""
                 End If
             Loop
         End Using
@@ -260,11 +262,10 @@ Partial Public Class Form14
 
             Do While basilanMiktar < okunacakmiktar
                 Dim deger As Integer = reader.ReadInt32()
-                ' Only positive IDs are written and only they advance sira, so IDs land in rows in
-                ' file order and a row matches its record only while every earlier record has a
-                ' positive ID.
-                If basilanMiktar Mod 1364 = 0 AndAlso deger > 0 Then
-                    DataGridView3.Rows(sira).Cells(0).Value = deger
+                ' Every record advances sira, so each row keeps its own record; only positive IDs
+                ' are written, and a record without one leaves its row's ID blank.
+                If basilanMiktar Mod 1364 = 0 Then
+                    If deger > 0 Then DataGridView3.Rows(sira).Cells(0).Value = deger
                     sira += 1
                 End If
                 basilanMiktar += 4
@@ -300,9 +301,16 @@ Partial Public Class Form14
             Do While basilanMiktar < okunacakmiktar
                 Dim deger As Integer = sr.ReadInt32()
                 ' The flag is taken whatever its value, so each record sets it afresh; only a
-                ' record whose flag is 1 is applied to a class.
+                ' record whose flag is 1 is applied to a class. The class ID and the five strings
+                ' start empty with each record, so one record's values never reach another's.
                 If (basilanMiktar - 52) Mod 2764 = 0 Then
                     dogal = deger
+                    clss_id = 0
+                    dersgrupadi = ""
+                    haftalikdersadi = ""
+                    dersadi = ""
+                    masdersadi = ""
+                    yaziliadi = ""
                 End If
 
                 If (basilanMiktar - 56) Mod 2764 = 0 AndAlso deger > 0 Then
@@ -348,10 +356,9 @@ Partial Public Class Form14
                 If basilanMiktar > 0 AndAlso basilanMiktar Mod 2764 = 0 AndAlso dogal = 1 Then
                     For sirino = 0 To DataGridView3.Rows.Count - 1
 
-                        ' Column 0 holds the ID written by sinifidbul; Trim turns it into text,
-                        ' and comparing that text with the Integer clss_id is done numerically
-                        ' under late binding.
-                        If ((Trim(DataGridView3.Rows(sirino).Cells(0).Value)) = clss_id) Then
+                        ' Column 0 holds the ID written by sinifidbul, or stays blank; Trim turns
+                        ' it into text, which is compared with clss_id as text.
+                        If ((Trim(DataGridView3.Rows(sirino).Cells(0).Value)) = CStr(clss_id)) Then
                             ' If several flagged records carry the same class ID, the last one
                             ' read decides the five cells.
                             DataGridView3.Rows(sirino).Cells(2).Value = dersgrupadi
@@ -359,13 +366,6 @@ Partial Public Class Form14
                             DataGridView3.Rows(sirino).Cells(4).Value = dersadi
                             DataGridView3.Rows(sirino).Cells(5).Value = masdersadi
                             DataGridView3.Rows(sirino).Cells(6).Value = yaziliadi
-                            ' The five strings are cleared only when a matching row has been
-                            ' written.
-                            dersgrupadi = ""
-                            haftalikdersadi = ""
-                            dersadi = ""
-                            masdersadi = ""
-                            yaziliadi = ""
                         End If
                     Next
                 End If

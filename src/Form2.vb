@@ -181,7 +181,7 @@ Public Class Form2
             ' The wheel delta is in the high word of WParam. The right shift keeps the sign, so a
             ' turn toward the user gives a negative value (for example -120), which scrolls the
             ' preview one page down.
-            Dim i As Int32 = m.WParam.ToInt32 >> 16    ' Wheel scrolled
+            Dim i As Int32 = CInt(m.WParam.ToInt64 << 32 >> 48)    ' Wheel scrolled
             If i < 0 Then
                 SendMessage(Me.PrintPreviewControl1.Handle, WM_VSCROLL, New IntPtr(SB_PAGEDOWN), IntPtr.Zero)
             Else
@@ -200,6 +200,19 @@ Public Class Form2
     ''' to the next.
     ''' </summary>
     Protected Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' A page range chosen in the print dialog: the pages before it are laid out on a scratch
+        ' page and dropped, and the run stops after its last page. The preview shows every page.
+        If sender IsNot Nothing AndAlso PrintDocument1.PrinterSettings.PrintRange = Printing.PrintRange.SomePages AndAlso Not PrintDocument1.PrintController.IsPreview Then
+            Using resim As New Bitmap(1, 1), bos As Graphics = Graphics.FromImage(resim)
+                Dim atla As New Printing.PrintPageEventArgs(bos, e.MarginBounds, e.PageBounds, e.PageSettings) With {.HasMorePages = True}
+                Do While SayfaNo < PrintDocument1.PrinterSettings.FromPage AndAlso atla.HasMorePages
+                    PrintDocument1_PrintPage(Nothing, atla)
+                Loop
+                If atla.HasMorePages Then PrintDocument1_PrintPage(Nothing, e)
+            End Using
+            If SayfaNo > PrintDocument1.PrinterSettings.ToPage Then e.HasMorePages = False
+            Return
+        End If
 
         Dim Font13B As Font
         Dim Font11U As Font
@@ -473,8 +486,8 @@ Public Class Form2
         Excel.Selection.Borders.Color = 0L
         '------------------
         Excel.Range("A3:F3").Select()
-        Excel.Selection.interior.Color = Color.Black
-        Excel.Selection.Font.Color = Color.White
+        Excel.Selection.interior.Color = ColorTranslator.ToOle(Color.Black)
+        Excel.Selection.Font.Color = ColorTranslator.ToOle(Color.White)
         '-------------
 
         BeklePanel.Visible = False

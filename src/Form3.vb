@@ -188,13 +188,13 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' The wheel delta sits in the high word of WParam; an arithmetic right shift of the Int32
+    ''' The wheel delta sits in the high word of WParam; an arithmetic right shift of the Int64
     ''' keeps its sign. For example, a delta of -120 gives a negative i, and the preview scrolls one
     ''' page down.
     ''' </summary>
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         If (m.Msg = WM_MOUSEWHEEL) Then
-            Dim i As Integer = m.WParam.ToInt32() >> 16
+            Dim i As Integer = CInt(m.WParam.ToInt64 << 32 >> 48)
             If (i < 0) Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, SB_PAGEDOWN, IntPtr.Zero)
             Else
@@ -271,6 +271,19 @@ Public Class Form3
     ''' page.
     ''' </summary>
     Protected Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' A page range chosen in the print dialog: the pages before it are laid out on a scratch
+        ' page and dropped, and the run stops after its last page. The preview shows every page.
+        If sender IsNot Nothing AndAlso PrintDocument1.PrinterSettings.PrintRange = Printing.PrintRange.SomePages AndAlso Not PrintDocument1.PrintController.IsPreview Then
+            Using resim As New Bitmap(1, 1), bos As Graphics = Graphics.FromImage(resim)
+                Dim atla As New Printing.PrintPageEventArgs(bos, e.MarginBounds, e.PageBounds, e.PageSettings) With {.HasMorePages = True}
+                Do While SayfaNo < PrintDocument1.PrinterSettings.FromPage AndAlso atla.HasMorePages
+                    PrintDocument1_PrintPage(Nothing, atla)
+                Loop
+                If atla.HasMorePages Then PrintDocument1_PrintPage(Nothing, e)
+            End Using
+            If SayfaNo > PrintDocument1.PrinterSettings.ToPage Then e.HasMorePages = False
+            Return
+        End If
         'KAYITLI ÖĞRETMEN YOKSA YAZDIRILACAK SAYFA YOK
         If TABLO_OGRETMENDataGridView1.Rows.Count = 0 Then
             e.HasMorePages = False

@@ -213,7 +213,7 @@ Public Class Form4
         If m.Msg = WM_MOUSEWHEEL Then
             ' The wheel delta sits in the high word of WParam; the arithmetic shift keeps its
             ' sign, so a negative value means the wheel was turned toward the user.
-            Dim delta As Integer = m.WParam.ToInt32 >> 16
+            Dim delta As Integer = CInt(m.WParam.ToInt64 << 32 >> 48)
 
             If delta < 0 Then
                 'scroll down
@@ -299,6 +299,19 @@ Public Class Form4
     ''' the page order always follows DataGridView2's sorted order.
     ''' </summary>
     Protected Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' A page range chosen in the print dialog: the pages before it are laid out on a scratch
+        ' page and dropped, and the run stops after its last page. The preview shows every page.
+        If sender IsNot Nothing AndAlso PrintDocument1.PrinterSettings.PrintRange = Printing.PrintRange.SomePages AndAlso Not PrintDocument1.PrintController.IsPreview Then
+            Using resim As New Bitmap(1, 1), bos As Graphics = Graphics.FromImage(resim)
+                Dim atla As New Printing.PrintPageEventArgs(bos, e.MarginBounds, e.PageBounds, e.PageSettings) With {.HasMorePages = True}
+                Do While SayfaNo < PrintDocument1.PrinterSettings.FromPage AndAlso atla.HasMorePages
+                    PrintDocument1_PrintPage(Nothing, atla)
+                Loop
+                If atla.HasMorePages Then PrintDocument1_PrintPage(Nothing, e)
+            End Using
+            If SayfaNo > PrintDocument1.PrinterSettings.ToPage Then e.HasMorePages = False
+            Return
+        End If
 
         Dim dersgir, ogretmengir As Integer
 
@@ -349,7 +362,7 @@ Public Class Form4
         '''''''''''''''''''''''''    
         sinif_id = Trim(DataGridView2.Rows(SiraTut).Cells(0).Value)
 
-        Ortalama = e.PageBounds.Width / 2 - e.Graphics.MeasureString("SINIFLARIN ALDIĞI DERSLER", CizgiliKarakter).Width / 2
+        Ortalama = e.PageBounds.Width / 2 - e.Graphics.MeasureString("SINIFLARIN ALDIĞI DERSLER", KalinKarakter).Width / 2
         e.Graphics.DrawString("SINIFLARIN ALDIĞI DERSLER", KalinKarakter, Fircate, Ortalama, Yukari)
         Yukari += 45
         e.Graphics.DrawString("SINIF ADI : " & Trim(DataGridView2.Rows(SiraTut).Cells(1).Value), KalinKarakter, Fircate, X, Yukari)

@@ -44,7 +44,7 @@ Public Class Form5
             Next
         End If
         max_saat = 0
-        For i As Integer = 0 To 15
+        For i As Integer = 0 To hi.Rows.Count - 1
             For Each saat In {hi.Rows(i).Cells(0).Value, hi.Rows(i).Cells(1).Value, hs.Rows(i).Cells(0).Value, hs.Rows(i).Cells(1).Value}
                 If Trim(saat) <> "00:00" And Trim(saat) <> ":" Then max_saat = i + 1
             Next

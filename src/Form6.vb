@@ -201,7 +201,7 @@ Public Class Form6
     ''' </summary>
     Protected Overrides Sub WndProc(ByRef m As Message)
         If m.Msg = WM_MOUSEWHEEL Then
-            Dim n As Integer = (m.WParam.ToInt32 >> 16)
+            Dim n As Integer = CInt(m.WParam.ToInt64 << 32 >> 48)
 
 
             If n < 0 Then
@@ -224,6 +224,19 @@ Public Class Form6
     ''' another sheet follows.
     ''' </summary>
     Protected Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' A page range chosen in the print dialog: the pages before it are laid out on a scratch
+        ' page and dropped, and the run stops after its last page. The preview shows every page.
+        If sender IsNot Nothing AndAlso PrintDocument1.PrinterSettings.PrintRange = Printing.PrintRange.SomePages AndAlso Not PrintDocument1.PrintController.IsPreview Then
+            Using resim As New Bitmap(1, 1), bos As Graphics = Graphics.FromImage(resim)
+                Dim atla As New Printing.PrintPageEventArgs(bos, e.MarginBounds, e.PageBounds, e.PageSettings) With {.HasMorePages = True}
+                Do While SayfaNo < PrintDocument1.PrinterSettings.FromPage AndAlso atla.HasMorePages
+                    PrintDocument1_PrintPage(Nothing, atla)
+                Loop
+                If atla.HasMorePages Then PrintDocument1_PrintPage(Nothing, e)
+            End Using
+            If SayfaNo > PrintDocument1.PrinterSettings.ToPage Then e.HasMorePages = False
+            Return
+        End If
         Dim ogr, ograd, fontstr As String
         Dim ogrs, ogrsad As String
         Dim font, fontbaslik, fontb, fontk, fonty, font6 As Font
@@ -354,17 +367,21 @@ Public Class Form6
         End If
 
         e.Graphics.DrawString(Form1.programadi, font6, SBrush, RightMargin - 30, UstMargin)
-        ' The logo is loaded from logo.jpg in the current working directory for each copy and
-        ' drawn 100 units above the current line, next to the header text.
+        ' The logo is loaded from logo.jpg in the current working directory for each copy,
+        ' drawn 100 units above the current line, next to the header text, and released.
         If Form1.logovar Then
-            e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\logo.jpg"), RightMargin - 35, UstMargin - 100, 100, 100)
+            Using logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\logo.jpg")
+                e.Graphics.DrawImage(logo, RightMargin - 35, UstMargin - 100, 100, 100)
+            End Using
 
         End If
         If ciz Then
 
             e.Graphics.DrawString(Form1.programadi, font6, SBrush, RightMargin - 30, UstMargin + ek)
             If Form1.logovar Then
-                e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\logo.jpg"), RightMargin - 35, UstMargin - 100 + ek, 100, 100)
+                Using logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\logo.jpg")
+                    e.Graphics.DrawImage(logo, RightMargin - 35, UstMargin - 100 + ek, 100, 100)
+                End Using
             End If
         End If
 

@@ -200,7 +200,7 @@ Public Class Form7
             ' The high word of WParam holds the signed wheel delta. The arithmetic shift keeps its
             ' sign, so a notch toward the user, for example -120, gives a negative value and
             ' scrolls a page down; a positive value scrolls a page up.
-            Dim rotationDirection As Integer = m.WParam.ToInt32() >> 16
+            Dim rotationDirection As Integer = CInt(m.WParam.ToInt64 << 32 >> 48)
 
             If rotationDirection < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, 3, IntPtr.Zero)
@@ -223,6 +223,19 @@ Public Class Form7
     ''' everything, and myerx is the right margin. Form5.DataGridView1 must hold at least one row.
     ''' </summary>
     Protected Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' A page range chosen in the print dialog: the pages before it are laid out on a scratch
+        ' page and dropped, and the run stops after its last page. The preview shows every page.
+        If sender IsNot Nothing AndAlso PrintDocument1.PrinterSettings.PrintRange = Printing.PrintRange.SomePages AndAlso Not PrintDocument1.PrintController.IsPreview Then
+            Using resim As New Bitmap(1, 1), bos As Graphics = Graphics.FromImage(resim)
+                Dim atla As New Printing.PrintPageEventArgs(bos, e.MarginBounds, e.PageBounds, e.PageSettings) With {.HasMorePages = True}
+                Do While SayfaNo < PrintDocument1.PrinterSettings.FromPage AndAlso atla.HasMorePages
+                    PrintDocument1_PrintPage(Nothing, atla)
+                Loop
+                If atla.HasMorePages Then PrintDocument1_PrintPage(Nothing, e)
+            End Using
+            If SayfaNo > PrintDocument1.PrinterSettings.ToPage Then e.HasMorePages = False
+            Return
+        End If
 
         Dim baslik_font, baslik_font_alt, sinif, ogrt, OBP_yazi, baslik_font_k, baslik_font_a, okul_ad_font, OBP_yazi_b As Font
         Dim Gun, Sene, OBP, OBP_Y, myerY, myerx, sinif_ogrt As Integer
@@ -297,9 +310,17 @@ Public Class Form7
         e.Graphics.DrawString(Form1.programadi, ogrt, brush1, myerx - 30, Yil)
         ' The logo is loaded from logo.jpg in the current directory each time it is drawn. It is
         ' placed 100×100 beside the program name, 100 units above this line.
-        If Form1.logovar = True Then e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\logo.jpg"), myerx - 35, Yil - 100, 100, 100)
+        If Form1.logovar = True Then
+            Using logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\logo.jpg")
+                e.Graphics.DrawImage(logo, myerx - 35, Yil - 100, 100, 100)
+            End Using
+        End If
         e.Graphics.DrawString(Form1.programadi, ogrt, brush1, myerx - 30, Yil + ek)
-        If Form1.logovar = True Then e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\logo.jpg"), myerx - 35, Yil - 100 + ek, 100, 100)
+        If Form1.logovar = True Then
+            Using logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\logo.jpg")
+                e.Graphics.DrawImage(logo, myerx - 35, Yil - 100 + ek, 100, 100)
+            End Using
+        End If
 
         Yil += 20
         ' Header block: a 15-high hour row, then two 30-high rows showing each hour's weekday

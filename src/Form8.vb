@@ -191,10 +191,10 @@ Public Class Form8
     ''' </summary>
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         If m.Msg = WM_MOUSEWHEEL Then
-            ' The high word of WParam is the signed wheel delta, and >> on an Int32 keeps the
+            ' The high word of WParam is the signed wheel delta, and >> on the Int64 keeps the
             ' sign. For example, a high word of -120 (wheel turned toward the user) gives iDelta
             ' -120 and a page down.
-            Dim iDelta As Integer = CType((m.WParam.ToInt32 >> 16), Integer)
+            Dim iDelta As Integer = CType((m.WParam.ToInt64 << 32 >> 48), Integer)
             If iDelta < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, SB_PAGEDOWN, IntPtr.Zero)
             Else
@@ -286,6 +286,19 @@ Public Class Form8
     ''' page follows. Form5.DataGridView1 must have at least one row.
     ''' </summary>
     Protected Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' A page range chosen in the print dialog: the pages before it are laid out on a scratch
+        ' page and dropped, and the run stops after its last page. The preview shows every page.
+        If sender IsNot Nothing AndAlso PrintDocument1.PrinterSettings.PrintRange = Printing.PrintRange.SomePages AndAlso Not PrintDocument1.PrintController.IsPreview Then
+            Using resim As New Bitmap(1, 1), bos As Graphics = Graphics.FromImage(resim)
+                Dim atla As New Printing.PrintPageEventArgs(bos, e.MarginBounds, e.PageBounds, e.PageSettings) With {.HasMorePages = True}
+                Do While SayfaNo < PrintDocument1.PrinterSettings.FromPage AndAlso atla.HasMorePages
+                    PrintDocument1_PrintPage(Nothing, atla)
+                Loop
+                If atla.HasMorePages Then PrintDocument1_PrintPage(Nothing, e)
+            End Using
+            If SayfaNo > PrintDocument1.PrinterSettings.ToPage Then e.HasMorePages = False
+            Return
+        End If
 
         Dim baslık, font As Font
 
@@ -399,8 +412,10 @@ Public Class Form8
         ' the file is missing.
         If Form1.logovar = True Then
 
-            e.Graphics.DrawImage(Image.FromFile(My.Computer.FileSystem.CurrentDirectory() _
-           & "\logo.jpg"), PR - 35, PT1 - 100, CInt(100), CInt(100))
+            Using logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory() _
+           & "\logo.jpg")
+                e.Graphics.DrawImage(logo, PR - 35, PT1 - 100, CInt(100), CInt(100))
+            End Using
 
         End If
 

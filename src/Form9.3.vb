@@ -343,9 +343,9 @@ Partial Public Class Form9
                         Next
 
 
-                        ' The trailing " - " is removed only when the trimmed text is longer than
-                        ' three characters, so a single empty id stays as " - ".
-                        If Len(Trim(ogr_adi)) > 3 Then
+                        ' The trailing " - " is removed whenever anything stands before it, so a
+                        ' single empty id stays as " - ".
+                        If Len(ogr_adi) > 3 Then
                             ogr_adi = ogr_adi.Substring(0, ogr_adi.Length - 3)
                         End If
 

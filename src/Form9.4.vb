@@ -138,16 +138,16 @@ Partial Public Class Form9
             hs.Rows.Add(TABLO_SAATDataGridView.Rows(47).Cells(1).Value, TABLO_SAATDataGridView.Rows(63).Cells(1).Value)
         End If
 
-        ' Both counts start at 16, the number of pairs added to each of hi and hs.
+        ' Both counts start at the number of pairs added to each of hi and hs: 16, or none.
         Dim smax1, smax2 As Integer
-        smax1 = 16
-        smax2 = 16
+        smax1 = hi.Rows.Count
+        smax2 = hs.Rows.Count
 
 
         ' Walks back from the last pair and stops at the first pair where either value is set. A
         ' value counts as empty when it is "00:00" or ":". For example, if pairs 15 and 14 are
         ' empty and pair 13 holds a time, smax1 ends at 14.
-        For i As Integer = 15 To 0 Step -1
+        For i As Integer = smax1 - 1 To 0 Step -1
             Dim cell_sa_i As String = Trim(hi.Rows(i).Cells(0).Value)
             Dim cell_sbi As String = Trim(hi.Rows(i).Cells(1).Value)
 
@@ -159,7 +159,7 @@ Partial Public Class Form9
             End If
         Next
         ' Runs the same backward scan over hs to find smax2.
-        For i As Integer = 15 To 0 Step -1
+        For i As Integer = smax2 - 1 To 0 Step -1
 
 
             Dim cell_sa_s As String = Trim(hs.Rows(i).Cells(0).Value)

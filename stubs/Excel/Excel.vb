@@ -240,10 +240,11 @@ Public Class Range
 End Class
 
 ''' <summary>
-''' Borders, Font and Interior: their settings are kept, not drawn.
+''' Borders, Font and Interior: their settings are kept, not drawn. A colour is a number, as
+''' Excel takes it.
 ''' </summary>
 Public Class Bicim
-    Public Property Color As Object
+    Public Property Color As Double
     Public Property Size As Object
 End Class
 

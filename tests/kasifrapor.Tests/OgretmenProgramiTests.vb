@@ -93,6 +93,10 @@ Public Class OgretmenProgramiTests
                                               End Sub))
         sayfa = Kelimeler(dosya, 1)
         Assert.Equal({"14 19:50 20:30 00:00 00:00", "9-A Bed", "12-C Fiz", "11-B Fiz", "10-A Fiz"}, {Hucre(sayfa, 0, 14), Hucre(sayfa, 2, 5), Hucre(sayfa, 2, 2), Hucre(sayfa, 4, 1), Hucre(sayfa, 4, 14)})
+        Sec(0, 1, 2)
+        dosya = Yazdir(Sub() Ac(secim.Button2, Sub(d) AcilanPencere(Sub() Tetikle(CType(d, kasif_rapor.Form7).Label12, "Click"), Sub(p) SayfaSec(p, 2, 3))))
+        Assert.Matches("Pages: +2\n", Pdf("pdfinfo", dosya))
+        Assert.Equal({"Sayın: " & UCase("Çiğdem Şahin"), "Sayın: " & UCase("İbrahim Güneş")}, Regex.Matches(Pdf("pdftotext", dosya, "-raw"), "Sayın: .*").Cast(Of Match)().Select(Function(m) m.Value).Distinct())
     End Sub
 
     <Fact>
@@ -109,6 +113,10 @@ Public Class OgretmenProgramiTests
             Assert.Contains(satir, metin)
         Next
         Assert.Equal("10-A Mat", Hucre(Kelimeler(dosya, 1), 6, 1))
+        Sec(0, 1, 2)
+        dosya = Yazdir(Sub() Ac(secim.Button3, Sub(d) AcilanPencere(Sub() Tetikle(CType(d, kasif_rapor.Form8).Label12, "Click"), Sub(p) SayfaSec(p, 3, 3))))
+        Assert.Matches("Pages: +1\n", Pdf("pdfinfo", dosya))
+        Assert.Contains("Sayın: " & UCase("İbrahim Güneş"), Pdf("pdftotext", dosya, "-raw"))
     End Sub
 
     <Fact>

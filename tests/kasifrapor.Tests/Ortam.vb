@@ -45,6 +45,16 @@ Public Module Ortam
     End Sub
 
     ''' <summary>
+    ''' Runs SQL on the working folder's peryod.db.
+    ''' </summary>
+    Public Sub Sorgu(metin As String)
+        Using baglanti As New SqliteConnection("Data Source=peryod.db"), komut As New SqliteCommand(metin, baglanti)
+            baglanti.Open()
+            komut.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Raises a control's event as the user's action would, for example "Click" or "Scroll".
     ''' </summary>
     Public Sub Tetikle(kontrol As Control, olay As String, Optional bilgi As EventArgs = Nothing)
@@ -77,6 +87,18 @@ Public Module Ortam
     ''' </summary>
     Public Sub Bas(pencere As Form, yazi As String)
         Kontroller(pencere).OfType(Of Button)().First(Function(c) c.Text.Replace("&", "") = yazi).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Chooses pages ilk to son in a print dialog opened by AcilanPencere and presses OK.
+    ''' </summary>
+    Public Sub SayfaSec(diyalog As Form, ilk As Integer, son As Integer)
+        Dim aralik As Control = Kontroller(diyalog).OfType(Of GroupBox)().First(Function(g) g.Text = "Print range")
+        Kontroller(aralik).OfType(Of RadioButton)().First(Function(r) r.Text.Replace("&", "") = "Pages").Checked = True
+        Dim kutular As List(Of TextBox) = Kontroller(aralik).OfType(Of TextBox)().ToList()
+        kutular(0).Text = CStr(ilk)
+        kutular(1).Text = CStr(son)
+        Bas(diyalog, "OK")
     End Sub
 
     ''' <summary>

@@ -47,6 +47,30 @@ Public Class ProgmaticTests
         Assert.Equal(ilk, Hepsi())
     End Sub
 
+    ''' <summary>
+    ''' Writes zeros over bayt bytes of a file that the stand-in wrote, from offset yer.
+    ''' </summary>
+    Private Sub Sifirla(ad As String, yer As Integer, Optional bayt As Integer = 4)
+        Using dosya As FileStream = File.OpenWrite(Progmatic.Program.Klasor & ad)
+            dosya.Position = yer
+            dosya.Write(New Byte(bayt - 1) {}, 0, bayt)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecordsWithoutIdsOrValuesLeaveTheOtherRowsTheirOwn()
+        Sifirla("lesson.prg", 292)
+        Sifirla("lesson.prg", 292 + 76)
+        Sifirla("clss.prg", 0)
+        Sifirla("teacher.prg", 0)
+        ' Matematik's flagged record names 9-A, which has no id now; Müzik's names 11-C with no values.
+        Sifirla("common.prg", 2 * 2764 + 872, 48)
+        Assert.Equal("İŞLEM BAŞARILI", Oku()(0))
+        Assert.Equal("|Fizik|FIZ||2+1", Satirlar(aktarim.DataGridView2)(1))
+        Assert.Equal({" |9-A|||||||", "22|10-B||||||Matematik~Türkçe|11~14", "23|11-C||||||Müzik~Türkçe|13~14"}, Satirlar(aktarim.DataGridView3))
+        Assert.Equal({" |Gül Öztürk|0", "32|Ümit Çelik|3", "33|Ayça Demir|6"}, aktarim.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & "|" & r.Cells(1).Value & "|" & r.Cells(7).Value))
+    End Sub
+
     <Fact>
     Public Sub AMissingFileWarnsFillsNothingIsNotMadeAndTheNextPressWorks()
         For Each ad In {"lesson.prg", "teacher.prg", "common.prg", "clss.prg"}

@@ -91,6 +91,9 @@ Public Class SinifDersleriTests
                 Assert.Contains(satir, siniflar(0))
             Next
             Assert.Contains("Matematik 3 Ayşe Yılmaz", siniflar(1))
+            dosya = Yazdir(Sub() AcilanPencere(Sub() Tetikle(dersler.Label12, "Click"), Sub(d) SayfaSec(d, 2, 3)))
+            Assert.Matches("Pages: +2\n", Pdf("pdfinfo", dosya))
+            Assert.Equal({"10-A", "11-B"}, Enumerable.Range(1, 2).Select(Function(s) Pdf("pdftotext", dosya, "-raw -f " & s & " -l " & s).Split({"SINIF ADI : "}, StringSplitOptions.None)(1).Split(ChrW(10))(0).Trim()))
         End Using
     End Sub
 

@@ -33,6 +33,16 @@ Public Class SinifProgramiTests
             Goster(yeni)
             Assert.Equal({"Çankaya", "Örnek Lisesi", "Hasan Kaya"}, {yeni.TextBox2.Text, yeni.TextBox3.Text, yeni.TextBox4.Text})
         End Using
+        ' An hour table without its last row gives no times, and the load still ends.
+        Sorgu("CREATE TABLE yedek AS SELECT * FROM TABLO_SAAT; DELETE FROM TABLO_SAAT WHERE ""INDEX"" = (SELECT MAX(""INDEX"") FROM TABLO_SAAT)")
+        Try
+            Using yeni As New kasif_rapor.Form9()
+                Goster(yeni)
+                Assert.False(yeni.BeklePanel.Visible)
+            End Using
+        Finally
+            Sorgu("INSERT OR IGNORE INTO TABLO_SAAT SELECT * FROM yedek; DROP TABLE yedek")
+        End Try
     End Sub
 
     <Fact>
@@ -79,6 +89,13 @@ Public Class SinifProgramiTests
         Assert.Equal({"1 08:30 09:10 09:00 09:40", "Moz Tde", "Csa Fiz", "Igu Csa Bed", "Ayl Mat", "Igu Tar"}, {Hucre(sayfa, 0, 1), Hucre(sayfa, 1, 1), Hucre(sayfa, 1, 2), Hucre(sayfa, 2, 5), Hucre(sayfa, 3, 3), Hucre(sayfa, 5, 1)})
         Assert.Contains("Sınıf: 12-C", Pdf("pdftotext", dosya, "-raw -f 2 -l 2"))
         Assert.Equal("Ayl Mat", Hucre(Kelimeler(dosya, 2), 2, 1))
+        dosya = Yazdir(Sub() AcilanPencere(Sub() secim.Button1.PerformClick(), Sub(d)
+                                                                               Goster(d)
+                                                                               AcilanPencere(Sub() Tetikle(CType(d, kasif_rapor.Form10).Label12, "Click"), Sub(p) SayfaSec(p, 2, 2))
+                                                                               d.Close()
+                                                                           End Sub))
+        Assert.Matches("Pages: +1\n", Pdf("pdfinfo", dosya))
+        Assert.Contains("Sınıf: 12-C", Pdf("pdftotext", dosya, "-raw"))
     End Sub
 
     <Fact>

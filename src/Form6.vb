@@ -224,19 +224,8 @@ Public Class Form6
     ''' another sheet follows.
     ''' </summary>
     Protected Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        ' A page range chosen in the print dialog: the pages before it are laid out on a scratch
-        ' page and dropped, and the run stops after its last page. The preview shows every page.
-        If sender IsNot Nothing AndAlso PrintDocument1.PrinterSettings.PrintRange = Printing.PrintRange.SomePages AndAlso Not PrintDocument1.PrintController.IsPreview Then
-            Using resim As New Bitmap(1, 1), bos As Graphics = Graphics.FromImage(resim)
-                Dim atla As New Printing.PrintPageEventArgs(bos, e.MarginBounds, e.PageBounds, e.PageSettings) With {.HasMorePages = True}
-                Do While SayfaNo < PrintDocument1.PrinterSettings.FromPage AndAlso atla.HasMorePages
-                    PrintDocument1_PrintPage(Nothing, atla)
-                Loop
-                If atla.HasMorePages Then PrintDocument1_PrintPage(Nothing, e)
-            End Using
-            If SayfaNo > PrintDocument1.PrinterSettings.ToPage Then e.HasMorePages = False
-            Return
-        End If
+        ' A page range chosen in the print dialog is printed by AraliktaYazdir, which calls back here.
+        If AraliktaYazdir(sender, e, PrintDocument1, Function() SayfaNo, AddressOf PrintDocument1_PrintPage) Then Return
         Dim ogr, ograd, fontstr As String
         Dim ogrs, ogrsad As String
         Dim font, fontbaslik, fontb, fontk, fonty, font6 As Font

@@ -18,7 +18,7 @@ Partial Class Form14
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' Creates the controls that Form14.vb and Form14.3.vb declare, and Button1, which starts the
+    ''' Creates the controls that Form14.vb and Form14.Atama.vb declare, and Button1, which starts the
     ''' reading. The grids get the columns that the reading fills, in its order, and no new-row
     ''' line, since the code walks them by row index.
     ''' </summary>

@@ -210,13 +210,13 @@ Public Class Form2
 
         Dim FirCll, SecCll, ThrCll, ForCll, FifCll, SixCll As Integer
         ' The loop stops drawing rows once ust reaches this bottom-margin line. The footer line
-        ' nst lies 75 units below it, inside the bottom margin.
-        Dim sag As Single = e.MarginBounds.Bottom
+        ' altbilgi lies 75 units below it, inside the bottom margin.
+        Dim alt As Single = e.MarginBounds.Bottom
         Dim sol As Single = e.MarginBounds.Left
         Dim ust As Single = e.MarginBounds.Top
-        Dim nst As Single = e.MarginBounds.Bottom + 75
-        Dim BirinciKolon As String
-        Dim IkinciKolon As String
+        Dim altbilgi As Single = e.MarginBounds.Bottom + 75
+        Dim UnvanAdi As String
+        Dim NobetGunu As String
 
         Font13B = New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
         Font11U = New Font("Arial", 12, FontStyle.Underline, GraphicsUnit.Point, CType(0, Byte))
@@ -232,7 +232,7 @@ Public Class Form2
         End If
         ' Drawn at y=10, above the top margin, on every page.
         e.Graphics.DrawString("Sayfa : " & SayfaNo, Font10R, focolor, e.MarginBounds.Left, 10)
-        e.Graphics.DrawString("www.ornekyazilim.example", Font10R, focolor, e.MarginBounds.Left, nst)
+        e.Graphics.DrawString("www.ornekyazilim.example", Font10R, focolor, e.MarginBounds.Left, altbilgi)
 
         'Çizgiler
         FirCll = 40
@@ -277,7 +277,7 @@ Public Class Form2
         ' AllowUserToAddRows is off, so Rows.Count counts only data rows. Worked example with a
         ' top margin of 100 and a bottom margin of 1000: page 1 starts its rows at 152 and fits 43
         ' of them (152 up to 992); later pages start at 122 and fit 44.
-        While SiraTut <= TABLO_OGRETMENDataGridView.Rows.Count - 1 And ust < sag
+        While SiraTut <= TABLO_OGRETMENDataGridView.Rows.Count - 1 And ust < alt
             e.Graphics.DrawRectangle(Pens.Black, sol, ust - 2, FirCll, 20)
             e.Graphics.DrawRectangle(Pens.Black, sol + FirCll + 2, ust - 2, SecCll, 20)
             e.Graphics.DrawRectangle(Pens.Black, sol + FirCll + SecCll + 4, ust - 2, ThrCll, 20)
@@ -288,48 +288,48 @@ Public Class Form2
             ' Cell 3 is the UNVAN_ID column in the designer's column order. Codes 0 to 4 map to
             ' titles, and any other value leaves the column blank.
             UnvanDeger = Trim(CType(TABLO_OGRETMENDataGridView.Rows(SiraTut).Cells(3).Value, String))
-            BirinciKolon = ""
+            UnvanAdi = ""
 
             If UnvanDeger = "0" Then
-                BirinciKolon = "Sınıf"
+                UnvanAdi = "Sınıf"
             End If
             If UnvanDeger = "1" Then
-                BirinciKolon = "Branş"
+                UnvanAdi = "Branş"
             End If
             If UnvanDeger = "2" Then
-                BirinciKolon = "Müdür Yrd."
+                UnvanAdi = "Müdür Yrd."
             End If
             If UnvanDeger = "3" Then
-                BirinciKolon = "Müdür Baş Yrd."
+                UnvanAdi = "Müdür Baş Yrd."
             End If
             If UnvanDeger = "4" Then
-                BirinciKolon = "Müdür"
+                UnvanAdi = "Müdür"
             End If
 
             ' Cell 4 is NOBET_GUN_ID. Codes 1 to 7 map to day abbreviations from Monday to Sunday,
             ' and any other value leaves the column blank.
             NobetDeger = Trim(CType(TABLO_OGRETMENDataGridView.Rows(SiraTut).Cells(4).Value, String))
-            IkinciKolon = ""
+            NobetGunu = ""
             If NobetDeger = "1" Then
-                IkinciKolon = "Ptesi"
+                NobetGunu = "Ptesi"
             End If
             If NobetDeger = "2" Then
-                IkinciKolon = "Salı"
+                NobetGunu = "Salı"
             End If
             If NobetDeger = "3" Then
-                IkinciKolon = "Çarş"
+                NobetGunu = "Çarş"
             End If
             If NobetDeger = "4" Then
-                IkinciKolon = "Perş"
+                NobetGunu = "Perş"
             End If
             If NobetDeger = "5" Then
-                IkinciKolon = "Cuma"
+                NobetGunu = "Cuma"
             End If
             If NobetDeger = "6" Then
-                IkinciKolon = "Ctesi"
+                NobetGunu = "Ctesi"
             End If
             If NobetDeger = "7" Then
-                IkinciKolon = "Pazar"
+                NobetGunu = "Pazar"
             End If
 
             ' A one-based running number that continues across pages, because SiraTut is never
@@ -339,9 +339,9 @@ Public Class Form2
             ' cell 1 (code), then the duty day.
             e.Graphics.DrawString(Trim(CType(TABLO_OGRETMENDataGridView.Rows(SiraTut).Cells(0).Value, String)), Font10R, focolor, sol + FirCll + 2, ust)
             e.Graphics.DrawString(Trim(CType(TABLO_OGRETMENDataGridView.Rows(SiraTut).Cells(2).Value, String)), Font10R, focolor, sol + FirCll + SecCll + 4, ust)
-            e.Graphics.DrawString(BirinciKolon, Font10R, focolor, sol + FirCll + SecCll + ThrCll + 6, ust)
+            e.Graphics.DrawString(UnvanAdi, Font10R, focolor, sol + FirCll + SecCll + ThrCll + 6, ust)
             e.Graphics.DrawString(Trim(CType(TABLO_OGRETMENDataGridView.Rows(SiraTut).Cells(1).Value, String)), Font10R, focolor, sol + FirCll + SecCll + ThrCll + ForCll + 8, ust)
-            e.Graphics.DrawString(IkinciKolon, Font10R, focolor, sol + FirCll + SecCll + ThrCll + ForCll + FifCll + 10, ust)
+            e.Graphics.DrawString(NobetGunu, Font10R, focolor, sol + FirCll + SecCll + ThrCll + ForCll + FifCll + 10, ust)
 
             SiraTut += 1
             ust += 20
@@ -366,14 +366,14 @@ Public Class Form2
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         ' With no rows, Excel is never started.
         If TABLO_OGRETMENDataGridView.Rows.Count = 0 Then Exit Sub
-        Dim IkinciKolon As String
-        Dim BirinciKolon As String
+        Dim NobetDeger As String
+        Dim UnvanDeger As String
         Dim UnvanAdi As String
-        Dim Satir As String
+        Dim NobetGunu As String
         Dim Excel As Object
-        Dim WorkSheet As Object
+        Dim Kitap As Object
         Dim Kayit As Integer
-        Dim SH As Object
+        Dim Sayfa As Object
         ' Row 1 holds the merged title, row 3 the header, and data starts at row 4. The No value
         ' is MaxSatir-3, so row 4 gets 1.
         Dim MaxSatir As Integer = 3
@@ -384,8 +384,8 @@ Public Class Form2
         ' Late-bound COM automation; this needs Excel installed, and CreateObject raises an error
         ' if it cannot start it.
         Excel = CreateObject("Excel.Application")
-        WorkSheet = Excel.Workbooks.Add
-        SH = WorkSheet.Worksheets(1)
+        Kitap = Excel.Workbooks.Add
+        Sayfa = Kitap.Worksheets(1)
 
         ' Excel column widths are measured in characters of the default font.
         Excel.Columns("A").columnwidth = 6
@@ -413,48 +413,48 @@ Public Class Form2
         For Kayit = 0 To TABLO_OGRETMENDataGridView.Rows.Count - 1
             MaxSatir += 1
 
-            BirinciKolon = Trim(CType(TABLO_OGRETMENDataGridView.Rows(Kayit).Cells(3).Value, String))
+            UnvanDeger = Trim(CType(TABLO_OGRETMENDataGridView.Rows(Kayit).Cells(3).Value, String))
             UnvanAdi = ""
 
-            If BirinciKolon = "0" Then
+            If UnvanDeger = "0" Then
                 UnvanAdi = "Sınıf"
             End If
-            If BirinciKolon = "1" Then
+            If UnvanDeger = "1" Then
                 UnvanAdi = "Branş"
             End If
-            If BirinciKolon = "2" Then
+            If UnvanDeger = "2" Then
                 UnvanAdi = "Müdür Yrd."
             End If
-            If BirinciKolon = "3" Then
+            If UnvanDeger = "3" Then
                 UnvanAdi = "Müdür Baş Yrd."
             End If
-            If BirinciKolon = "4" Then
+            If UnvanDeger = "4" Then
                 UnvanAdi = "Müdür"
             End If
 
-            IkinciKolon = Trim(CType(TABLO_OGRETMENDataGridView.Rows(Kayit).Cells(4).Value, String))
-            Satir = ""
+            NobetDeger = Trim(CType(TABLO_OGRETMENDataGridView.Rows(Kayit).Cells(4).Value, String))
+            NobetGunu = ""
 
-            If IkinciKolon = "1" Then
-                Satir = "Ptesi"
+            If NobetDeger = "1" Then
+                NobetGunu = "Ptesi"
             End If
-            If IkinciKolon = "2" Then
-                Satir = "Salı"
+            If NobetDeger = "2" Then
+                NobetGunu = "Salı"
             End If
-            If IkinciKolon = "3" Then
-                Satir = "Çarş"
+            If NobetDeger = "3" Then
+                NobetGunu = "Çarş"
             End If
-            If IkinciKolon = "4" Then
-                Satir = "Perş"
+            If NobetDeger = "4" Then
+                NobetGunu = "Perş"
             End If
-            If IkinciKolon = "5" Then
-                Satir = "Cuma"
+            If NobetDeger = "5" Then
+                NobetGunu = "Cuma"
             End If
-            If IkinciKolon = "6" Then
-                Satir = "Ctesi"
+            If NobetDeger = "6" Then
+                NobetGunu = "Ctesi"
             End If
-            If IkinciKolon = "7" Then
-                Satir = "Pazar"
+            If NobetDeger = "7" Then
+                NobetGunu = "Pazar"
             End If
 
             Excel.Cells(MaxSatir, 1).Value = MaxSatir - 3
@@ -462,7 +462,7 @@ Public Class Form2
             Excel.Cells(MaxSatir, 3).Value = Trim(CType(TABLO_OGRETMENDataGridView.Rows(Kayit).Cells(2).Value, String))
             Excel.Cells(MaxSatir, 4).Value = UnvanAdi
             Excel.Cells(MaxSatir, 5).Value = Trim(CType(TABLO_OGRETMENDataGridView.Rows(Kayit).Cells(1).Value, String))
-            Excel.Cells(MaxSatir, 6).Value = Satir
+            Excel.Cells(MaxSatir, 6).Value = NobetGunu
 
         Next
 

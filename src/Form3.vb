@@ -282,12 +282,12 @@ Public Class Form3
         Dim DersUzunAdi As String
         ' Fonts and brush are created again on every page call.
         Dim IcBas As New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Dim Altalta As New Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Dim KalinYazi As New Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
 
         Dim Brush As New System.Drawing.SolidBrush(Color.Black)
 
         Dim SatirNumarasi As Integer, SatirDizisi As Integer, ToplamDersSaati As Integer
-        Dim YazilacakKelime As String
+        Dim OgretmenNo As String
 
         ' The layout starts 20 units above the top margin; the footer line sits 75 units below the
         ' bottom margin.
@@ -295,10 +295,10 @@ Public Class Form3
         Dim sayfaust As Single = e.MarginBounds.Top - 20  'ÜSTTEN BOSLUK BIRAKILDI
         Dim sayfaalt As Single = e.MarginBounds.Bottom + 75 'ALTTAN BOSLUK BIRAKILDI
 
-        Dim Osahis As Single
+        Dim BaslikSol As Single
 
         Dim CizgiBaslangic, CizgiBitis As Integer
-        Dim VerilenYazi, ORETMENUNVANI As String
+        Dim UnvanKodu, UnvanAdi As String
 
         e.Graphics.DrawString("www.ornekyazilim.example", IcBas, Brush, e.MarginBounds.Left, sayfaalt)
 
@@ -308,35 +308,35 @@ Public Class Form3
 
         ' Cell 4 is UNVAN_ID, read as text. Codes 0 to 4 map to a title; any other value leaves
         ' the title empty.
-        VerilenYazi = Trim(TABLO_OGRETMENDataGridView1.Rows(SiraTut).Cells(4).Value)
+        UnvanKodu = Trim(TABLO_OGRETMENDataGridView1.Rows(SiraTut).Cells(4).Value)
 
-        ORETMENUNVANI = ""
+        UnvanAdi = ""
 
-        If VerilenYazi = "0" Then
-            ORETMENUNVANI = "Sınıf"
+        If UnvanKodu = "0" Then
+            UnvanAdi = "Sınıf"
         End If
 
-        If VerilenYazi = "1" Then
-            ORETMENUNVANI = "Branş"
+        If UnvanKodu = "1" Then
+            UnvanAdi = "Branş"
         End If
 
-        If VerilenYazi = "2" Then
-            ORETMENUNVANI = "Müdür Yrd."
+        If UnvanKodu = "2" Then
+            UnvanAdi = "Müdür Yrd."
         End If
 
-        If VerilenYazi = "3" Then
-            ORETMENUNVANI = "Müdür Baş Yrd."
+        If UnvanKodu = "3" Then
+            UnvanAdi = "Müdür Baş Yrd."
         End If
 
-        If VerilenYazi = "4" Then
-            ORETMENUNVANI = "Müdür"
+        If UnvanKodu = "4" Then
+            UnvanAdi = "Müdür"
         End If
 
         '###################################
-        Osahis = Convert.ToSingle((e.PageBounds.Width / 2) - (e.Graphics.MeasureString("ÖĞRETMENLERİN VERDİĞİ DERSLER", IcBas).Width / 2))
+        BaslikSol = Convert.ToSingle((e.PageBounds.Width / 2) - (e.Graphics.MeasureString("ÖĞRETMENLERİN VERDİĞİ DERSLER", IcBas).Width / 2))
         ' Centres the heading: x is half the page width minus half the heading's width. The width
-        ' is measured in IcBas, while the heading is drawn in the bold Altalta.
-        e.Graphics.DrawString("ÖĞRETMENLERİN VERDİĞİ DERSLER", Altalta, Brush, Osahis, sayfaust)
+        ' is measured in IcBas, while the heading is drawn in the bold KalinYazi.
+        e.Graphics.DrawString("ÖĞRETMENLERİN VERDİĞİ DERSLER", KalinYazi, Brush, BaslikSol, sayfaust)
 
         sayfaust = sayfaust + 45
         e.Graphics.DrawString("Adı Soyadı", IcBas, Brush, sayfasol, sayfaust)
@@ -348,7 +348,7 @@ Public Class Form3
         ' Cells 1, 3 and 2 are ADI, BRANSI and KODU, following the column order in the designer.
         e.Graphics.DrawString(Trim(TABLO_OGRETMENDataGridView1.Rows(SiraTut).Cells(1).Value), IcBas, Brush, sayfasol, sayfaust)
         e.Graphics.DrawString(Trim(TABLO_OGRETMENDataGridView1.Rows(SiraTut).Cells(3).Value), IcBas, Brush, sayfasol + 220, sayfaust)
-        e.Graphics.DrawString(ORETMENUNVANI, IcBas, Brush, sayfasol + 420, sayfaust)
+        e.Graphics.DrawString(UnvanAdi, IcBas, Brush, sayfasol + 420, sayfaust)
         e.Graphics.DrawString(Trim(TABLO_OGRETMENDataGridView1.Rows(SiraTut).Cells(2).Value), IcBas, Brush, sayfasol + 500, sayfaust)
 
         '###################################
@@ -360,7 +360,7 @@ Public Class Form3
 
         ' The teacher key is cell 0 (INDEX), compared below with cell 0 (OGRETMEN_ID) of each
         ' program row.
-        YazilacakKelime = Trim(TABLO_OGRETMENDataGridView1.Rows(SiraTut).Cells(0).Value)
+        OgretmenNo = Trim(TABLO_OGRETMENDataGridView1.Rows(SiraTut).Cells(0).Value)
 
         ToplamDersSaati = 0
         'ÖĞRETMENİN DERS PROGRAMINI(SAAT) BURADA YERLEŞTİRİYORUM
@@ -371,7 +371,7 @@ Public Class Form3
         ' "MAT"/"5A" in two Monday slots and one Wednesday slot gives a count of 3. DataGridView1
         ' was cleared above, so the tally covers this teacher only.
         For SatirDizisi = 0 To OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows.Count - 1
-            If Trim(OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(SatirDizisi).Cells(0).Value) = YazilacakKelime Then
+            If Trim(OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(SatirDizisi).Cells(0).Value) = OgretmenNo Then
                 For SatirNumarasi = 2 To 32 Step 2
                     'DataGridView1 ÖĞRETMENİN SINIF VE DERS LİSTESİNİ OLUŞTURUR
                     DersUzunAdi = uzun_ad_bul(Trim(OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(SatirDizisi).Cells(SatirNumarasi).Value))
@@ -432,8 +432,8 @@ Public Class Form3
 
     ''' <summary>
     ''' Exports every teacher to Excel through late-bound COM, one block per teacher with a page
-    ''' break between blocks. The local SayfaNo hides the field and serves here as the teacher row
-    ''' index, so print state is untouched. With no teachers, Excel is never started.
+    ''' break between blocks. OgretmenSirasi is the teacher row index, so print state is untouched.
+    ''' With no teachers, Excel is never started.
     ''' </summary>
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         'TABLO BOS ISE AKTARMA YAPMA
@@ -441,30 +441,30 @@ Public Class Form3
             Exit Sub
         End If
 
-        Dim UnvaniDeper, UnvanKodu As String
-        Dim SayfaNo As Integer
-        ' KolonAdimi is the running worksheet row number, starting at row 1.
-        Dim KolonAdimi As Integer
-        Dim YazilacakKelime, DersUzunAdi As String
-        Dim ExcelDeger, Verilen, Printer As Object
+        Dim UnvanAdi, UnvanKodu As String
+        Dim OgretmenSirasi As Integer
+        ' ExcelSatiri is the running worksheet row number, starting at row 1.
+        Dim ExcelSatiri As Integer
+        Dim OgretmenNo, DersUzunAdi As String
+        Dim Kitap, Sayfa, Excel As Object
         Dim SatirDizisi, SatirNumarasi, ToplamDersSaati As Integer
 
-        KolonAdimi = 1
+        ExcelSatiri = 1
 
         ' Refresh paints the wait panel at once, because the export loop below runs on the UI
         ' thread.
         BeklePanel.Visible = True
         BeklePanel.Refresh()
 
-        ' Printer holds the Excel Application. Its Columns, Cells, Range and Selection act on the
-        ' active sheet, which right after Workbooks.Add is the new workbook's sheet; Verilen
+        ' Excel holds the Excel Application. Its Columns, Cells, Range and Selection act on the
+        ' active sheet, which right after Workbooks.Add is the new workbook's sheet; Sayfa
         ' refers to that same first sheet.
-        Printer = CreateObject("Excel.Application")
-        ExcelDeger = Printer.Workbooks.Add
+        Excel = CreateObject("Excel.Application")
+        Kitap = Excel.Workbooks.Add
 
         ' SÜTUN GENİŞLİKLERİNİN AYARLANMASI
-        Verilen = ExcelDeger.Worksheets(1)
-        With Printer
+        Sayfa = Kitap.Worksheets(1)
+        With Excel
             .Columns("A").columnwidth = 16
             .Columns("B").columnwidth = 13
             .Columns("C").columnwidth = 6
@@ -479,86 +479,86 @@ Public Class Form3
         '###################################################################
         ' TABLO_OGRETMENDataGridView1'DEKİ KAYITLI TÜM ÖĞRETMENLER SIRAYLA AKTARILIR
 
-        For SayfaNo = 0 To TABLO_OGRETMENDataGridView1.Rows.Count - 1
+        For OgretmenSirasi = 0 To TABLO_OGRETMENDataGridView1.Rows.Count - 1
 
             'SIRADAKİ ÖĞRETMENİN ADI, UNVANI VE ALANI
             '*******************************************
-            YazilacakKelime = Trim(TABLO_OGRETMENDataGridView1.Rows(SayfaNo).Cells(0).Value)
+            OgretmenNo = Trim(TABLO_OGRETMENDataGridView1.Rows(OgretmenSirasi).Cells(0).Value)
 
             ' Uses the same title-code mapping as PrintPage, from cell 4.
-            UnvanKodu = Trim(TABLO_OGRETMENDataGridView1.Rows(SayfaNo).Cells(4).Value)
-            UnvaniDeper = ""
+            UnvanKodu = Trim(TABLO_OGRETMENDataGridView1.Rows(OgretmenSirasi).Cells(4).Value)
+            UnvanAdi = ""
             ToplamDersSaati = 0
             'ÖĞRETMENİN DERS PROGRAMINI(SAAT) BURADA YERLEŞTİRİYORUM
             DataGridView1.Rows.Clear()
             If UnvanKodu = "0" Then
-                UnvaniDeper = "Sınıf"
+                UnvanAdi = "Sınıf"
             End If
 
             If UnvanKodu = "1" Then
-                UnvaniDeper = "Branş"
+                UnvanAdi = "Branş"
             End If
 
             If UnvanKodu = "2" Then
-                UnvaniDeper = "Müdür Yrd."
+                UnvanAdi = "Müdür Yrd."
             End If
 
             If UnvanKodu = "3" Then
-                UnvaniDeper = "Müdür Baş Yrd."
+                UnvanAdi = "Müdür Baş Yrd."
             End If
 
             If UnvanKodu = "4" Then
-                UnvaniDeper = "Müdür"
+                UnvanAdi = "Müdür"
             End If
 
             ' ÖĞRETMEN ADI UNVANI VE BRANŞININ OLACAĞI ÜST KISIM
             '*************************************************
 
             ' BAŞLIK KISMI
-            Printer.Range(Printer.Cells(KolonAdimi, 1), Printer.Cells(KolonAdimi, 9)).Select()
+            Excel.Range(Excel.Cells(ExcelSatiri, 1), Excel.Cells(ExcelSatiri, 9)).Select()
 
-            Printer.Selection.Merge()
+            Excel.Selection.Merge()
 
-            Printer.Selection.horizontalAlignment = 3
+            Excel.Selection.horizontalAlignment = 3
 
-            Printer.Cells(KolonAdimi, 1).Value = "ÖĞRETMENLERİN VERDİĞİ DERSLER"
+            Excel.Cells(ExcelSatiri, 1).Value = "ÖĞRETMENLERİN VERDİĞİ DERSLER"
 
             ' Block layout for a teacher starting at row r: title at r, headers at r+2, values at
             ' r+3, list header at r+5, lessons from r+7. For example, with r=1 and two lessons,
             ' the lessons go to rows 8 and 9 and the total to row 10, and the next block starts at
             ' row 11.
-            KolonAdimi = KolonAdimi + 2
-            Printer.Cells(KolonAdimi, 1).Value = "ADI SOYADI"
+            ExcelSatiri = ExcelSatiri + 2
+            Excel.Cells(ExcelSatiri, 1).Value = "ADI SOYADI"
 
-            Printer.Cells(KolonAdimi, 3).Value = "BRANŞI"
+            Excel.Cells(ExcelSatiri, 3).Value = "BRANŞI"
 
-            Printer.Cells(KolonAdimi, 5).Value = "ÜNVANI"
+            Excel.Cells(ExcelSatiri, 5).Value = "ÜNVANI"
 
-            Printer.Cells(KolonAdimi, 7).Value = "KODU"
-            KolonAdimi = KolonAdimi + 1
+            Excel.Cells(ExcelSatiri, 7).Value = "KODU"
+            ExcelSatiri = ExcelSatiri + 1
 
             ' ADI, BRANŞI, ÜNVANI VE KODU YAZILIYOR
             '********************************
-            Printer.Cells(KolonAdimi, 1).Value = Trim(TABLO_OGRETMENDataGridView1.Rows(SayfaNo).Cells(1).Value)
+            Excel.Cells(ExcelSatiri, 1).Value = Trim(TABLO_OGRETMENDataGridView1.Rows(OgretmenSirasi).Cells(1).Value)
 
-            Printer.Cells(KolonAdimi, 3).Value = Trim(TABLO_OGRETMENDataGridView1.Rows(SayfaNo).Cells(3).Value)
+            Excel.Cells(ExcelSatiri, 3).Value = Trim(TABLO_OGRETMENDataGridView1.Rows(OgretmenSirasi).Cells(3).Value)
 
-            Printer.Cells(KolonAdimi, 5).Value = UnvaniDeper
+            Excel.Cells(ExcelSatiri, 5).Value = UnvanAdi
 
-            Printer.Cells(KolonAdimi, 7).Value = Trim(TABLO_OGRETMENDataGridView1.Rows(SayfaNo).Cells(2).Value)
+            Excel.Cells(ExcelSatiri, 7).Value = Trim(TABLO_OGRETMENDataGridView1.Rows(OgretmenSirasi).Cells(2).Value)
 
-            KolonAdimi = KolonAdimi + 2
-            Printer.Cells(KolonAdimi, 1).Value = "DERS"
+            ExcelSatiri = ExcelSatiri + 2
+            Excel.Cells(ExcelSatiri, 1).Value = "DERS"
 
-            Printer.Cells(KolonAdimi, 2).Value = "SINIF"
+            Excel.Cells(ExcelSatiri, 2).Value = "SINIF"
 
-            Printer.Cells(KolonAdimi, 3).Value = "SAAT"
-            KolonAdimi = KolonAdimi + 1
+            Excel.Cells(ExcelSatiri, 3).Value = "SAAT"
+            ExcelSatiri = ExcelSatiri + 1
 
             ' ÖĞRETMEN DERS SAATLERİNİN LİSTELENECEĞİ KISIM
             '***********************************************
             For SatirDizisi = 0 To OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows.Count - 1
-                If Trim(OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(SatirDizisi).Cells(0).Value) = YazilacakKelime Then
+                If Trim(OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(SatirDizisi).Cells(0).Value) = OgretmenNo Then
                     For SatirNumarasi = 2 To 32 Step 2
                         'DataGridView1 ÖĞRETMENİN SINIF VE DERS LİSTESİNİ OLUŞTURUR
                         DersUzunAdi = uzun_ad_bul(Trim(OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(SatirDizisi).Cells(SatirNumarasi).Value))
@@ -573,32 +573,32 @@ Public Class Form3
             If DataGridView1.Rows.Count > 0 Then
                 DataGridView1.Sort(DataGridView1.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
                 For SatirNumarasi = 0 To DataGridView1.Rows.Count - 1
-                    KolonAdimi = KolonAdimi + 1
+                    ExcelSatiri = ExcelSatiri + 1
                     ' Column A takes the lesson, B the class and C the count.
-                    Printer.Cells(KolonAdimi, 1).Value = DataGridView1.Rows(SatirNumarasi).Cells(1).Value
+                    Excel.Cells(ExcelSatiri, 1).Value = DataGridView1.Rows(SatirNumarasi).Cells(1).Value
 
-                    Printer.Cells(KolonAdimi, 2).Value = DataGridView1.Rows(SatirNumarasi).Cells(0).Value
+                    Excel.Cells(ExcelSatiri, 2).Value = DataGridView1.Rows(SatirNumarasi).Cells(0).Value
 
-                    Printer.Cells(KolonAdimi, 3).Value = DataGridView1.Rows(SatirNumarasi).Cells(2).Value
+                    Excel.Cells(ExcelSatiri, 3).Value = DataGridView1.Rows(SatirNumarasi).Cells(2).Value
                     ToplamDersSaati = ToplamDersSaati + DataGridView1.Rows(SatirNumarasi).Cells(2).Value 'Her dersin saati toplam ders saatine ekleniyor
                 Next
             End If
 
             'TOPLAM SAAT
-            KolonAdimi = KolonAdimi + 1
+            ExcelSatiri = ExcelSatiri + 1
             If ToplamDersSaati > 0 Then
                 ' The total is written as text into column A of the row after the last lesson.
-                Printer.Cells(KolonAdimi, 1).Value = "Toplam Ders Saati : " & ToplamDersSaati
+                Excel.Cells(ExcelSatiri, 1).Value = "Toplam Ders Saati : " & ToplamDersSaati
 
             Else
-                Printer.Cells(KolonAdimi, 1).Value = "Toplam Ders Saati : "
+                Excel.Cells(ExcelSatiri, 1).Value = "Toplam Ders Saati : "
             End If
 
-            KolonAdimi = KolonAdimi + 1
+            ExcelSatiri = ExcelSatiri + 1
 
             ' The page break goes on the row where the next teacher's title will be written, so
             ' each teacher starts a new printed page.
-            Verilen.Rows(KolonAdimi).PageBreak = -4135 ' SONRAKİ ÖĞRETMEN YENİ SAYFADAN BAŞLASIN
+            Sayfa.Rows(ExcelSatiri).PageBreak = -4135 ' SONRAKİ ÖĞRETMEN YENİ SAYFADAN BAŞLASIN
         Next
 
         '###################################################################
@@ -606,11 +606,11 @@ Public Class Form3
         BeklePanel.Visible = False
         ' The workbook is shown only after all teachers are written; Excel stays open with the
         ' unsaved workbook.
-        Printer.Visible = True
-        Printer.Range("A1:A1").Select()
+        Excel.Visible = True
+        Excel.Range("A1:A1").Select()
 
-        ' Runs a full garbage collection after the export. The COM objects in Printer, ExcelDeger
-        ' and Verilen are not released explicitly.
+        ' Runs a full garbage collection after the export. The COM objects in Excel, Kitap
+        ' and Sayfa are not released explicitly.
         GC.Collect()
     End Sub
 

@@ -8,7 +8,7 @@
 ''' between PrintPage calls, so every handler that starts a new preview or print resets them first.
 ''' </summary>
 Public Class Form4
-#Region "Coverflidck_ada ait degiskenler"
+#Region "Yazdirma degiskenleri"
     ''' <summary>
     ''' Index into DataGridView2 of the next class to print; PrintPage advances it by one per page,
     ''' and it must be zero before a new preview or print begins.
@@ -72,7 +72,7 @@ Public Class Form4
         ' The wait panel stays hidden until the spreadsheet export shows it.
         BeklePanel.Visible = False
     End Sub
-#Region "Datagridd SIralamaayari"
+#Region "DataGridView siralama ayari"
     Private Sub DataGridView2_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles DataGridView2.SortCompare
         ' Only pairs whose first value is numeric are compared as decimals. Empty digit strings,
         ' or a failed conversion of the second value, leave Handled false, so the grid uses its
@@ -155,29 +155,29 @@ Public Class Form4
     End Sub
 
     Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.Click
-        Dim DialogResult__1 As System.Windows.Forms.DialogResult
+        Dim DialogSonucu As System.Windows.Forms.DialogResult
 
-        DialogResult__1 = PageSetupDialog1.ShowDialog()
+        DialogSonucu = PageSetupDialog1.ShowDialog()
         ' The counters are reset even when the dialog is cancelled; the preview is regenerated
         ' only on OK.
         Toplam = 0
         SiraTut = 0
         SayfaNo = 1
-        If DialogResult__1 = Windows.Forms.DialogResult.OK Then
+        If DialogSonucu = Windows.Forms.DialogResult.OK Then
             PrintPreviewControl1.Document = PrintDocument1
             PrintPreviewControl1.InvalidatePreview() ' Mono's Document setter does not render the pages again
         End If
     End Sub
 
     Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label12.Click
-        Dim DialogResult__1 As System.Windows.Forms.DialogResult
+        Dim DialogSonucu As System.Windows.Forms.DialogResult
         Toplam = 0
         SiraTut = 0
         SayfaNo = 1
         PrintDialog1.AllowSomePages = True
         PrintDialog1.ShowHelp = True
-        DialogResult__1 = PrintDialog1.ShowDialog()
-        If DialogResult__1 = Windows.Forms.DialogResult.OK Then
+        DialogSonucu = PrintDialog1.ShowDialog()
+        If DialogSonucu = Windows.Forms.DialogResult.OK Then
             ' Prints through the same PrintPage handler as the preview, so the printed pages match
             ' the preview pages.
             PrintDocument1.PrintController = New Printing.StandardPrintController() ' Mono's preview keeps its own controller on the document
@@ -304,38 +304,29 @@ Public Class Form4
 
         Dim dersgir, ogretmengir As Integer
 
-        Dim Fontt As Font
         Dim Kelime As String
-        Dim IkiKarakter As Font
         Dim KalinKarakter As Font
-        Dim CizgiliKarakter As Font
-        Dim Y2 As Single = e.MarginBounds.Bottom
+        Dim NormalKarakter As Font
         Dim sinif_id As String
-        Dim Ortalama As Single
+        Dim BaslikSol As Single
         Dim X As Single = e.MarginBounds.Left
         Dim i As Integer
         Dim j As Integer
-        Dim Fircate As SolidBrush
+        Dim Firca As SolidBrush
         ' The title starts 20 units above the top margin, and the footer text is drawn 75 units
         ' below the bottom margin.
         Dim Yukari As Single = e.MarginBounds.Top - 20
         Dim Asagi As Single = e.MarginBounds.Bottom + 75
-        Dim sira As Single
         Dim toplamders As Integer
 
         ' Standart Font ayarlama sekilleri
-        sira = Math.Round(e.PageBounds.Width / 2, 0)
-
-        IkiKarakter = New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Point, 0)
-        Fontt = New Font("Arial", 12, FontStyle.Underline, GraphicsUnit.Point, 0)
-        CizgiliKarakter = New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Point, 0)
+        NormalKarakter = New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Point, 0)
         KalinKarakter = New Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point, 0)
-        Fircate = New SolidBrush(Color.Black)
-        Dim rectDraw As New Rectangle(10, 10, 100, 20)
+        Firca = New SolidBrush(Color.Black)
 
         ' The footer is drawn before the end check, so even the empty page produced when no
         ' classes remain carries it.
-        e.Graphics.DrawString("www.evrivex.com", CizgiliKarakter, Fircate, e.MarginBounds.Left, Asagi)
+        e.Graphics.DrawString("www.evrivex.com", NormalKarakter, Firca, e.MarginBounds.Left, Asagi)
         ' Column offsets from the left margin: hours are drawn at X+320 and teacher names at
         ' X+420.
         dersgir = 320
@@ -351,16 +342,16 @@ Public Class Form4
         '''''''''''''''''''''''''    
         sinif_id = Trim(DataGridView2.Rows(SiraTut).Cells(0).Value)
 
-        Ortalama = e.PageBounds.Width / 2 - e.Graphics.MeasureString("SINIFLARIN ALDIĞI DERSLER", KalinKarakter).Width / 2
-        e.Graphics.DrawString("SINIFLARIN ALDIĞI DERSLER", KalinKarakter, Fircate, Ortalama, Yukari)
+        BaslikSol = e.PageBounds.Width / 2 - e.Graphics.MeasureString("SINIFLARIN ALDIĞI DERSLER", KalinKarakter).Width / 2
+        e.Graphics.DrawString("SINIFLARIN ALDIĞI DERSLER", KalinKarakter, Firca, BaslikSol, Yukari)
         Yukari += 45
-        e.Graphics.DrawString("SINIF ADI : " & Trim(DataGridView2.Rows(SiraTut).Cells(1).Value), KalinKarakter, Fircate, X, Yukari)
+        e.Graphics.DrawString("SINIF ADI : " & Trim(DataGridView2.Rows(SiraTut).Cells(1).Value), KalinKarakter, Firca, X, Yukari)
         Yukari += 20
 
-        e.Graphics.DrawString("Dersler", CizgiliKarakter, Fircate, X, Yukari)
+        e.Graphics.DrawString("Dersler", NormalKarakter, Firca, X, Yukari)
 
-        e.Graphics.DrawString("Saat", CizgiliKarakter, Fircate, X + dersgir, Yukari)
-        e.Graphics.DrawString("Öğretmen", CizgiliKarakter, Fircate, X + dersgir + ogretmengir, Yukari)
+        e.Graphics.DrawString("Saat", NormalKarakter, Firca, X + dersgir, Yukari)
+        e.Graphics.DrawString("Öğretmen", NormalKarakter, Firca, X + dersgir + ogretmengir, Yukari)
         Yukari += 20
         toplamders = 0
 
@@ -389,9 +380,9 @@ Public Class Form4
             DataGridView1.Sort(DataGridView1.Columns(0), ComponentModel.ListSortDirection.Ascending)
             For j = 0 To DataGridView1.Rows.Count - 1
                 Yukari += 20
-                e.Graphics.DrawString(dersadi(Trim(DataGridView1.Rows(j).Cells(0).Value)), CizgiliKarakter, Fircate, X, Yukari)
-                e.Graphics.DrawString(DataGridView1.Rows(j).Cells(2).Value, CizgiliKarakter, Fircate, X + dersgir, Yukari)
-                e.Graphics.DrawString(ogretmenadi(Trim(DataGridView1.Rows(j).Cells(1).Value)), CizgiliKarakter, Fircate, X + dersgir + ogretmengir, Yukari)
+                e.Graphics.DrawString(dersadi(Trim(DataGridView1.Rows(j).Cells(0).Value)), NormalKarakter, Firca, X, Yukari)
+                e.Graphics.DrawString(DataGridView1.Rows(j).Cells(2).Value, NormalKarakter, Firca, X + dersgir, Yukari)
+                e.Graphics.DrawString(ogretmenadi(Trim(DataGridView1.Rows(j).Cells(1).Value)), NormalKarakter, Firca, X + dersgir + ogretmengir, Yukari)
                 ' The total is the sum of the pair counts, which equals the number of filled slots
                 ' for the class in the week.
                 toplamders += DataGridView1.Rows(j).Cells(2).Value
@@ -399,7 +390,7 @@ Public Class Form4
         End If
 
         Yukari += 25
-        e.Graphics.DrawString("Toplam Ders Saati : " & toplamders, KalinKarakter, Fircate, X, Yukari)
+        e.Graphics.DrawString("Toplam Ders Saati : " & toplamders, KalinKarakter, Firca, X, Yukari)
         SiraTut += 1
         Yukari += 20
 
@@ -426,12 +417,10 @@ Public Class Form4
         If DataGridView2.Rows.Count = 0 Then
             Exit Sub
         End If
-        Dim toplamders, sutun, i, j, k As Integer
+        Dim toplamders, satir, i, j, k As Integer
         Dim Kelime, sinif_id As String
         Dim excelsayfa1, NewExcelapp, NewExcelBook As Object
-        Dim xRange As Object
-        ' sutun holds the current worksheet row, not a column.
-        sutun = 1
+        satir = 1
         BeklePanel.Visible = True
         ' Refresh paints the wait panel before the blocking COM calls start, since no messages are
         ' processed until the export ends.
@@ -450,21 +439,20 @@ Public Class Form4
             DataGridView1.Rows.Clear()
             ' Each class block starts with a title merged across columns A to C on the current
             ' row.
-            xRange = NewExcelapp.Range(NewExcelapp.Cells(sutun, 1), NewExcelapp.Cells(sutun, 3))
-            xRange.Select()
+            NewExcelapp.Range(NewExcelapp.Cells(satir, 1), NewExcelapp.Cells(satir, 3)).Select()
             NewExcelapp.Selection.Merge()
             NewExcelapp.Selection.horizontalAlignment = 3
-            NewExcelapp.Cells(sutun, 1).Value = "SINIFLARIN ALDIĞI DERSLER"
-            sutun = sutun + 2
-            NewExcelapp.Cells(sutun, 1).Value = "SINIF ADI : " & Trim(DataGridView2.Rows(i).Cells(1).Value)
-            sutun = sutun + 2
-            NewExcelapp.Cells(sutun, 1).Value = "DERSLER"
-            NewExcelapp.Cells(sutun, 2).Value = "SAAT"
-            NewExcelapp.Cells(sutun, 3).Value = "ÖĞRETMEN"
+            NewExcelapp.Cells(satir, 1).Value = "SINIFLARIN ALDIĞI DERSLER"
+            satir = satir + 2
+            NewExcelapp.Cells(satir, 1).Value = "SINIF ADI : " & Trim(DataGridView2.Rows(i).Cells(1).Value)
+            satir = satir + 2
+            NewExcelapp.Cells(satir, 1).Value = "DERSLER"
+            NewExcelapp.Cells(satir, 2).Value = "SAAT"
+            NewExcelapp.Cells(satir, 3).Value = "ÖĞRETMEN"
             ' With the block starting at row 1, the title is on row 1, the class name on row 3 and
             ' the headers on row 5. Lessons begin at row 7, because each lesson increments the row
             ' before writing.
-            sutun = sutun + 1
+            satir = satir + 1
 
             For j = 0 To SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows.Count - 1
                 If Trim(SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(j).Cells(0).Value) = sinif_id Then
@@ -481,10 +469,10 @@ Public Class Form4
             If DataGridView1.Rows.Count > 0 Then
                 DataGridView1.Sort(DataGridView1.Columns(0), ComponentModel.ListSortDirection.Ascending)
                 For k = 0 To DataGridView1.Rows.Count - 1
-                    sutun = sutun + 1
-                    NewExcelapp.Cells(sutun, 1).Value = dersadi(Trim(DataGridView1.Rows(k).Cells(0).Value))
-                    NewExcelapp.Cells(sutun, 2).Value = DataGridView1.Rows(k).Cells(2).Value
-                    NewExcelapp.Cells(sutun, 3).Value = ogretmenadi(Trim(DataGridView1.Rows(k).Cells(1).Value))
+                    satir = satir + 1
+                    NewExcelapp.Cells(satir, 1).Value = dersadi(Trim(DataGridView1.Rows(k).Cells(0).Value))
+                    NewExcelapp.Cells(satir, 2).Value = DataGridView1.Rows(k).Cells(2).Value
+                    NewExcelapp.Cells(satir, 3).Value = ogretmenadi(Trim(DataGridView1.Rows(k).Cells(1).Value))
                     ' Uses the same tally and lookups as the printed page, so each block in the
                     ' export matches the corresponding preview page.
                     toplamders += DataGridView1.Rows(k).Cells(2).Value
@@ -493,18 +481,18 @@ Public Class Form4
 
 
             ' Continuing the example, two lessons on rows 7 and 8 put the total on row 9.
-            sutun = sutun + 1
+            satir = satir + 1
             If toplamders > 0 Then
-                NewExcelapp.Cells(sutun, 1).Value = "Toplam Ders Saati : " & toplamders
+                NewExcelapp.Cells(satir, 1).Value = "Toplam Ders Saati : " & toplamders
             Else
                 ' A class with no scheduled lessons still gets a total line, left without a
                 ' number.
-                NewExcelapp.Cells(sutun, 1).Value = "Toplam Ders Saati : "
+                NewExcelapp.Cells(satir, 1).Value = "Toplam Ders Saati : "
             End If
-            sutun = sutun + 1
+            satir = satir + 1
             ' The break is set on the row after the total (row 10 in the example), which is also
             ' where the next class's title is written.
-            excelsayfa1.Rows(sutun).PageBreak = -4135
+            excelsayfa1.Rows(satir).PageBreak = -4135
         Next
 
 

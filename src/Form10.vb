@@ -233,23 +233,23 @@ Public Class Form10
     ''' when no match was found. The return value is always 1, and the caller ignores it.
     ''' </summary>
     Function Detay_Icin_Tabloya_Dagit(ByVal Sinif_Ders As String)
-        Dim i, ss As Integer
-        Dim bo As Boolean
+        Dim i, adet As Integer
+        Dim bulundu As Boolean
 
         If Cesitler.Rows.Count = 0 Then
             Cesitler.Rows.Add(Sinif_Ders, 1)
         Else
-            bo = False
+            bulundu = False
             For i = 0 To Cesitler.Rows.Count - 1
                 If Sinif_Ders = Cesitler.Rows(i).Cells.Item(0).Value Then
-                    bo = True
-                    ss = Cesitler.Rows(i).Cells.Item(1).Value
-                    ss = ss + 1
-                    Cesitler.Rows(i).Cells.Item(1).Value = ss
+                    bulundu = True
+                    adet = Cesitler.Rows(i).Cells.Item(1).Value
+                    adet = adet + 1
+                    Cesitler.Rows(i).Cells.Item(1).Value = adet
                 End If
             Next
 
-            If bo = False Then
+            If bulundu = False Then
                 Cesitler.Rows.Add(Sinif_Ders, 1)
             End If
         End If
@@ -292,37 +292,32 @@ Public Class Form10
         ' A page range chosen in the print dialog is printed by AraliktaYazdir, which calls back here.
         If AraliktaYazdir(sender, e, PrintDocument1, Function() SayfaNo, AddressOf PrintDocument1_PrintPage) Then Return
 
-        Dim Oran As Single
+        Dim YarimSayfa As Single
 
-        Dim sonraki_y, sss, bitis_y, xxx, kac As Integer
+        Dim tablo_alti, sutun, bitis_y, px, yp As Integer
         ' Left and top are pulled 67 and 60 units outside the margins and the footer sits 75 below
         ' the bottom margin, so the layout uses more of the paper than MarginBounds allows.
         Dim pageBoundsRect As Rectangle = e.MarginBounds
-        Dim bottomMargin As Single = pageBoundsRect.Bottom
         Dim leftMargin As Single = pageBoundsRect.Left - 67
         Dim rightMargin As Single = pageBoundsRect.Right
-        Dim alttopMargin As Single = pageBoundsRect.Top - 60
+        Dim UstMargin As Single = pageBoundsRect.Top - 60
 
-        Dim altbottomMargin As Single = pageBoundsRect.Bottom + 75
-        ' Oran is half the page width, used to centre the footer. A width of 827 gives 413.5, and
-        ' Math.Round's round-half-to-even turns it into 414.
-        Oran = CType(Math.Round(CType(e.PageBounds.Width / 2, Double), 0), Single) ' x yatay koordinatı olarak sayfanın tam ortası
+        Dim AltBilgiY As Single = pageBoundsRect.Bottom + 75
+        ' YarimSayfa is half the page width, used to centre the footer. A width of 827 gives 413.5,
+        ' and Math.Round's round-half-to-even turns it into 414.
+        YarimSayfa = Math.Round(e.PageBounds.Width / 2, 0) ' x yatay koordinatı olarak sayfanın tam ortası
 
         ' Font Atamalarının Yapılması..
-        Dim para As Font = New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Point, 0)
-        Dim paraUnderlined As Font = New Font("Arial", 12, FontStyle.Underline, GraphicsUnit.Point, 0)
         Dim font As Font = New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Point, 0)
         Dim fontbold As Font = New Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point, 0)
         Dim fonttiny As Font = New Font("Arial", 7, FontStyle.Regular, GraphicsUnit.Point, 0)
         Dim fontmll As Font = New Font("Arial", 8, FontStyle.Regular, GraphicsUnit.Point, 0)
-        Dim fontbold11 As Font = New Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point, 0)
         Dim blackBrush As New SolidBrush(Color.Black) ' Renk atama
-        Dim line As Rectangle = New Rectangle(10, 10, 100, 20) 'x,y,w,h
 
-        Dim satirsayisi As Integer
+        Dim pazartesi_y As Integer
         Dim dizi(500) As String
 
-        Dim ders, ilk_harf, text, kurum, mud, sum As String
+        Dim ogretmenler, ogretmen_kodu, text, kurum, mud, DersYazi As String
         dizi(0) = "-"
 
         ' Institution title, text and principal name come from Form9's text boxes. text is
@@ -331,13 +326,13 @@ Public Class Form10
         text = Trim(Form9.TextBox2.Text)
         mud = Trim(Form9.TextBox4.Text)
 
-        e.Graphics.DrawString("www.okulprogrami.example", fontmll, blackBrush, Oran - 40, altbottomMargin)
-        Dim xx As Integer
-        ' xx is the width of the day-name column and ddd the width of one period column. Period 3
-        ' therefore starts at leftMargin + 68 + 2 * 44 = leftMargin + 156.
-        xx = 68
-        Dim ddd As Integer
-        ddd = 44
+        e.Graphics.DrawString("www.okulprogrami.example", fontmll, blackBrush, YarimSayfa - 40, AltBilgiY)
+        Dim genislik As Integer
+        ' genislik is the width of the day-name column and hucre_eni the width of one period
+        ' column. Period 3 therefore starts at leftMargin + 68 + 2 * 44 = leftMargin + 156.
+        genislik = 68
+        Dim hucre_eni As Integer
+        hucre_eni = 44
         Dim toplam_ctes As Integer
         ' toplam_ctes adds up column 34 of every schedule row for this class and is printed in the
         ' TOPLAM row.
@@ -345,8 +340,7 @@ Public Class Form10
         Dim sinifadi As String
 
 
-        Dim imaXx As Single
-        Dim dersi As Boolean
+        Dim bulundu As Boolean
 
         ' Column 0 of the current class row is the key matched against column 0 of the schedule
         ' rows. Column 1 is the name printed after "Sınıf:".
@@ -354,27 +348,16 @@ Public Class Form10
 
         ' Cleared per page so the summary counts only this class's lessons.
         Cesitler.Rows.Clear()
-        Dim et As Integer
-        et = 0
-        alttopMargin = alttopMargin + 15
+        UstMargin = UstMargin + 15
 
 
         ' Centres the title by subtracting half its measured width from the page midpoint.
-        imaXx = CType(e.PageBounds.Width / 2, Double)
-        Dim rmm As New SizeF
-        rmm = e.Graphics.MeasureString(UCase(kurum), font)
+        Dim BaslikSol As Single = e.PageBounds.Width / 2 - e.Graphics.MeasureString(UCase(kurum), font).Width / 2
 
-        Dim resimMy As Single
-
-        resimMy = CType((imaXx - CType(rmm.Width / 2, Single)), Single)
-
-        e.Graphics.DrawString(UCase(kurum), font, blackBrush, resimMy, alttopMargin)
-        alttopMargin = alttopMargin + 18
-        e.Graphics.DrawString("Sınıf: " & UCase(Form9.DataGridView1.Rows(SiraTut).Cells.Item(1).Value), fontbold, blackBrush, leftMargin, alttopMargin)
-        Dim ci As Integer
-        ci = alttopMargin
-
-        e.Graphics.DrawString(Form1.programadi, fontmll, blackBrush, rightMargin - 30, alttopMargin)
+        e.Graphics.DrawString(UCase(kurum), font, blackBrush, BaslikSol, UstMargin)
+        UstMargin = UstMargin + 18
+        e.Graphics.DrawString("Sınıf: " & UCase(Form9.DataGridView1.Rows(SiraTut).Cells.Item(1).Value), fontbold, blackBrush, leftMargin, UstMargin)
+        e.Graphics.DrawString(Form1.programadi, fontmll, blackBrush, rightMargin - 30, UstMargin)
         Dim my_pictr As Image
 
 
@@ -382,7 +365,7 @@ Public Class Form10
         ' drawn 70x70, with its top 70 units above the class line.
         If Form1.logovar = True Then
             my_pictr = Image.FromFile(My.Computer.FileSystem.CurrentDirectory + "\logo.jpg")
-            e.Graphics.DrawImage(my_pictr, rightMargin - 15, alttopMargin - 70, 70, 70)
+            e.Graphics.DrawImage(my_pictr, rightMargin - 15, UstMargin - 70, 70, 70)
             my_pictr.Dispose()
         End If
 
@@ -390,122 +373,122 @@ Public Class Form10
         ' The header block is 75 high: period numbers (15), then the two cells of Form9.hi row k-1
         ' for weekdays (30), then Form9.hs row k-1 for weekends (30). Form9.max_saat sets the
         ' number of period columns.
-        alttopMargin = alttopMargin + 20
+        UstMargin = UstMargin + 20
 
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin, alttopMargin, xx, 15)
-        e.Graphics.DrawString("Ders", font, blackBrush, leftMargin + 20, alttopMargin - 1)
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin, UstMargin, genislik, 15)
+        e.Graphics.DrawString("Ders", font, blackBrush, leftMargin + 20, UstMargin - 1)
 
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin, alttopMargin + 15, xx, 30)
-        e.Graphics.DrawString("H.İçi", font, blackBrush, leftMargin + 20, alttopMargin + 23)
-        e.Graphics.DrawString("H.Sonu", font, blackBrush, leftMargin + 12, alttopMargin + 50)
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin, UstMargin + 15, genislik, 30)
+        e.Graphics.DrawString("H.İçi", font, blackBrush, leftMargin + 20, UstMargin + 23)
+        e.Graphics.DrawString("H.Sonu", font, blackBrush, leftMargin + 12, UstMargin + 50)
 
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin, alttopMargin + 45, xx, 30)
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin, UstMargin + 45, genislik, 30)
         For k As Integer = 1 To Form9.max_saat
 
-            xxx = CInt(CType(leftMargin + xx + ((k - 1) * ddd), Single))
+            px = leftMargin + genislik + ((k - 1) * hucre_eni)
 
-            e.Graphics.DrawRectangle(Pens.Black, xxx, alttopMargin, ddd, 15)
-            e.Graphics.DrawString(k, font, blackBrush, xxx + 12, alttopMargin - 1)
+            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin, hucre_eni, 15)
+            e.Graphics.DrawString(k, font, blackBrush, px + 12, UstMargin - 1)
 
-            e.Graphics.DrawRectangle(Pens.Black, xxx, alttopMargin + 15, ddd, 30)
-            e.Graphics.DrawString(Form9.hi.Rows(k - 1).Cells.Item(0).Value, fonttiny, blackBrush, xxx + 6, alttopMargin + 20)
-            e.Graphics.DrawString(Form9.hi.Rows(k - 1).Cells.Item(1).Value, fonttiny, blackBrush, xxx + 6, alttopMargin + 34)
+            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 15, hucre_eni, 30)
+            e.Graphics.DrawString(Form9.hi.Rows(k - 1).Cells.Item(0).Value, fonttiny, blackBrush, px + 6, UstMargin + 20)
+            e.Graphics.DrawString(Form9.hi.Rows(k - 1).Cells.Item(1).Value, fonttiny, blackBrush, px + 6, UstMargin + 34)
 
-            e.Graphics.DrawRectangle(Pens.Black, xxx, alttopMargin + 45, ddd, 30)
-            e.Graphics.DrawString(Form9.hs.Rows(k - 1).Cells.Item(0).Value, fonttiny, blackBrush, xxx + 6, alttopMargin + 50)
-            e.Graphics.DrawString(Form9.hs.Rows(k - 1).Cells.Item(1).Value, fonttiny, blackBrush, xxx + 6, alttopMargin + 64)
+            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 45, hucre_eni, 30)
+            e.Graphics.DrawString(Form9.hs.Rows(k - 1).Cells.Item(0).Value, fonttiny, blackBrush, px + 6, UstMargin + 50)
+            e.Graphics.DrawString(Form9.hs.Rows(k - 1).Cells.Item(1).Value, fonttiny, blackBrush, px + 6, UstMargin + 64)
 
         Next
 
-        alttopMargin = alttopMargin + 75
+        UstMargin = UstMargin + 75
         ' Remembers the y of the first day row, so lessons can be placed by day number after the
         ' grid is drawn.
-        satirsayisi = CLng(Math.Round(alttopMargin, 0))
+        pazartesi_y = CLng(Math.Round(UstMargin, 0))
 
         'Yeni Sıra ---------------------------------
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin, alttopMargin, xx, 28)
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin, UstMargin, genislik, 28)
         ' Each of the seven day rows is 28 high, drawn as the name cell, period 1, then periods 2
-        ' to max_saat at xx + ddd*(k-1).
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx, alttopMargin, ddd, 28)
+        ' to max_saat at genislik + hucre_eni*(k-1).
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik, UstMargin, hucre_eni, 28)
         For k As Integer = 2 To Form9.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx + ((ddd * (k - 1))), alttopMargin, ddd, 28)
+            e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik + ((hucre_eni * (k - 1))), UstMargin, hucre_eni, 28)
         Next
 
-        e.Graphics.DrawString("Pazartesi", fonttiny, blackBrush, leftMargin + 7, alttopMargin + 8)
+        e.Graphics.DrawString("Pazartesi", fonttiny, blackBrush, leftMargin + 7, UstMargin + 8)
 
 
         'Yeni Sıra -------------------------------
-        alttopMargin = alttopMargin + 28
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin, alttopMargin, xx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx, alttopMargin, ddd, 28)
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik, UstMargin, hucre_eni, 28)
         For k As Integer = 2 To Form9.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx + ((ddd * (k - 1))), alttopMargin, ddd, 28)
+            e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik + ((hucre_eni * (k - 1))), UstMargin, hucre_eni, 28)
         Next
 
-        e.Graphics.DrawString("Salı", fonttiny, blackBrush, leftMargin + 7, alttopMargin + 8)
+        e.Graphics.DrawString("Salı", fonttiny, blackBrush, leftMargin + 7, UstMargin + 8)
 
 
         'Yeni Sıra -------------------------------
-        alttopMargin = alttopMargin + 28
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin, alttopMargin, xx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx, alttopMargin, ddd, 28)
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik, UstMargin, hucre_eni, 28)
         For k As Integer = 2 To Form9.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx + ((ddd * (k - 1))), alttopMargin, ddd, 28)
+            e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik + ((hucre_eni * (k - 1))), UstMargin, hucre_eni, 28)
         Next
 
-        e.Graphics.DrawString("Çarşamba", fonttiny, blackBrush, leftMargin + 7, alttopMargin + 8)
+        e.Graphics.DrawString("Çarşamba", fonttiny, blackBrush, leftMargin + 7, UstMargin + 8)
 
 
         'Yeni Sıra ---------------------------------
-        alttopMargin = alttopMargin + 28
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin, alttopMargin, xx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx, alttopMargin, ddd, 28)
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik, UstMargin, hucre_eni, 28)
         For k As Integer = 2 To Form9.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx + ((ddd * (k - 1))), alttopMargin, ddd, 28)
+            e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik + ((hucre_eni * (k - 1))), UstMargin, hucre_eni, 28)
         Next
 
-        e.Graphics.DrawString("Perşembe", fonttiny, blackBrush, leftMargin + 7, alttopMargin + 8)
+        e.Graphics.DrawString("Perşembe", fonttiny, blackBrush, leftMargin + 7, UstMargin + 8)
 
 
         'Yeni Sıra --------------------------------
-        alttopMargin = alttopMargin + 28
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin, alttopMargin, xx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx, alttopMargin, ddd, 28)
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik, UstMargin, hucre_eni, 28)
         For k As Integer = 2 To Form9.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx + ((ddd * (k - 1))), alttopMargin, ddd, 28)
+            e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik + ((hucre_eni * (k - 1))), UstMargin, hucre_eni, 28)
         Next
 
-        e.Graphics.DrawString("Cuma", fonttiny, blackBrush, leftMargin + 7, alttopMargin + 8)
+        e.Graphics.DrawString("Cuma", fonttiny, blackBrush, leftMargin + 7, UstMargin + 8)
 
         'Yeni Sıra ---------------------------------------
 
-        alttopMargin = alttopMargin + 28
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin, alttopMargin, xx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx, alttopMargin, ddd, 28)
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik, UstMargin, hucre_eni, 28)
         For k As Integer = 2 To Form9.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx + ((ddd * (k - 1))), alttopMargin, ddd, 28)
+            e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik + ((hucre_eni * (k - 1))), UstMargin, hucre_eni, 28)
         Next
 
-        e.Graphics.DrawString("Cumartesi", fonttiny, blackBrush, leftMargin + 7, alttopMargin + 8)
+        e.Graphics.DrawString("Cumartesi", fonttiny, blackBrush, leftMargin + 7, UstMargin + 8)
 
         'Yeni Sıra -----------------------------------
-        alttopMargin = alttopMargin + 28
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin, alttopMargin, xx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx, alttopMargin, ddd, 28)
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik, UstMargin, hucre_eni, 28)
         For k As Integer = 2 To Form9.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, leftMargin + xx + ((ddd * (k - 1))), alttopMargin, ddd, 28)
+            e.Graphics.DrawRectangle(Pens.Black, leftMargin + genislik + ((hucre_eni * (k - 1))), UstMargin, hucre_eni, 28)
         Next
 
-        e.Graphics.DrawString("Pazar", fonttiny, blackBrush, leftMargin + 7, alttopMargin + 8)
+        e.Graphics.DrawString("Pazar", fonttiny, blackBrush, leftMargin + 7, UstMargin + 8)
 
 
-        alttopMargin = alttopMargin + 28
+        UstMargin = UstMargin + 28
 
         ' The bottom of the grid is the first day row plus 7 * 28 = 196. The signature and summary
         ' are placed relative to it.
-        sonraki_y = CLng(Math.Round(alttopMargin, 0))
+        tablo_alti = CLng(Math.Round(UstMargin, 0))
 
-        alttopMargin = satirsayisi
+        UstMargin = pazartesi_y
 
 
         For k As Integer = 0 To Form9.SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows.Count - 1
@@ -513,31 +496,31 @@ Public Class Form10
             If Trim(Form9.SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(k).Cells.Item(0).Value) = sinifadi Then
                 ' Column 1 is the 1-based day, so day 3 (Çarşamba) draws at the first day row +
                 ' 56.
-                kac = alttopMargin + ((Form9.SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(k).Cells.Item(1).Value - 1) * 28)
+                yp = UstMargin + ((Form9.SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(k).Cells.Item(1).Value - 1) * 28)
                 ' Column 34 is added once per matching schedule row, whether or not that row has
                 ' any lessons.
                 toplam_ctes = toplam_ctes + Form9.SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(k).Cells.Item(34).Value
-                sss = 2
-                ' Cells 2 to 33 hold 16 period pairs: the lesson code at even index sss and the
-                ' teacher field at sss+1. The period column is (sss-2)/2, so sss = 6 is period 3
+                sutun = 2
+                ' Cells 2 to 33 hold 16 period pairs: the lesson code at even index sutun and the
+                ' teacher field at sutun+1. The period column is (sutun-2)/2, so sutun = 6 is period 3
                 ' at x offset 88. Empty lesson cells are skipped.
-                Do While sss <= 32
-                    If Len(Trim(Form9.SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(k).Cells.Item(sss).Value)) > 0 Then
-                        sum = (Trim(Form9.SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(k).Cells.Item(sss).Value))
-                        text = Trim(Form9.SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(k).Cells.Item(sss + 1).Value)
-                        e.Graphics.DrawString(StrConv(text, VbStrConv.ProperCase), fonttiny, blackBrush, leftMargin + xx + (ddd * (sss - 2) / 2), CInt(kac + 3))
-                        e.Graphics.DrawString(StrConv(sum, VbStrConv.ProperCase), fonttiny, blackBrush, leftMargin + xx + (ddd * (sss - 2) / 2), CInt(kac + 14))
+                Do While sutun <= 32
+                    If Len(Trim(Form9.SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(k).Cells.Item(sutun).Value)) > 0 Then
+                        DersYazi = (Trim(Form9.SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(k).Cells.Item(sutun).Value))
+                        text = Trim(Form9.SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(k).Cells.Item(sutun + 1).Value)
+                        e.Graphics.DrawString(StrConv(text, VbStrConv.ProperCase), fonttiny, blackBrush, leftMargin + genislik + (hucre_eni * (sutun - 2) / 2), CInt(yp + 3))
+                        e.Graphics.DrawString(StrConv(DersYazi, VbStrConv.ProperCase), fonttiny, blackBrush, leftMargin + genislik + (hucre_eni * (sutun - 2) / 2), CInt(yp + 14))
                         ' Keyed as teachers|lesson so the summary can split the key back into its
                         ' two parts.
-                        Detay_Icin_Tabloya_Dagit(text + "|" + sum)
+                        Detay_Icin_Tabloya_Dagit(text + "|" + DersYazi)
                     End If
-                    sss = sss + 2
+                    sutun = sutun + 2
                 Loop
             End If
         Next
         ' The principal's name is 35 below the grid and the title 20 below that. The summary
         ' header is another 40 down.
-        bitis_y = sonraki_y + 35
+        bitis_y = tablo_alti + 35
 
         '1 Satır Açıklama==================================================
         e.Graphics.DrawString(mud, font, blackBrush, rightMargin - 80, bitis_y)
@@ -566,56 +549,54 @@ Public Class Form10
         If Cesitler.Rows.Count > 0 Then
             bitis_y = bitis_y + 15
             For dd As Integer = 0 To Cesitler.Rows.Count - 1
-                Dim inxxx, ss As Integer
-                Dim dizi_k() As String
+                Dim j, adet As Integer
+                Dim parcalar() As String
 
                 ' The count is the number of period cells this teacher/lesson pair fills in the
                 ' week, shown as HS.
-                ss = Cesitler.Rows(dd).Cells.Item(1).Value
-                dizi_k = Split(Cesitler.Rows(dd).Cells.Item(0).Value, "|")
+                adet = Cesitler.Rows(dd).Cells.Item(1).Value
+                parcalar = Split(Cesitler.Rows(dd).Cells.Item(0).Value, "|")
 
                 e.Graphics.DrawRectangle(Pens.Black, leftMargin, bitis_y, 100, 15)
-                e.Graphics.DrawString(StrConv(dizi_k(1), VbStrConv.ProperCase), font, blackBrush, leftMargin, bitis_y)
+                e.Graphics.DrawString(StrConv(parcalar(1), VbStrConv.ProperCase), font, blackBrush, leftMargin, bitis_y)
 
 
                 e.Graphics.DrawRectangle(Pens.Black, leftMargin + 100, bitis_y, 250, 15)
-                e.Graphics.DrawString(Ders_Adi_Bul(Trim(dizi_k(1))), font, blackBrush, leftMargin + 100, bitis_y)
+                e.Graphics.DrawString(Ders_Adi_Bul(Trim(parcalar(1))), font, blackBrush, leftMargin + 100, bitis_y)
 
                 e.Graphics.DrawRectangle(Pens.Black, leftMargin + 350, bitis_y, 50, 15)
-                e.Graphics.DrawString(ss, font, blackBrush, leftMargin + 350, bitis_y)
+                e.Graphics.DrawString(adet, font, blackBrush, leftMargin + 350, bitis_y)
 
-                Dim XXs As String
-                XXs = Trim(dizi_k(0))
                 Array.Clear(dizi, 0, dizi.Length)
                 ' Several teacher codes in one cell are separated by a run of eight spaces. Each
                 ' code is matched against KODU (column 2) and replaced by ADI (column 1), and
                 ' unknown codes are kept as they are. "AB        CD" becomes "NameAB - NameCD - ".
-                dizi = Split(Trim(XXs), "        ")
-                ders = ""
+                dizi = Split(Trim(parcalar(0)), "        ")
+                ogretmenler = ""
 
-                For inxxx = 0 To dizi.Length - 1
-                    ilk_harf = Trim(dizi(inxxx))
-                    dersi = False
+                For j = 0 To dizi.Length - 1
+                    ogretmen_kodu = Trim(dizi(j))
+                    bulundu = False
                     For i As Integer = 0 To TABLO_OGRETMENDataGridView.Rows.Count - 1
-                        If ilk_harf = TABLO_OGRETMENDataGridView.Rows(i).Cells.Item(2).Value Then
-                            ders = ders & TABLO_OGRETMENDataGridView.Rows(i).Cells.Item(1).Value & " - "
-                            dersi = True
+                        If ogretmen_kodu = TABLO_OGRETMENDataGridView.Rows(i).Cells.Item(2).Value Then
+                            ogretmenler = ogretmenler & TABLO_OGRETMENDataGridView.Rows(i).Cells.Item(1).Value & " - "
+                            bulundu = True
                             Exit For
                         End If
                     Next
-                    If dersi = False Then
-                        ders = ders + ilk_harf + " - "
+                    If bulundu = False Then
+                        ogretmenler = ogretmenler + ogretmen_kodu + " - "
                     End If
                 Next
 
                 ' Drops the trailing " - ". It only runs when the trimmed text is longer than 3,
                 ' so a single one-letter code, "X - ", trims to length 3 and is left as is.
-                If Len(Trim(ders)) > 3 Then
-                    ders = ders.Substring(0, ders.Length - 3)
+                If Len(Trim(ogretmenler)) > 3 Then
+                    ogretmenler = ogretmenler.Substring(0, ogretmenler.Length - 3)
                 End If
 
                 e.Graphics.DrawRectangle(Pens.Black, leftMargin + 400, bitis_y, 260, 15)
-                e.Graphics.DrawString(StrConv(ders, VbStrConv.ProperCase), font, blackBrush, leftMargin + 400, bitis_y)
+                e.Graphics.DrawString(StrConv(ogretmenler, VbStrConv.ProperCase), font, blackBrush, leftMargin + 400, bitis_y)
 
                 bitis_y = bitis_y + 15
 
@@ -638,7 +619,7 @@ Public Class Form10
         If SiraTut <= Form9.DataGridView1.Rows.Count - 1 Then
             e.HasMorePages = True
             pageBoundsRect = e.MarginBounds
-            alttopMargin = pageBoundsRect.Top - 60
+            UstMargin = pageBoundsRect.Top - 60
             SayfaNo = SayfaNo + 1
         Else
             PrintPreviewControl1.Rows = SayfaNo

@@ -228,21 +228,17 @@ Public Class Form6
         If AraliktaYazdir(sender, e, PrintDocument1, Function() SayfaNo, AddressOf PrintDocument1_PrintPage) Then Return
         Dim ogr, ograd, fontstr As String
         Dim ogrs, ogrsad As String
-        Dim font, fontbaslik, fontb, fontk, fonty, font6 As Font
-        Dim ccc As Integer
-        Dim px, lm As Integer
+        Dim font, fontk, fonty, font6 As Font
+        Dim ii As Integer
+        Dim px, tablo_alti As Integer
         Dim yp As Integer
 
         Dim SBrush As SolidBrush = New SolidBrush(Color.Black)
-        Dim Rect As Rectangle = New Rectangle(10, 10, 100, 20)
 
-        Dim m_Margins As Rectangle = e.MarginBounds
         'sayfadaki yazılmayacak alan sınırları. dış kısımlar.
-        Dim RowMargin As Single
         ' With the default margins of 100 (hundredths of an inch) on each side, LeftMargin comes
         ' to 33 and UstMargin to 40 before the first step below, so the letter starts well outside
         ' the printer margins.
-        RowMargin = e.MarginBounds.Bottom
 
         Dim LeftMargin As Single
 
@@ -262,31 +258,26 @@ Public Class Form6
         PageMargin = Math.Round(e.PageBounds.Width / 2, 0)
 
 
-        fontbaslik = New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Point, (CType(0, Byte)))
         fontstr = "Arial"
 
-        fontb = New Font(fontstr, 12, FontStyle.Underline, GraphicsUnit.Point, (CType(0, Byte)))
         font = New Font(fontstr, 10, FontStyle.Regular, GraphicsUnit.Point, (CType(0, Byte)))
         fontk = New Font(fontstr, 10, FontStyle.Bold, GraphicsUnit.Point, (CType(0, Byte)))
         fonty = New Font(fontstr, 7, FontStyle.Regular, GraphicsUnit.Point, (CType(0, Byte)))
         font6 = New Font(fontstr, 8, FontStyle.Regular, GraphicsUnit.Point, (CType(0, Byte)))
 
-        Dim fontimza As Font
-
-        fontimza = New Font(fontstr, 10, FontStyle.Bold, GraphicsUnit.Point, (CType(0, Byte)))
 
         'e.PageBounds.Width'de kağıdın yatayda ayrılması gerekir. 2 ile bölüp yazacağımız ana alanı ortalıyoruz. sonuc:559
 
         e.Graphics.DrawString("www.ornekyazilim.example", font6, SBrush, PageMargin - 40, AltMargin)
 
-        Dim maxx As Integer
-        ' maxx is the width of the first column, which holds the day names and row captions;
-        ' genisxx is the width of each lesson-slot column after it. Slot n starts at LeftMargin +
+        Dim genislik As Integer
+        ' genislik is the width of the first column, which holds the day names and row captions;
+        ' hucre_eni is the width of each lesson-slot column after it. Slot n starts at LeftMargin +
         ' 68 + (n-1)*44.
-        maxx = 68
+        genislik = 68
 
-        Dim genisxx As Integer
-        genisxx = 44
+        Dim hucre_eni As Integer
+        hucre_eni = 44
         Dim ToplamSaat As Integer = 0
         ToplamSaat = 0
         Dim ToplamSaat2 As Integer
@@ -312,15 +303,15 @@ Public Class Form6
         End If
 
 
-        Dim delta As Single
+        Dim BaslikSol As Single
         UstMargin = UstMargin + 15
         ' Centres the upper-cased school name on the page: half the page width minus half the
         ' measured text width.
-        delta = CSng(((e.PageBounds.Width / 2) - e.Graphics.MeasureString(UCase(kurumadi), font).Width / 2))
+        BaslikSol = (e.PageBounds.Width / 2) - e.Graphics.MeasureString(UCase(kurumadi), font).Width / 2
 
-        e.Graphics.DrawString(UCase(kurumadi), font, SBrush, delta, UstMargin)
+        e.Graphics.DrawString(UCase(kurumadi), font, SBrush, BaslikSol, UstMargin)
         If ciz Then
-            e.Graphics.DrawString(UCase(kurumadi), font, SBrush, delta, UstMargin + ek)
+            e.Graphics.DrawString(UCase(kurumadi), font, SBrush, BaslikSol, UstMargin + ek)
         End If
 
         UstMargin = UstMargin + 15
@@ -380,17 +371,17 @@ Public Class Form6
         UstMargin = UstMargin + 20
         ' Header band: a 15-high row of slot numbers, then two 30-high rows with the weekday
         ' (H.İçi) and weekend (H.Sonu) lesson times of each slot.
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, maxx, 15)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, genislik, 15)
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, maxx, 15)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, genislik, 15)
         End If
         e.Graphics.DrawString("Ders", font, SBrush, LeftMargin + 20, UstMargin - 1)
         If ciz Then
             e.Graphics.DrawString("Ders", font, SBrush, LeftMargin + 20, UstMargin - 1 + ek)
         End If
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + 15, maxx, 30)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + 15, genislik, 30)
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + 15 + ek, maxx, 30)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + 15 + ek, genislik, 30)
         End If
         e.Graphics.DrawString("H.İçi", font, SBrush, LeftMargin + 20, UstMargin + 23)
         e.Graphics.DrawString("H.Sonu", font, SBrush, LeftMargin + 12, UstMargin + 50)
@@ -401,53 +392,53 @@ Public Class Form6
             e.Graphics.DrawString("H.Sonu", font, SBrush, LeftMargin + 12, UstMargin + 50 + ek)
 
         End If
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + 45, maxx, 30)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + 45, genislik, 30)
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + 45 + ek, maxx, 30)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + 45 + ek, genislik, 30)
         End If
         ' Form5.max_saat sets how many slot columns are drawn. For each slot, two values from row
-        ' ccc-1 of Form5.hi (weekday) and Form5.hs (weekend) are stacked 14 units apart inside the
+        ' ii-1 of Form5.hi (weekday) and Form5.hs (weekend) are stacked 14 units apart inside the
         ' time cell.
-        For ccc = 1 To Form5.max_saat
-            px = LeftMargin + maxx + (ccc - 1) * genisxx
-            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin, genisxx, 15)
+        For ii = 1 To Form5.max_saat
+            px = LeftMargin + genislik + (ii - 1) * hucre_eni
+            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin, hucre_eni, 15)
             If ciz Then
-                e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + ek, genisxx, 15)
+                e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + ek, hucre_eni, 15)
             End If
-            e.Graphics.DrawString(ccc, font, SBrush, px + 12, UstMargin - 1)
+            e.Graphics.DrawString(ii, font, SBrush, px + 12, UstMargin - 1)
             If ciz Then
 
-                e.Graphics.DrawString(ccc, font, SBrush, px + 12, UstMargin - 1 + ek)
+                e.Graphics.DrawString(ii, font, SBrush, px + 12, UstMargin - 1 + ek)
             End If
 
-            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 15, genisxx, 30)
+            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 15, hucre_eni, 30)
             If ciz Then
-                e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 15 + ek, genisxx, 30)
+                e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 15 + ek, hucre_eni, 30)
             End If
 
-            e.Graphics.DrawString(Form5.hi.Rows(ccc - 1).Cells(0).Value, fonty, SBrush, px + 6, UstMargin + 20)
-            e.Graphics.DrawString(Form5.hi.Rows(ccc - 1).Cells(1).Value, fonty, SBrush, px + 6, UstMargin + 34)
+            e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(0).Value, fonty, SBrush, px + 6, UstMargin + 20)
+            e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(1).Value, fonty, SBrush, px + 6, UstMargin + 34)
             If ciz Then
-                e.Graphics.DrawString(Form5.hi.Rows(ccc - 1).Cells(0).Value, fonty, SBrush, px + 6, UstMargin + 20 + ek)
+                e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(0).Value, fonty, SBrush, px + 6, UstMargin + 20 + ek)
             End If
             If ciz Then
-                e.Graphics.DrawString(Form5.hi.Rows(ccc - 1).Cells(1).Value, fonty, SBrush, px + 6, UstMargin + 34 + ek)
+                e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(1).Value, fonty, SBrush, px + 6, UstMargin + 34 + ek)
 
             End If
-            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 45, genisxx, 30)
+            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 45, hucre_eni, 30)
             If ciz Then
 
 
-                e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 45 + ek, genisxx, 30)
+                e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 45 + ek, hucre_eni, 30)
             End If
 
-            e.Graphics.DrawString(Form5.hs.Rows(ccc - 1).Cells(0).Value, fonty, SBrush, px + 6, UstMargin + 50)
-            e.Graphics.DrawString(Form5.hs.Rows(ccc - 1).Cells(1).Value, fonty, SBrush, px + 6, UstMargin + 64)
+            e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(0).Value, fonty, SBrush, px + 6, UstMargin + 50)
+            e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(1).Value, fonty, SBrush, px + 6, UstMargin + 64)
             If ciz Then
-                e.Graphics.DrawString(Form5.hs.Rows(ccc - 1).Cells(0).Value, fonty, SBrush, px + 6, UstMargin + 50 + ek)
+                e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(0).Value, fonty, SBrush, px + 6, UstMargin + 50 + ek)
             End If
             If ciz Then
-                e.Graphics.DrawString(Form5.hs.Rows(ccc - 1).Cells(1).Value, fonty, SBrush, px + 6, UstMargin + 64 + ek)
+                e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(1).Value, fonty, SBrush, px + 6, UstMargin + 64 + ek)
 
             End If
         Next
@@ -455,24 +446,24 @@ Public Class Form6
         UstMargin = UstMargin + 75
 
 
-        ' ilk keeps the top of the Monday row, so lessons can later be placed by day number; each
-        ' day row is 28 high.
-        Dim ilk As Integer
-        ilk = UstMargin
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, maxx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin, genisxx, 28)
+        ' pazartesi_y keeps the top of the Monday row, so lessons can later be placed by day
+        ' number; each day row is 28 high.
+        Dim pazartesi_y As Integer
+        pazartesi_y = UstMargin
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin, hucre_eni, 28)
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, maxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, genislik, 28)
         End If
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin + ek, genisxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin + ek, hucre_eni, 28)
         End If
         ' The first slot column is drawn before the loop, so the loop starts at 2 and places
-        ' column ccc at LeftMargin + maxx + genisxx*(ccc-1).
-        For ccc = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin, genisxx, 28)
+        ' column ii at LeftMargin + genislik + hucre_eni*(ii-1).
+        For ii = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
             If ciz Then
-                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin + ek, genisxx, 28)
+                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
             End If
         Next
         e.Graphics.DrawString("Pazartesi", fonty, SBrush, LeftMargin + 7, UstMargin + 8)
@@ -481,21 +472,21 @@ Public Class Form6
         End If
         UstMargin = UstMargin + 28
 
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, maxx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin, genisxx, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin, hucre_eni, 28)
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, maxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, genislik, 28)
         End If
         If ciz Then
 
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin + ek, genisxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin + ek, hucre_eni, 28)
         End If
-        For ccc = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin, genisxx, 28)
+        For ii = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
             If ciz Then
 
 
-                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin + ek, genisxx, 28)
+                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
             End If
         Next
         e.Graphics.DrawString("Salı", fonty, SBrush, LeftMargin + 7, UstMargin + 8)
@@ -503,19 +494,19 @@ Public Class Form6
             e.Graphics.DrawString("Salı", fonty, SBrush, LeftMargin + 7, UstMargin + 8 + ek)
         End If
         UstMargin = UstMargin + 28
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, maxx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin, genisxx, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin, hucre_eni, 28)
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, maxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, genislik, 28)
         End If
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin + ek, genisxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin + ek, hucre_eni, 28)
         End If
-        For ccc = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin, genisxx, 28)
+        For ii = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
             If ciz Then
 
-                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin + ek, genisxx, 28)
+                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
             End If
         Next
         e.Graphics.DrawString("Çarşamba", fonty, SBrush, LeftMargin + 7, UstMargin + 8)
@@ -523,19 +514,19 @@ Public Class Form6
             e.Graphics.DrawString("Çarşamba", fonty, SBrush, LeftMargin + 7, UstMargin + 8 + ek)
         End If
         UstMargin = UstMargin + 28
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, maxx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin, genisxx, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin, hucre_eni, 28)
 
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, maxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, genislik, 28)
         End If
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin + ek, genisxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin + ek, hucre_eni, 28)
         End If
-        For ccc = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin, genisxx, 28)
+        For ii = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
             If ciz Then
-                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin + ek, genisxx, 28)
+                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
             End If
         Next
         e.Graphics.DrawString("Perşembe", fonty, SBrush, LeftMargin + 7, UstMargin + 8)
@@ -544,19 +535,19 @@ Public Class Form6
             e.Graphics.DrawString("Perşembe", fonty, SBrush, LeftMargin + 7, UstMargin + 8 + ek)
         End If
         UstMargin = UstMargin + 28
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, maxx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin, genisxx, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin, hucre_eni, 28)
 
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, maxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, genislik, 28)
         End If
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin + ek, genisxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin + ek, hucre_eni, 28)
         End If
-        For ccc = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin, genisxx, 28)
+        For ii = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
             If ciz Then
-                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin + ek, genisxx, 28)
+                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
             End If
         Next
         e.Graphics.DrawString("Cuma", fonty, SBrush, LeftMargin + 7, UstMargin + 8)
@@ -564,19 +555,19 @@ Public Class Form6
             e.Graphics.DrawString("Cuma", fonty, SBrush, LeftMargin + 7, UstMargin + 8 + ek)
         End If
         UstMargin = UstMargin + 28
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, maxx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin, genisxx, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin, hucre_eni, 28)
         If ciz Then
 
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, maxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, genislik, 28)
         End If
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin + ek, genisxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin + ek, hucre_eni, 28)
         End If
-        For ccc = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin, genisxx, 28)
+        For ii = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
             If ciz Then
-                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin + ek, genisxx, 28)
+                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
             End If
         Next
         e.Graphics.DrawString("Cumartesi", fonty, SBrush, LeftMargin + 7, UstMargin + 8)
@@ -585,18 +576,18 @@ Public Class Form6
             e.Graphics.DrawString("Cumartesi", fonty, SBrush, LeftMargin + 7, UstMargin + 8 + ek)
         End If
         UstMargin = UstMargin + 28
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, maxx, 28)
-        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin, genisxx, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin, hucre_eni, 28)
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, maxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin, UstMargin + ek, genislik, 28)
         End If
         If ciz Then
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx, UstMargin + ek, genisxx, 28)
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik, UstMargin + ek, hucre_eni, 28)
         End If
-        For ccc = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin, genisxx, 28)
+        For ii = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
             If ciz Then
-                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + maxx + genisxx * (ccc - 1), UstMargin + ek, genisxx, 28)
+                e.Graphics.DrawRectangle(Pens.Black, LeftMargin + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
             End If
         Next
 
@@ -607,14 +598,14 @@ Public Class Form6
         'tabloyu eslemek icin UstMargin = UstMargin + 28 gerekiyor.
 
         UstMargin = UstMargin + 28
-        ' lm is the bottom of the Sunday row, where the hour totals and signature lines are drawn;
-        ' UstMargin goes back to the Monday row top for placing lessons.
-        lm = UstMargin
+        ' tablo_alti is the bottom of the Sunday row, where the hour totals and signature lines
+        ' are drawn; UstMargin goes back to the Monday row top for placing lessons.
+        tablo_alti = UstMargin
 
-        UstMargin = ilk
+        UstMargin = pazartesi_y
 
         Dim r As Integer
-        Dim s6, s7 As String
+        Dim DersYazi, SinifYazi As String
         Dim l As Integer
 
         ' Each schedule row holds one teacher and one day. Cells(0) is compared after trimming
@@ -624,8 +615,8 @@ Public Class Form6
 
             If Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(0).Value) = ogr Then
 
-                ' The day number picks the grid row; for example, day 3 gives ilk + 56, which is
-                ' the Çarşamba row.
+                ' The day number picks the grid row; for example, day 3 gives pazartesi_y + 56, which
+                ' is the Çarşamba row.
                 yp = UstMargin + (Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(1).Value - 1) * 28
                 ToplamSaat = ToplamSaat + Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(34).Value
                 ' Cells 2 to 33 form 16 pairs; pair l goes into slot column (l-2)/2, so l=2 is
@@ -634,10 +625,10 @@ Public Class Form6
                 ' l+1 has text.
                 For l = 2 To 32 Step 2
                     If Len(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(l).Value)) > 0 Then
-                        s6 = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(l).Value), VbStrConv.ProperCase)
-                        s7 = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(l + 1).Value), VbStrConv.ProperCase)
-                        e.Graphics.DrawString(s7, fonty, SBrush, LeftMargin + maxx + genisxx * (l - 2) / 2, yp + 3)
-                        e.Graphics.DrawString(s6, fonty, SBrush, LeftMargin + maxx + genisxx * (l - 2) / 2, yp + 14)
+                        DersYazi = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(l).Value), VbStrConv.ProperCase)
+                        SinifYazi = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(l + 1).Value), VbStrConv.ProperCase)
+                        e.Graphics.DrawString(SinifYazi, fonty, SBrush, LeftMargin + genislik + hucre_eni * (l - 2) / 2, yp + 3)
+                        e.Graphics.DrawString(DersYazi, fonty, SBrush, LeftMargin + genislik + hucre_eni * (l - 2) / 2, yp + 14)
                     End If
                 Next
             End If
@@ -656,10 +647,10 @@ Public Class Form6
                     For l = 2 To 32 Step 2
                         If Len(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(l).Value)) > 0 Then
 
-                            s6 = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(l).Value), VbStrConv.ProperCase)
-                            s7 = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(l + 1).Value), VbStrConv.ProperCase)
-                            e.Graphics.DrawString(s7, fonty, SBrush, LeftMargin + maxx + genisxx * (l - 2) / 2, yp + 3 + ek)
-                            e.Graphics.DrawString(s6, fonty, SBrush, LeftMargin + maxx + genisxx * (l - 2) / 2, yp + 14 + ek)
+                            DersYazi = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(l).Value), VbStrConv.ProperCase)
+                            SinifYazi = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(r).Cells(l + 1).Value), VbStrConv.ProperCase)
+                            e.Graphics.DrawString(SinifYazi, fonty, SBrush, LeftMargin + genislik + hucre_eni * (l - 2) / 2, yp + 3 + ek)
+                            e.Graphics.DrawString(DersYazi, fonty, SBrush, LeftMargin + genislik + hucre_eni * (l - 2) / 2, yp + 14 + ek)
 
                         End If
                     Next
@@ -669,31 +660,31 @@ Public Class Form6
 
         ' Each teacher's total is the sum of Cells(34) over that teacher's matching rows, printed
         ' just under the grid.
-        e.Graphics.DrawString("Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " & ToplamSaat, fonty, SBrush, LeftMargin, lm + 5)
+        e.Graphics.DrawString("Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " & ToplamSaat, fonty, SBrush, LeftMargin, tablo_alti + 5)
         If ciz Then
-            e.Graphics.DrawString("Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " & ToplamSaat2, fonty, SBrush, LeftMargin, lm + ek + 5)
+            e.Graphics.DrawString("Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " & ToplamSaat2, fonty, SBrush, LeftMargin, tablo_alti + ek + 5)
         End If
         ' Signature block 35 below the grid: an "original received" line with a blank date on the
         ' left, and the principal's name and title on the right.
-        lm = lm + 35
-        e.Graphics.DrawString("Aslını Aldım", font, SBrush, LeftMargin + 50, lm)
-        e.Graphics.DrawString(mudur, font, SBrush, RightMargin - 100, lm)
+        tablo_alti = tablo_alti + 35
+        e.Graphics.DrawString("Aslını Aldım", font, SBrush, LeftMargin + 50, tablo_alti)
+        e.Graphics.DrawString(mudur, font, SBrush, RightMargin - 100, tablo_alti)
         If ciz Then
-            e.Graphics.DrawString("Aslını Aldım", font, SBrush, LeftMargin + 50, lm + ek)
+            e.Graphics.DrawString("Aslını Aldım", font, SBrush, LeftMargin + 50, tablo_alti + ek)
         End If
         If ciz Then
-            e.Graphics.DrawString(mudur, font, SBrush, RightMargin - 100, lm + ek)
+            e.Graphics.DrawString(mudur, font, SBrush, RightMargin - 100, tablo_alti + ek)
         End If
-        lm = lm + 20
+        tablo_alti = tablo_alti + 20
 
-        e.Graphics.DrawString("..... / ..... / .....", font, SBrush, LeftMargin + 40, lm)
-        e.Graphics.DrawString("Okul Müdürü", font, SBrush, RightMargin - 100, lm)
+        e.Graphics.DrawString("..... / ..... / .....", font, SBrush, LeftMargin + 40, tablo_alti)
+        e.Graphics.DrawString("Okul Müdürü", font, SBrush, RightMargin - 100, tablo_alti)
 
         If ciz Then
-            e.Graphics.DrawString("..... / ..... / .....", font, SBrush, LeftMargin + 40, lm + ek)
+            e.Graphics.DrawString("..... / ..... / .....", font, SBrush, LeftMargin + 40, tablo_alti + ek)
         End If
         If ciz Then
-            e.Graphics.DrawString("Okul Müdürü", font, SBrush, RightMargin - 100, lm + ek)
+            e.Graphics.DrawString("Okul Müdürü", font, SBrush, RightMargin - 100, tablo_alti + ek)
         End If
 
         ' The cut line and the footer text above it sit at half the page height, between the two

@@ -226,45 +226,35 @@ Public Class Form7
         ' A page range chosen in the print dialog is printed by AraliktaYazdir, which calls back here.
         If AraliktaYazdir(sender, e, PrintDocument1, Function() SayfaNo, AddressOf PrintDocument1_PrintPage) Then Return
 
-        Dim baslik_font, baslik_font_alt, sinif, ogrt, OBP_yazi, baslik_font_k, baslik_font_a, okul_ad_font, OBP_yazi_b As Font
-        Dim Gun, Sene, OBP, OBP_Y, myerY, myerx, sinif_ogrt As Integer
+        Dim sinif, ogrt, baslik_font_k, baslik_font_a As Font
+        Dim AltBilgiY, myerY, myerx As Integer
         Dim brush1 As SolidBrush
-        Dim text, ay, ogrtmensinif, MyText, ARA As String
-        Dim pArea As Rectangle
-        Dim PagewedChek As Single
-        Dim X, Yil, Yaz, Tarih, Y, iste, yukseklikprint As Single
-        Dim GridWidth As Integer
-        Dim hgGrid As Integer
-        Dim uzun_kenar, kisa_kenar As Integer
-        Dim Eyn_1, Eyn_2 As String
-        Dim Eyn_3, Eyn_4, Eyn_5, Eyn_6, Eyn_7, Eyn_8, Eyn_9, Eyn_10, Eyn_11, ogrt_ders_say, yuk_max As Integer
+        Dim YarimSayfa As Single
+        Dim X, UstMargin As Single
+        Dim kisa_kenar As Integer
+        Dim DersYazi, SinifYazi As String
 
-        ' With a left margin of 100, kisa_kenar is 33, and Yil starts 60 above the top margin. Gun
-        ' lies 75 below the bottom margin, where the footer text is drawn.
-        uzun_kenar = e.MarginBounds.Bottom
+        ' With a left margin of 100, kisa_kenar is 33, and UstMargin starts 60 above the top
+        ' margin. AltBilgiY lies 75 below the bottom margin, where the footer text is drawn.
         kisa_kenar = e.MarginBounds.Left - 67
         myerx = e.MarginBounds.Right
-        Yil = e.MarginBounds.Top - 60
-        Gun = (e.MarginBounds.Bottom + 75)
+        UstMargin = e.MarginBounds.Top - 60
+        AltBilgiY = (e.MarginBounds.Bottom + 75)
         ' Half the page width, used to centre the mid-page footer text above the cut line.
-        PagewedChek = Math.Round(e.PageBounds.Width / 2, 0)
+        YarimSayfa = Math.Round(e.PageBounds.Width / 2, 0)
 
         ' Fonts are created fresh on every page call; sinif at 7 pt fills the narrow timetable
         ' cells.
-        baslik_font = New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        baslik_font_alt = New Font("Arial", 12, FontStyle.Underline, GraphicsUnit.Point, CType(0, Byte))
         baslik_font_k = New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         baslik_font_a = New Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
         sinif = New Font("Arial", 7, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         ogrt = New Font("Arial", 8, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        OBP_yazi = New Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
         brush1 = New SolidBrush(System.Drawing.Color.Black)
-        pArea = New Rectangle(10, 10, 100, 20)
 
         ' X is centred on the width of the district heading text, and that position is reused for
-        ' the footer drawn at Gun.
+        ' the footer drawn at AltBilgiY.
         X = Convert.ToSingle(e.PageBounds.Width / 2 - e.Graphics.MeasureString(UCase(ilce) & " KAYMAKAMLIĞI", baslik_font_k).Width / 2)
-        e.Graphics.DrawString("www.dersprogrami.example", ogrt, brush1, X, Gun)
+        e.Graphics.DrawString("www.dersprogrami.example", ogrt, brush1, X, AltBilgiY)
         ' genislik is the width of the left label column and hucre_eni the width of each
         ' lesson-hour column; every cell position below derives from these two.
         Dim genislik As Integer = 68
@@ -273,196 +263,196 @@ Public Class Form7
         ' Cell 0 of the current teacher row is the key matched against the weekly-programme rows;
         ' cell 1 is the name printed after "Sayın".
         Dim yeni_ogretmen As String = Form5.DataGridView1.Rows(SiraTut).Cells(0).Value
-        Yil += 15
+        UstMargin += 15
         X = Convert.ToSingle(e.PageBounds.Width / 2 - e.Graphics.MeasureString(UCase(kurumadi), baslik_font_k).Width / 2)
-        e.Graphics.DrawString(UCase(kurumadi), baslik_font_k, brush1, X, Yil)
-        ' Each text line is drawn at Yil and again at Yil + ek, which places the lower copy 580
+        e.Graphics.DrawString(UCase(kurumadi), baslik_font_k, brush1, X, UstMargin)
+        ' Each text line is drawn at UstMargin and again at UstMargin + ek, which places the lower copy 580
         ' units below the upper one.
-        e.Graphics.DrawString(UCase(kurumadi), baslik_font_k, brush1, X, Yil + ek)
-        Yil += 15
+        e.Graphics.DrawString(UCase(kurumadi), baslik_font_k, brush1, X, UstMargin + ek)
+        UstMargin += 15
 
         ' Form5.TextBox1 supplies the reference number shown on both copies.
-        e.Graphics.DrawString("Sayı: " & Form5.TextBox1.Text, baslik_font_k, brush1, kisa_kenar, Yil)
-        e.Graphics.DrawString("Sayı: " & Form5.TextBox1.Text, baslik_font_k, brush1, kisa_kenar, Yil + ek)
-        Yil += 18
-        e.Graphics.DrawString("Konu: Haftalık Ders Programı", baslik_font_k, brush1, kisa_kenar, Yil)
-        e.Graphics.DrawString("Konu: Haftalık Ders Programı", baslik_font_k, brush1, kisa_kenar, Yil + ek)
+        e.Graphics.DrawString("Sayı: " & Form5.TextBox1.Text, baslik_font_k, brush1, kisa_kenar, UstMargin)
+        e.Graphics.DrawString("Sayı: " & Form5.TextBox1.Text, baslik_font_k, brush1, kisa_kenar, UstMargin + ek)
+        UstMargin += 18
+        e.Graphics.DrawString("Konu: Haftalık Ders Programı", baslik_font_k, brush1, kisa_kenar, UstMargin)
+        e.Graphics.DrawString("Konu: Haftalık Ders Programı", baslik_font_k, brush1, kisa_kenar, UstMargin + ek)
 
-        Yil += 18
-        e.Graphics.DrawString("Sayın: " & UCase(Form5.DataGridView1.Rows(SiraTut).Cells(1).Value), baslik_font_a, brush1, kisa_kenar, Yil)
-        e.Graphics.DrawString("Sayın: " & UCase(Form5.DataGridView1.Rows(SiraTut).Cells(1).Value), baslik_font_a, brush1, kisa_kenar, Yil + ek)
-        Yil += 30
+        UstMargin += 18
+        e.Graphics.DrawString("Sayın: " & UCase(Form5.DataGridView1.Rows(SiraTut).Cells(1).Value), baslik_font_a, brush1, kisa_kenar, UstMargin)
+        e.Graphics.DrawString("Sayın: " & UCase(Form5.DataGridView1.Rows(SiraTut).Cells(1).Value), baslik_font_a, brush1, kisa_kenar, UstMargin + ek)
+        UstMargin += 30
         ' The start date text is parsed with CDate and concatenated back into the sentence, so its
         ' format follows the current culture.
-        e.Graphics.DrawString(CDate(Form5.DateTimePicker1.Text) & " Tarihinde Başlayan Ders Programınız Aşağıdaki Gibidir.", baslik_font_k, brush1, kisa_kenar, Yil)
-        e.Graphics.DrawString(CDate(Form5.DateTimePicker1.Text) & " Tarihinde Başlayan Ders Programınız Aşağıdaki Gibidir.", baslik_font_k, brush1, kisa_kenar, Yil + ek)
-        e.Graphics.DrawString(Form1.programadi, ogrt, brush1, myerx - 30, Yil)
+        e.Graphics.DrawString(CDate(Form5.DateTimePicker1.Text) & " Tarihinde Başlayan Ders Programınız Aşağıdaki Gibidir.", baslik_font_k, brush1, kisa_kenar, UstMargin)
+        e.Graphics.DrawString(CDate(Form5.DateTimePicker1.Text) & " Tarihinde Başlayan Ders Programınız Aşağıdaki Gibidir.", baslik_font_k, brush1, kisa_kenar, UstMargin + ek)
+        e.Graphics.DrawString(Form1.programadi, ogrt, brush1, myerx - 30, UstMargin)
         ' The logo is loaded from logo.jpg in the current directory each time it is drawn. It is
         ' placed 100×100 beside the program name, 100 units above this line.
         If Form1.logovar = True Then
             Using logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\logo.jpg")
-                e.Graphics.DrawImage(logo, myerx - 35, Yil - 100, 100, 100)
+                e.Graphics.DrawImage(logo, myerx - 35, UstMargin - 100, 100, 100)
             End Using
         End If
-        e.Graphics.DrawString(Form1.programadi, ogrt, brush1, myerx - 30, Yil + ek)
+        e.Graphics.DrawString(Form1.programadi, ogrt, brush1, myerx - 30, UstMargin + ek)
         If Form1.logovar = True Then
             Using logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\logo.jpg")
-                e.Graphics.DrawImage(logo, myerx - 35, Yil - 100 + ek, 100, 100)
+                e.Graphics.DrawImage(logo, myerx - 35, UstMargin - 100 + ek, 100, 100)
             End Using
         End If
 
-        Yil += 20
+        UstMargin += 20
         ' Header block: a 15-high hour row, then two 30-high rows showing each hour's weekday
         ' (H.İçi) and weekend (H.Sonu) start and end times.
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil, genislik, 15)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + ek, genislik, 15)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin, genislik, 15)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + ek, genislik, 15)
 
-        e.Graphics.DrawString("Ders", baslik_font_k, brush1, kisa_kenar + 20, Yil - 1)
-        e.Graphics.DrawString("Ders", baslik_font_k, brush1, kisa_kenar + 20, Yil - 1 + ek)
+        e.Graphics.DrawString("Ders", baslik_font_k, brush1, kisa_kenar + 20, UstMargin - 1)
+        e.Graphics.DrawString("Ders", baslik_font_k, brush1, kisa_kenar + 20, UstMargin - 1 + ek)
 
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + 15, genislik, 30)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + 15 + ek, genislik, 30)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + 15, genislik, 30)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + 15 + ek, genislik, 30)
 
-        e.Graphics.DrawString("H.İçi", baslik_font_k, brush1, kisa_kenar + 20, Yil + 23)
-        e.Graphics.DrawString("H.Sonu", baslik_font_k, brush1, kisa_kenar + 12, Yil + 23 + 27)
+        e.Graphics.DrawString("H.İçi", baslik_font_k, brush1, kisa_kenar + 20, UstMargin + 23)
+        e.Graphics.DrawString("H.Sonu", baslik_font_k, brush1, kisa_kenar + 12, UstMargin + 23 + 27)
 
-        e.Graphics.DrawString("H.İçi", baslik_font_k, brush1, kisa_kenar + 20, Yil + 23 + ek)
-        e.Graphics.DrawString("H.Sonu", baslik_font_k, brush1, kisa_kenar + 12, Yil + 23 + 27 + ek)
+        e.Graphics.DrawString("H.İçi", baslik_font_k, brush1, kisa_kenar + 20, UstMargin + 23 + ek)
+        e.Graphics.DrawString("H.Sonu", baslik_font_k, brush1, kisa_kenar + 12, UstMargin + 23 + 27 + ek)
 
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + 45, genislik, 30)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + 45 + ek, genislik, 30)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + 45, genislik, 30)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + 45 + ek, genislik, 30)
 
         ' Hour column ii starts at kisa_kenar + genislik + (ii - 1) × hucre_eni. With kisa_kenar
         ' 33, hour 3 starts at 33 + 68 + 88 = 189.
         For ii As Integer = 1 To Form5.max_saat
 
-            Dim KO_SAAT As Integer = CSng(kisa_kenar + genislik + ((ii - 1) * hucre_eni))
-            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, Yil, hucre_eni, 15)
-            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, Yil + ek, hucre_eni, 15)
-            e.Graphics.DrawString(ii, baslik_font_k, brush1, KO_SAAT + 12, Yil - 1)
-            e.Graphics.DrawString(ii, baslik_font_k, brush1, KO_SAAT + 12, Yil - 1 + ek)
+            Dim KO_SAAT As Integer = kisa_kenar + genislik + ((ii - 1) * hucre_eni)
+            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, UstMargin, hucre_eni, 15)
+            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, UstMargin + ek, hucre_eni, 15)
+            e.Graphics.DrawString(ii, baslik_font_k, brush1, KO_SAAT + 12, UstMargin - 1)
+            e.Graphics.DrawString(ii, baslik_font_k, brush1, KO_SAAT + 12, UstMargin - 1 + ek)
 
-            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, Yil + 15, hucre_eni, 30)
-            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, Yil + 15 + ek, hucre_eni, 30)
-            e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(0).Value, sinif, brush1, KO_SAAT + 6, Yil + 20)
-            e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(1).Value, sinif, brush1, KO_SAAT + 6, Yil + 20 + 14)
-            e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(0).Value, sinif, brush1, KO_SAAT + 6, Yil + 20 + ek)
-            e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(1).Value, sinif, brush1, KO_SAAT + 6, Yil + 20 + 14 + ek)
+            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, UstMargin + 15, hucre_eni, 30)
+            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, UstMargin + 15 + ek, hucre_eni, 30)
+            e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(0).Value, sinif, brush1, KO_SAAT + 6, UstMargin + 20)
+            e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(1).Value, sinif, brush1, KO_SAAT + 6, UstMargin + 20 + 14)
+            e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(0).Value, sinif, brush1, KO_SAAT + 6, UstMargin + 20 + ek)
+            e.Graphics.DrawString(Form5.hi.Rows(ii - 1).Cells(1).Value, sinif, brush1, KO_SAAT + 6, UstMargin + 20 + 14 + ek)
 
-            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, Yil + 45, hucre_eni, 30)
-            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, Yil + 45 + ek, hucre_eni, 30)
-            e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(0).Value, sinif, brush1, KO_SAAT + 6, Yil + 50)
-            e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(1).Value, sinif, brush1, KO_SAAT + 6, Yil + 50 + 14)
-            e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(0).Value, sinif, brush1, KO_SAAT + 6, Yil + 50 + ek)
-            e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(1).Value, sinif, brush1, KO_SAAT + 6, Yil + 50 + 14 + ek)
+            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, UstMargin + 45, hucre_eni, 30)
+            e.Graphics.DrawRectangle(Pens.Black, KO_SAAT, UstMargin + 45 + ek, hucre_eni, 30)
+            e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(0).Value, sinif, brush1, KO_SAAT + 6, UstMargin + 50)
+            e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(1).Value, sinif, brush1, KO_SAAT + 6, UstMargin + 50 + 14)
+            e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(0).Value, sinif, brush1, KO_SAAT + 6, UstMargin + 50 + ek)
+            e.Graphics.DrawString(Form5.hs.Rows(ii - 1).Cells(1).Value, sinif, brush1, KO_SAAT + 6, UstMargin + 50 + 14 + ek)
         Next
 
         ' grafik tablo kısmı
-        Yil += 75
-        ' kordi keeps the top of the Monday row. Each day row below is 28 high, so day d starts at
-        ' kordi + (d - 1) × 28.
-        Dim kordi = CInt(Yil)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil, hucre_eni, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + ek, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil + ek, hucre_eni, 28)
+        UstMargin += 75
+        ' pazartesi_y keeps the top of the Monday row. Each day row below is 28 high, so day d starts at
+        ' pazartesi_y + (d - 1) × 28.
+        Dim pazartesi_y = CInt(UstMargin)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin, hucre_eni, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + ek, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin + ek, hucre_eni, 28)
         ' Columns from hour 2 up are drawn here; hour 1 is drawn just above, together with the
         ' label cell.
         For ii As Integer = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil, hucre_eni, 28)
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil + ek, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
 
         Next
-        e.Graphics.DrawString("Pazartesi", sinif, brush1, kisa_kenar + 7, Yil + 8)
-        e.Graphics.DrawString("Pazartesi", sinif, brush1, kisa_kenar + 7, Yil + 8 + ek)
+        e.Graphics.DrawString("Pazartesi", sinif, brush1, kisa_kenar + 7, UstMargin + 8)
+        e.Graphics.DrawString("Pazartesi", sinif, brush1, kisa_kenar + 7, UstMargin + 8 + ek)
 
-        Yil += 28
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil, hucre_eni, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + ek, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil + ek, hucre_eni, 28)
+        UstMargin += 28
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin, hucre_eni, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + ek, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin + ek, hucre_eni, 28)
         For ii As Integer = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil, hucre_eni, 28)
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil + ek, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
 
         Next
-        e.Graphics.DrawString("Salı", sinif, brush1, kisa_kenar + 7, Yil + 8)
-        e.Graphics.DrawString("Salı", sinif, brush1, kisa_kenar + 7, Yil + 8 + ek)
+        e.Graphics.DrawString("Salı", sinif, brush1, kisa_kenar + 7, UstMargin + 8)
+        e.Graphics.DrawString("Salı", sinif, brush1, kisa_kenar + 7, UstMargin + 8 + ek)
 
-        Yil += 28
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil, hucre_eni, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + ek, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil + ek, hucre_eni, 28)
+        UstMargin += 28
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin, hucre_eni, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + ek, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin + ek, hucre_eni, 28)
         For ii As Integer = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil, hucre_eni, 28)
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil + ek, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
 
         Next
-        e.Graphics.DrawString("Çarşamba", sinif, brush1, kisa_kenar + 7, Yil + 8)
-        e.Graphics.DrawString("Çarşamba", sinif, brush1, kisa_kenar + 7, Yil + 8 + ek)
+        e.Graphics.DrawString("Çarşamba", sinif, brush1, kisa_kenar + 7, UstMargin + 8)
+        e.Graphics.DrawString("Çarşamba", sinif, brush1, kisa_kenar + 7, UstMargin + 8 + ek)
 
-        Yil += 28
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil, hucre_eni, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + ek, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil + ek, hucre_eni, 28)
+        UstMargin += 28
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin, hucre_eni, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + ek, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin + ek, hucre_eni, 28)
         For ii As Integer = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil, hucre_eni, 28)
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil + ek, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
 
         Next
-        e.Graphics.DrawString("Perşembe", sinif, brush1, kisa_kenar + 7, Yil + 8)
-        e.Graphics.DrawString("Perşembe", sinif, brush1, kisa_kenar + 7, Yil + 8 + ek)
+        e.Graphics.DrawString("Perşembe", sinif, brush1, kisa_kenar + 7, UstMargin + 8)
+        e.Graphics.DrawString("Perşembe", sinif, brush1, kisa_kenar + 7, UstMargin + 8 + ek)
 
-        Yil += 28
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil, hucre_eni, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + ek, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil + ek, hucre_eni, 28)
+        UstMargin += 28
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin, hucre_eni, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + ek, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin + ek, hucre_eni, 28)
         For ii As Integer = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil, hucre_eni, 28)
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil + ek, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
 
         Next
-        e.Graphics.DrawString("Cuma", sinif, brush1, kisa_kenar + 7, Yil + 8)
-        e.Graphics.DrawString("Cuma", sinif, brush1, kisa_kenar + 7, Yil + 8 + ek)
+        e.Graphics.DrawString("Cuma", sinif, brush1, kisa_kenar + 7, UstMargin + 8)
+        e.Graphics.DrawString("Cuma", sinif, brush1, kisa_kenar + 7, UstMargin + 8 + ek)
 
-        Yil += 28
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil, hucre_eni, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + ek, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil + ek, hucre_eni, 28)
+        UstMargin += 28
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin, hucre_eni, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + ek, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin + ek, hucre_eni, 28)
         For ii As Integer = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil, hucre_eni, 28)
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil + ek, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
 
         Next
-        e.Graphics.DrawString("Cumartesi", sinif, brush1, kisa_kenar + 7, Yil + 8)
-        e.Graphics.DrawString("Cumartesi", sinif, brush1, kisa_kenar + 7, Yil + 8 + ek)
+        e.Graphics.DrawString("Cumartesi", sinif, brush1, kisa_kenar + 7, UstMargin + 8)
+        e.Graphics.DrawString("Cumartesi", sinif, brush1, kisa_kenar + 7, UstMargin + 8 + ek)
 
-        Yil += 28
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil, hucre_eni, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, Yil + ek, genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, Yil + ek, hucre_eni, 28)
+        UstMargin += 28
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin, hucre_eni, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar, UstMargin + ek, genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik, UstMargin + ek, hucre_eni, 28)
         For ii As Integer = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil, hucre_eni, 28)
-            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), Yil + ek, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin, hucre_eni, 28)
+            e.Graphics.DrawRectangle(Pens.Black, kisa_kenar + genislik + hucre_eni * (ii - 1), UstMargin + ek, hucre_eni, 28)
 
         Next
-        e.Graphics.DrawString("Pazar", sinif, brush1, kisa_kenar + 7, Yil + 8)
-        e.Graphics.DrawString("Pazar", sinif, brush1, kisa_kenar + 7, Yil + 8 + ek)
-        Yil += 28
-        Dim second_cizgi As Integer = CInt(Yil)
-        Yil = kordi
+        e.Graphics.DrawString("Pazar", sinif, brush1, kisa_kenar + 7, UstMargin + 8)
+        e.Graphics.DrawString("Pazar", sinif, brush1, kisa_kenar + 7, UstMargin + 8 + ek)
+        UstMargin += 28
+        Dim tablo_alti As Integer = CInt(UstMargin)
+        UstMargin = pazartesi_y
         ' Scans every weekly-programme row and uses only those whose trimmed teacher key equals
         ' the current teacher. Several rows can match, one per day.
         For ogr_div As Integer = 0 To Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows.Count - 1
             If Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(ogr_div).Cells(0).Value) = yeni_ogretmen Then
 
-                ' Cell 1 is the day number. Day 3 lands at kordi + 56, which is the Çarşamba row.
-                myerY = Yil + (((Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(ogr_div).Cells(1).Value) - 1) * 28)
+                ' Cell 1 is the day number. Day 3 lands at pazartesi_y + 56, which is the Çarşamba row.
+                myerY = UstMargin + (((Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(ogr_div).Cells(1).Value) - 1) * 28)
 
                 ' Cell 34 of each matching day row is added to the weekly lesson total printed
                 ' below the grid.
@@ -475,14 +465,14 @@ Public Class Form7
                 For Yu As Integer = 2 To 32 Step 2
 
                     If Len(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(ogr_div).Cells(Yu).Value)) > 0 Then
-                        Eyn_1 = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(ogr_div).Cells(Yu).Value), VbStrConv.ProperCase)
-                        Eyn_2 = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(ogr_div).Cells(Yu + 1).Value), VbStrConv.ProperCase)
+                        DersYazi = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(ogr_div).Cells(Yu).Value), VbStrConv.ProperCase)
+                        SinifYazi = StrConv(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(ogr_div).Cells(Yu + 1).Value), VbStrConv.ProperCase)
                         ' The Yu + 1 value goes on the upper line and the Yu value on the lower
                         ' line, both in proper case.
-                        e.Graphics.DrawString(Eyn_2, sinif, brush1, kisa_kenar + genislik + (hucre_eni * (Yu - 2) / 2), myerY + 3)
-                        e.Graphics.DrawString(Eyn_1, sinif, brush1, kisa_kenar + genislik + (hucre_eni * (Yu - 2) / 2), myerY + 3 + 11)
-                        e.Graphics.DrawString(Eyn_2, sinif, brush1, kisa_kenar + genislik + (hucre_eni * (Yu - 2) / 2), myerY + 3 + ek)
-                        e.Graphics.DrawString(Eyn_1, sinif, brush1, kisa_kenar + genislik + (hucre_eni * (Yu - 2) / 2), myerY + 3 + 11 + ek)
+                        e.Graphics.DrawString(SinifYazi, sinif, brush1, kisa_kenar + genislik + (hucre_eni * (Yu - 2) / 2), myerY + 3)
+                        e.Graphics.DrawString(DersYazi, sinif, brush1, kisa_kenar + genislik + (hucre_eni * (Yu - 2) / 2), myerY + 3 + 11)
+                        e.Graphics.DrawString(SinifYazi, sinif, brush1, kisa_kenar + genislik + (hucre_eni * (Yu - 2) / 2), myerY + 3 + ek)
+                        e.Graphics.DrawString(DersYazi, sinif, brush1, kisa_kenar + genislik + (hucre_eni * (Yu - 2) / 2), myerY + 3 + 11 + ek)
 
                     End If
 
@@ -490,24 +480,24 @@ Public Class Form7
             End If
         Next
 
-        ' second_cizgi is the bottom of the Pazar row, so the total sits 5 units under the grid on
+        ' tablo_alti is the bottom of the Pazar row, so the total sits 5 units under the grid on
         ' both copies.
-        e.Graphics.DrawString("Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " & ders_sayi, sinif, brush1, kisa_kenar, second_cizgi + 5)
-        e.Graphics.DrawString("Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " & ders_sayi, sinif, brush1, kisa_kenar, second_cizgi + ek + 5)
-        second_cizgi += 35
+        e.Graphics.DrawString("Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " & ders_sayi, sinif, brush1, kisa_kenar, tablo_alti + 5)
+        e.Graphics.DrawString("Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " & ders_sayi, sinif, brush1, kisa_kenar, tablo_alti + ek + 5)
+        tablo_alti += 35
         ' Signature block: the certification text on the left and the principal's name and title
         ' at the right margin, 35 and 55 units below the grid.
-        e.Graphics.DrawString("Aslını Aldım", baslik_font_k, brush1, kisa_kenar + 50, second_cizgi)
-        e.Graphics.DrawString(mudur, baslik_font_k, brush1, myerx - 100, second_cizgi)
-        e.Graphics.DrawString("Aslını Aldım", baslik_font_k, brush1, kisa_kenar + 50, second_cizgi + ek)
-        e.Graphics.DrawString(mudur, baslik_font_k, brush1, myerx - 100, second_cizgi + ek)
-        second_cizgi += 20
-        e.Graphics.DrawString("..... / ..... / .....", baslik_font_k, brush1, kisa_kenar + 40, second_cizgi)
-        e.Graphics.DrawString("Okul Müdürü", baslik_font_k, brush1, myerx - 100, second_cizgi)
-        e.Graphics.DrawString("..... / ..... / .....", baslik_font_k, brush1, kisa_kenar + 40, second_cizgi + ek)
-        e.Graphics.DrawString("Okul Müdürü", baslik_font_k, brush1, myerx - 100, second_cizgi + ek)
+        e.Graphics.DrawString("Aslını Aldım", baslik_font_k, brush1, kisa_kenar + 50, tablo_alti)
+        e.Graphics.DrawString(mudur, baslik_font_k, brush1, myerx - 100, tablo_alti)
+        e.Graphics.DrawString("Aslını Aldım", baslik_font_k, brush1, kisa_kenar + 50, tablo_alti + ek)
+        e.Graphics.DrawString(mudur, baslik_font_k, brush1, myerx - 100, tablo_alti + ek)
+        tablo_alti += 20
+        e.Graphics.DrawString("..... / ..... / .....", baslik_font_k, brush1, kisa_kenar + 40, tablo_alti)
+        e.Graphics.DrawString("Okul Müdürü", baslik_font_k, brush1, myerx - 100, tablo_alti)
+        e.Graphics.DrawString("..... / ..... / .....", baslik_font_k, brush1, kisa_kenar + 40, tablo_alti + ek)
+        e.Graphics.DrawString("Okul Müdürü", baslik_font_k, brush1, myerx - 100, tablo_alti + ek)
         ' Mid-page footer text, 17 units above the cut line.
-        e.Graphics.DrawString("www.dersprogrami.example", ogrt, brush1, PagewedChek - 40, Math.Round(e.PageBounds.Height / 2, 0) - 17)
+        e.Graphics.DrawString("www.dersprogrami.example", ogrt, brush1, YarimSayfa - 40, Math.Round(e.PageBounds.Height / 2, 0) - 17)
         ' The scissors glyph and dashes mark the cut between the copies at half the page height. A
         ' page 1100 units tall puts the line at 550.
         e.Graphics.DrawString(ChrW(&H2702) & "------------------------------------------------------------------------------------------------------------------------------------------------------------", baslik_font_k, brush1, kisa_kenar + 12, Math.Round(e.PageBounds.Height / 2, 0))
@@ -520,7 +510,7 @@ Public Class Form7
             ' Another page is requested while rows remain. For three teachers, pages are generated
             ' for SiraTut 0, 1 and 2, and SayfaNo ends at 3.
             e.HasMorePages = True
-            Yil = e.MarginBounds.Top - 60
+            UstMargin = e.MarginBounds.Top - 60
             SayfaNo = SayfaNo + 1
 
         Else

@@ -99,35 +99,35 @@ Public Class Form8
     ''' MouseLeave; keep both colours in step with the designer.
     ''' </summary>
     Private Sub Label7_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.MouseEnter
-        Label7.BackColor = Color.FromArgb(CType(193, Byte), CType(208, Byte), CType(227, Byte))
+        Label7.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
 
     Private Sub Label7_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.MouseLeave
-        Label7.BackColor = Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Label7.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
 
     Private Sub Label11_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.MouseEnter
-        Label11.BackColor = Color.FromArgb(CType(193, Byte), CType(208, Byte), CType(227, Byte))
+        Label11.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
 
     Private Sub Label11_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.MouseLeave
-        Label11.BackColor = Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Label11.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
 
     Private Sub Label12_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label12.MouseEnter
-        Label12.BackColor = Color.FromArgb(CType(193, Byte), CType(208, Byte), CType(227, Byte))
+        Label12.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
 
     Private Sub Label12_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label12.MouseLeave
-        Label12.BackColor = Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Label12.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
 
     Private Sub Label13_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.MouseEnter
-        Label13.BackColor = Color.FromArgb(CType(193, Byte), CType(208, Byte), CType(227, Byte))
+        Label13.BackColor = Color.FromArgb(193, 208, 227)
     End Sub
 
     Private Sub Label13_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.MouseLeave
-        Label13.BackColor = Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Label13.BackColor = Color.FromArgb(242, 242, 242)
     End Sub
 
     Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.Click
@@ -194,7 +194,7 @@ Public Class Form8
             ' The high word of WParam is the signed wheel delta, and >> on the Int64 keeps the
             ' sign. For example, a high word of -120 (wheel turned toward the user) gives iDelta
             ' -120 and a page down.
-            Dim iDelta As Integer = CType((m.WParam.ToInt64 << 32 >> 48), Integer)
+            Dim iDelta As Integer = CInt(m.WParam.ToInt64 << 32 >> 48)
             If iDelta < 0 Then
                 SendMessage(PrintPreviewControl1.Handle, WM_VSCROLL, SB_PAGEDOWN, IntPtr.Zero)
             Else
@@ -289,21 +289,19 @@ Public Class Form8
         ' A page range chosen in the print dialog is printed by AraliktaYazdir, which calls back here.
         If AraliktaYazdir(sender, e, PrintDocument1, Function() SayfaNo, AddressOf PrintDocument1_PrintPage) Then Return
 
-        Dim baslık, font As Font
+        Dim ogr, DersYazi, SinifYazi As String
 
-        Dim G3, H3, I3 As String
+        Dim Genislik, hucre_eni As Integer
 
-        Dim Genislik, Yukseklik As Integer
+        Dim px As Integer
+        Dim YarimSayfa As Single
+        Dim tablo_alti As Integer
 
-        Dim SaatXIlkTutx As Integer
-        Dim XAno As Single
-        Dim YAno As Integer
-
-        Dim XAyrac As Single
+        Dim BaslikSol As Single
 
         Dim str() As String
 
-        Dim YYazi1 As Integer
+        Dim yp As Integer
 
         Dim PT, SL, CRS, PRS, CM, CTS, PZ, SaatiToplami, HS As Integer
         Dim PTYazi, SLYazi, CRSYazi, PRSYazi, CMYazi, CTSYazi, PZYazi As String
@@ -312,51 +310,44 @@ Public Class Form8
 
         Dim SatirBasiY As Integer
 
-        Dim Myfont, Myfont1, Myfont2, Myfont3, MyFont4 As Font
+        Dim Myfont, Myfont1, Myfont2, Myfont3 As Font
         Dim Brush As SolidBrush
-        Dim Rect As Rectangle
 
-        Dim PB As Single
         Dim PL As Single
         Dim PR As Single
-        Dim PT1 As Single
-        Dim PTo As Single
+        Dim UstMargin As Single
+        Dim AltBilgiY As Single
 
 
-        PB = e.MarginBounds.Bottom
         PL = e.MarginBounds.Left - 67
         PR = e.MarginBounds.Right
-        PT1 = e.MarginBounds.Top - 60
-        PTo = e.MarginBounds.Bottom + 75
+        UstMargin = e.MarginBounds.Top - 60
+        AltBilgiY = e.MarginBounds.Bottom + 75
 
 
-        XAno = Math.Round(e.PageBounds.Width / 2, 0)
+        YarimSayfa = Math.Round(e.PageBounds.Width / 2, 0)
 
-        font = New System.Drawing.Font("Arial", 16, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        baslık = New System.Drawing.Font("Arial", 12, FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Myfont = New System.Drawing.Font("Arial", 10, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Myfont1 = New System.Drawing.Font("Arial", 10, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Myfont2 = New System.Drawing.Font("Arial", 7, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Myfont3 = New System.Drawing.Font("Arial", 8, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        MyFont4 = New System.Drawing.Font("Arial", 10, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 
         Brush = New SolidBrush(Color.Black)
-        Rect = New Rectangle(10, 10, 100, 20)
 
         ' A fixed footer line in the small font, starting 40 units left of the page centre.
-        e.Graphics.DrawString("www.evrivex.com", Myfont3, Brush, XAno - 40, PTo)
+        e.Graphics.DrawString("www.evrivex.com", Myfont3, Brush, YarimSayfa - 40, AltBilgiY)
 
-        ' Genislik is the width of the day-label column and Yukseklik the width of each hour
+        ' Genislik is the width of the day-label column and hucre_eni the width of each hour
         ' column; every day row is 28 high. With max_saat 10 the grid is 68 + 440 = 508 wide.
         Genislik = 68 'gun kutuları için
-        Yukseklik = 44 'saat kısmı için
+        hucre_eni = 44 'saat kısmı için
 
         SaatiToplami = 0
 
 
-        ' G3, the key in column 0 of the current row, selects this teacher's rows in the schedule
+        ' ogr, the key in column 0 of the current row, selects this teacher's rows in the schedule
         ' grid; column 1 is printed as the addressee.
-        G3 = Form5.DataGridView1.Rows(SiraTut).Cells(0).Value
+        ogr = Form5.DataGridView1.Rows(SiraTut).Cells(0).Value
 
 
 
@@ -373,28 +364,28 @@ Public Class Form8
         PZ = 0
 
         'BAŞLIKLAR TASARLANIR.
-        PT1 = PT1 + 15
+        UstMargin = UstMargin + 15
 
         ' Centres the institution name: half the page width minus half the measured text width.
-        XAyrac = (e.PageBounds.Width / 2) - (e.Graphics.MeasureString(UCase(kurumadi), Myfont).Width / 2)
+        BaslikSol = (e.PageBounds.Width / 2) - (e.Graphics.MeasureString(UCase(kurumadi), Myfont).Width / 2)
 
-        e.Graphics.DrawString(UCase(kurumadi), Myfont, Brush, XAyrac, PT1)
+        e.Graphics.DrawString(UCase(kurumadi), Myfont, Brush, BaslikSol, UstMargin)
 
-        PT1 = PT1 + 15
-        e.Graphics.DrawString("Sayı: " + Form5.TextBox1.Text, Myfont, Brush, PL, PT1)
+        UstMargin = UstMargin + 15
+        e.Graphics.DrawString("Sayı: " + Form5.TextBox1.Text, Myfont, Brush, PL, UstMargin)
 
-        PT1 = PT1 + 18
-        e.Graphics.DrawString("Konu: Haftalık Ders Programı", Myfont, Brush, PL, PT1)
+        UstMargin = UstMargin + 18
+        e.Graphics.DrawString("Konu: Haftalık Ders Programı", Myfont, Brush, PL, UstMargin)
 
-        PT1 = PT1 + 18
+        UstMargin = UstMargin + 18
 
-        e.Graphics.DrawString("Sayın: " & UCase(Form5.DataGridView1.Rows(SiraTut).Cells(1).Value), Myfont1, Brush, PL, PT1)
+        e.Graphics.DrawString("Sayın: " & UCase(Form5.DataGridView1.Rows(SiraTut).Cells(1).Value), Myfont1, Brush, PL, UstMargin)
 
-        PT1 = PT1 + 30
+        UstMargin = UstMargin + 30
         ' The picker text is parsed to a Date and turned back into text in the current culture's
         ' short date format.
-        e.Graphics.DrawString(CType(Form5.DateTimePicker1.Text, Date) & " Tarihinde Başlayan Ders Programınız Aşağıdaki Gibidir.", MyFont, Brush, PL, PT1)
-        e.Graphics.DrawString(Form1.programadi, Myfont3, Brush, PR - 30, PT1)
+        e.Graphics.DrawString(CType(Form5.DateTimePicker1.Text, Date) & " Tarihinde Başlayan Ders Programınız Aşağıdaki Gibidir.", MyFont, Brush, PL, UstMargin)
+        e.Graphics.DrawString(Form1.programadi, Myfont3, Brush, PR - 30, UstMargin)
 
         ' The logo is read from logo.jpg in the current working directory. It is drawn 100 by 100
         ' and ends at the top of the sentence line, so it sits above it. Image.FromFile throws if
@@ -403,124 +394,124 @@ Public Class Form8
 
             Using logo As Image = Image.FromFile(My.Computer.FileSystem.CurrentDirectory() _
            & "\logo.jpg")
-                e.Graphics.DrawImage(logo, PR - 35, PT1 - 100, CInt(100), CInt(100))
+                e.Graphics.DrawImage(logo, PR - 35, UstMargin - 100, 100, 100)
             End Using
 
         End If
 
-        PT1 = PT1 + 20
+        UstMargin = UstMargin + 20
 
 
         ' The column header has three bands: hour numbers (15 high), weekday times (30) and
-        ' weekend times (30). Together they are 75, which is why PT1 later moves down by 75.
-        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 15)
-        e.Graphics.DrawString("Ders", MyFont, Brush, PL + 20, PT1 - 1)
+        ' weekend times (30). Together they are 75, which is why UstMargin later moves down by 75.
+        e.Graphics.DrawRectangle(Pens.Black, PL, UstMargin, Genislik, 15)
+        e.Graphics.DrawString("Ders", MyFont, Brush, PL + 20, UstMargin - 1)
 
-        e.Graphics.DrawRectangle(Pens.Black, PL, PT1 + 15, Genislik, 30)
-        e.Graphics.DrawString("H.İçi", MyFont, Brush, PL + 20, PT1 + 23)
+        e.Graphics.DrawRectangle(Pens.Black, PL, UstMargin + 15, Genislik, 30)
+        e.Graphics.DrawString("H.İçi", MyFont, Brush, PL + 20, UstMargin + 23)
 
-        e.Graphics.DrawString("H.Sonu", MyFont, Brush, PL + 12, PT1 + 50)
-        e.Graphics.DrawRectangle(Pens.Black, PL, PT1 + 45, Genislik, 30)
+        e.Graphics.DrawString("H.Sonu", MyFont, Brush, PL + 12, UstMargin + 50)
+        e.Graphics.DrawRectangle(Pens.Black, PL, UstMargin + 45, Genislik, 30)
 
         For i = 1 To Form5.max_saat
 
             ' x of hour column i is PL + 68 + (i - 1) * 44; for example, i = 3 with PL = 33 gives
             ' 189. Form5.hi and Form5.hs each need at least max_saat rows, holding start and end
             ' times in cells 0 and 1.
-            SaatXIlkTutx = PL + Genislik + ((i - 1) * Yukseklik)
+            px = PL + Genislik + ((i - 1) * hucre_eni)
 
-            e.Graphics.DrawRectangle(Pens.Black, SaatXIlkTutx, PT1, Yukseklik, 15)
-            e.Graphics.DrawString(i, MyFont, Brush, SaatXIlkTutx + 12, PT1 - 1)
+            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin, hucre_eni, 15)
+            e.Graphics.DrawString(i, MyFont, Brush, px + 12, UstMargin - 1)
 
-            e.Graphics.DrawRectangle(Pens.Black, SaatXIlkTutx, PT1 + 15, Yukseklik, 30)
-            e.Graphics.DrawString(Form5.hi.Rows(i - 1).Cells(0).Value, Myfont2, Brush, SaatXIlkTutx + 6, PT1 + 20)
-            e.Graphics.DrawString(Form5.hi.Rows(i - 1).Cells(1).Value, Myfont2, Brush, SaatXIlkTutx + 6, PT1 + 34)
-            e.Graphics.DrawRectangle(Pens.Black, SaatXIlkTutx, PT1 + 45, Yukseklik, 30)
-            e.Graphics.DrawString(Form5.hs.Rows(i - 1).Cells(0).Value, Myfont2, Brush, SaatXIlkTutx + 6, PT1 + 50)
-            e.Graphics.DrawString(Form5.hs.Rows(i - 1).Cells(1).Value, Myfont2, Brush, SaatXIlkTutx + 6, PT1 + 64)
+            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 15, hucre_eni, 30)
+            e.Graphics.DrawString(Form5.hi.Rows(i - 1).Cells(0).Value, Myfont2, Brush, px + 6, UstMargin + 20)
+            e.Graphics.DrawString(Form5.hi.Rows(i - 1).Cells(1).Value, Myfont2, Brush, px + 6, UstMargin + 34)
+            e.Graphics.DrawRectangle(Pens.Black, px, UstMargin + 45, hucre_eni, 30)
+            e.Graphics.DrawString(Form5.hs.Rows(i - 1).Cells(0).Value, Myfont2, Brush, px + 6, UstMargin + 50)
+            e.Graphics.DrawString(Form5.hs.Rows(i - 1).Cells(1).Value, Myfont2, Brush, px + 6, UstMargin + 64)
 
         Next
 
-        PT1 = PT1 + 75
+        UstMargin = UstMargin + 75
 
         ' The top of the Monday row is kept so lesson rows can be placed from it later.
-        SatirBasiY = PT1
+        SatirBasiY = UstMargin
 
         ' The first hour cell is drawn outside the loop, and the loop from 2 adds the rest. So
         ' even a max_saat below 1 still gives each day one hour cell.
-        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL, UstMargin, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, UstMargin, hucre_eni, 28)
 
         For i = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (hucre_eni * (i - 1)), UstMargin, hucre_eni, 28)
         Next
 
         ' Days are drawn Monday to Sunday. This order matches the day numbers 1..7 in the schedule
         ' grid, which place each lesson at SatirBasiY + (day - 1) * 28.
-        e.Graphics.DrawString("Pazartesi", MyFont2, Brush, PL + 7, PT1 + 8)
+        e.Graphics.DrawString("Pazartesi", MyFont2, Brush, PL + 7, UstMargin + 8)
 
-        PT1 = PT1 + 28
-        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
-
-        For i = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
-        Next
-
-        e.Graphics.DrawString("Salı", MyFont2, Brush, PL + 7, PT1 + 8)
-
-        PT1 = PT1 + 28
-        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, UstMargin, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, UstMargin, hucre_eni, 28)
 
         For i = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (hucre_eni * (i - 1)), UstMargin, hucre_eni, 28)
         Next
 
-        e.Graphics.DrawString("Çarşamba", MyFont2, Brush, PL + 7, PT1 + 8)
+        e.Graphics.DrawString("Salı", MyFont2, Brush, PL + 7, UstMargin + 8)
 
-        PT1 = PT1 + 28
-        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, UstMargin, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, UstMargin, hucre_eni, 28)
 
         For i = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (hucre_eni * (i - 1)), UstMargin, hucre_eni, 28)
         Next
-        e.Graphics.DrawString("Perşembe", MyFont2, Brush, PL + 7, PT1 + 8)
 
-        PT1 = PT1 + 28
-        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+        e.Graphics.DrawString("Çarşamba", MyFont2, Brush, PL + 7, UstMargin + 8)
+
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, UstMargin, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, UstMargin, hucre_eni, 28)
 
         For i = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (hucre_eni * (i - 1)), UstMargin, hucre_eni, 28)
         Next
-        e.Graphics.DrawString("Cuma", MyFont2, Brush, PL + 7, PT1 + 8)
+        e.Graphics.DrawString("Perşembe", MyFont2, Brush, PL + 7, UstMargin + 8)
 
-        PT1 = PT1 + 28
-        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, UstMargin, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, UstMargin, hucre_eni, 28)
 
         For i = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (hucre_eni * (i - 1)), UstMargin, hucre_eni, 28)
         Next
-        e.Graphics.DrawString("Cumartesi", MyFont2, Brush, PL + 7, PT1 + 8)
+        e.Graphics.DrawString("Cuma", MyFont2, Brush, PL + 7, UstMargin + 8)
 
-        PT1 = PT1 + 28
-        e.Graphics.DrawRectangle(Pens.Black, PL, PT1, Genislik, 28)
-        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, PT1, Yukseklik, 28)
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, UstMargin, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, UstMargin, hucre_eni, 28)
 
         For i = 2 To Form5.max_saat
-            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (Yukseklik * (i - 1)), PT1, Yukseklik, 28)
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (hucre_eni * (i - 1)), UstMargin, hucre_eni, 28)
+        Next
+        e.Graphics.DrawString("Cumartesi", MyFont2, Brush, PL + 7, UstMargin + 8)
+
+        UstMargin = UstMargin + 28
+        e.Graphics.DrawRectangle(Pens.Black, PL, UstMargin, Genislik, 28)
+        e.Graphics.DrawRectangle(Pens.Black, PL + Genislik, UstMargin, hucre_eni, 28)
+
+        For i = 2 To Form5.max_saat
+            e.Graphics.DrawRectangle(Pens.Black, PL + Genislik + (hucre_eni * (i - 1)), UstMargin, hucre_eni, 28)
         Next
 
-        e.Graphics.DrawString("Pazar", MyFont2, Brush, PL + 7, PT1 + 8)
-        PT1 = PT1 + 28
+        e.Graphics.DrawString("Pazar", MyFont2, Brush, PL + 7, UstMargin + 8)
+        UstMargin = UstMargin + 28
 
-        ' YAno marks the bottom of the seven day rows (SatirBasiY + 196). PT1 goes back to the
-        ' Monday row so lessons can be placed.
-        YAno = PT1
-        PT1 = SatirBasiY
+        ' tablo_alti marks the bottom of the seven day rows (SatirBasiY + 196). UstMargin goes back
+        ' to the Monday row so lessons can be placed.
+        tablo_alti = UstMargin
+        UstMargin = SatirBasiY
 
 
 
@@ -528,46 +519,46 @@ Public Class Form8
         'YUKARIYA GIRILEN VERILER CAGIRILARAK YAZDIRILIR
         For i = 0 To Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows.Count - 1
 
-            ' Only rows whose trimmed column 0 equals G3 belong to this teacher. Cell 1 is the day
+            ' Only rows whose trimmed column 0 equals ogr belong to this teacher. Cell 1 is the day
             ' number; for example, day 3 gives Monday top + 56, the Wednesday row. Cell 34 adds to
             ' the weekly hour total.
-            If Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(0).Value) = G3 Then
+            If Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(0).Value) = ogr Then
 
 
-                YYazi1 = PT1 + ((Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(1).Value - 1) * 28)
+                yp = UstMargin + ((Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(1).Value - 1) * 28)
                 SaatiToplami = SaatiToplami + Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(34).Value
-                Dim GunXV As Integer = Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(1).Value)
+                Dim gun As Integer = Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(1).Value)
 
 
-                ' Cells 2..33 hold 16 hour slots as pairs: an even cell holds the lesson code (H3)
-                ' and the next cell the class (I3). Pair j is hour (j - 2) / 2 + 1, at x offset 68
+                ' Cells 2..33 hold 16 hour slots as pairs: an even cell holds the lesson code (DersYazi)
+                ' and the next cell the class (SinifYazi). Pair j is hour (j - 2) / 2 + 1, at x offset 68
                 ' + 44 * (j - 2) / 2; j = 6 is hour 3, at 68 + 88. Empty slots are skipped.
                 For j As Integer = 2 To 32 Step 2
 
                     If Len(Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(j).Value)) > 0 Then
 
-                        H3 = Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(j).Value)
-                        I3 = Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(j + 1).Value)
+                        DersYazi = Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(j).Value)
+                        SinifYazi = Trim(Form5.OGRETMEN_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(i).Cells(j + 1).Value)
 
                         ' The class goes on the upper line of the cell and the lesson code 11
                         ' units below it.
-                        e.Graphics.DrawString(StrConv(I3, VbStrConv.ProperCase), MyFont2, Brush, PL + Genislik + ((Yukseklik * (j - 2)) / 2), YYazi1 + 3)
-                        e.Graphics.DrawString(StrConv(H3, VbStrConv.ProperCase), MyFont2, Brush, PL + Genislik + ((Yukseklik * (j - 2)) / 2), YYazi1 + 14)
+                        e.Graphics.DrawString(StrConv(SinifYazi, VbStrConv.ProperCase), MyFont2, Brush, PL + Genislik + ((hucre_eni * (j - 2)) / 2), yp + 3)
+                        e.Graphics.DrawString(StrConv(DersYazi, VbStrConv.ProperCase), MyFont2, Brush, PL + Genislik + ((hucre_eni * (j - 2)) / 2), yp + 14)
 
                         ' The tally key is "lesson|class", and the summary splits it on "|", so
                         ' neither part may contain that character.
-                        Detay_Icin_Tabloya_Dagit(H3 & "|" & I3, GunXV)
+                        Detay_Icin_Tabloya_Dagit(DersYazi & "|" & SinifYazi, gun)
 
 
                         ' Every tallied slot also raises its day counter, so these counters equal
                         ' the column sums of Cesitler and fill the TOTAL row.
-                        If GunXV = 1 Then PT = PT + 1
-                        If GunXV = 2 Then SL = SL + 1
-                        If GunXV = 3 Then CRS = CRS + 1
-                        If GunXV = 4 Then PRS = PRS + 1
-                        If GunXV = 5 Then CM = CM + 1
-                        If GunXV = 6 Then CTS = CTS + 1
-                        If GunXV = 7 Then PZ = PZ + 1
+                        If gun = 1 Then PT = PT + 1
+                        If gun = 2 Then SL = SL + 1
+                        If gun = 3 Then CRS = CRS + 1
+                        If gun = 4 Then PRS = PRS + 1
+                        If gun = 5 Then CM = CM + 1
+                        If gun = 6 Then CTS = CTS + 1
+                        If gun = 7 Then PZ = PZ + 1
 
                     End If
 
@@ -581,59 +572,59 @@ Public Class Form8
 
         ' The printed weekly total comes from cell 34, not from counting filled slots, so it can
         ' differ from the summary grand total.
-        e.Graphics.DrawString("Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " + CStr(SaatiToplami), Myfont2, Brush, PL, YAno + 5)
+        e.Graphics.DrawString("Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " + CStr(SaatiToplami), Myfont2, Brush, PL, tablo_alti + 5)
 
-        YAno = YAno + 35
+        tablo_alti = tablo_alti + 35
 
-        e.Graphics.DrawString("Aslını Aldım", MyFont, Brush, PL + 50, YAno)
-        e.Graphics.DrawString(mudur, MyFont, Brush, PR - 100, YAno)
+        e.Graphics.DrawString("Aslını Aldım", MyFont, Brush, PL + 50, tablo_alti)
+        e.Graphics.DrawString(mudur, MyFont, Brush, PR - 100, tablo_alti)
 
-        YAno = YAno + 20
-        e.Graphics.DrawString("..... / ..... / .....", MyFont, Brush, PL + 40, YAno)
-        e.Graphics.DrawString("Okul Müdürü", MyFont, Brush, PR - 100, YAno)
+        tablo_alti = tablo_alti + 20
+        e.Graphics.DrawString("..... / ..... / .....", MyFont, Brush, PL + 40, tablo_alti)
+        e.Graphics.DrawString("Okul Müdürü", MyFont, Brush, PR - 100, tablo_alti)
 
-        YAno = YAno + 50
+        tablo_alti = tablo_alti + 50
         ' The summary columns are class 90, code 80, name 200, then seven day columns and a total
         ' column of 50 each, 770 in all. Header text positions are tuned by hand inside these
         ' boxes.
-        e.Graphics.DrawRectangle(Pens.Black, PL, YAno, 90, 15)
-        e.Graphics.DrawString("SINIF", MyFont, Brush, PL + 25, YAno)
+        e.Graphics.DrawRectangle(Pens.Black, PL, tablo_alti, 90, 15)
+        e.Graphics.DrawString("SINIF", MyFont, Brush, PL + 25, tablo_alti)
 
-        e.Graphics.DrawRectangle(Pens.Black, PL + 90, YAno, 80, 15)
-        e.Graphics.DrawString("DERS", MyFont, Brush, PL + 105, YAno)
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90, tablo_alti, 80, 15)
+        e.Graphics.DrawString("DERS", MyFont, Brush, PL + 105, tablo_alti)
 
-        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80, YAno, 200, 15)
-        e.Graphics.DrawString("DERS ADI", MyFont, Brush, PL + 230, YAno)
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80, tablo_alti, 200, 15)
+        e.Graphics.DrawString("DERS ADI", MyFont, Brush, PL + 230, tablo_alti)
 
-        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200, YAno, 50, 15)
-        e.Graphics.DrawString("PTS", MyFont, Brush, PL + 380, YAno)
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200, tablo_alti, 50, 15)
+        e.Graphics.DrawString("PTS", MyFont, Brush, PL + 380, tablo_alti)
 
-        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50, YAno, 50, 15)
-        e.Graphics.DrawString("SALI", MyFont, Brush, PL + 426, YAno)
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50, tablo_alti, 50, 15)
+        e.Graphics.DrawString("SALI", MyFont, Brush, PL + 426, tablo_alti)
 
-        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50, YAno, 50, 15)
-        e.Graphics.DrawString("ÇRŞ", MyFont, Brush, PL + 478, YAno)
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50, tablo_alti, 50, 15)
+        e.Graphics.DrawString("ÇRŞ", MyFont, Brush, PL + 478, tablo_alti)
 
-        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50, YAno, 50, 15)
-        e.Graphics.DrawString("PRŞ", MyFont, Brush, PL + 528, YAno)
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50, tablo_alti, 50, 15)
+        e.Graphics.DrawString("PRŞ", MyFont, Brush, PL + 528, tablo_alti)
 
-        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, YAno, 50, 15)
-        e.Graphics.DrawString("CUM", MyFont, Brush, PL + 578, YAno)
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+        e.Graphics.DrawString("CUM", MyFont, Brush, PL + 578, tablo_alti)
 
-        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
-        e.Graphics.DrawString("CTS", MyFont, Brush, PL + 628, YAno)
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+        e.Graphics.DrawString("CTS", MyFont, Brush, PL + 628, tablo_alti)
 
-        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
-        e.Graphics.DrawString("PZR", MyFont, Brush, PL + 678, YAno)
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+        e.Graphics.DrawString("PZR", MyFont, Brush, PL + 678, tablo_alti)
 
-        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
-        e.Graphics.DrawString("HS", MyFont, Brush, PL + 732, YAno)
+        e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+        e.Graphics.DrawString("HS", MyFont, Brush, PL + 732, tablo_alti)
 
 
         ' With no lessons tallied, only the summary header row is printed.
         If Cesitler.Rows.Count > 0 Then
 
-            YAno = YAno + 15
+            tablo_alti = tablo_alti + 15
 
             ' This local hides the Toplam field and sums HS over all rows. Since each tally also
             ' raised one day counter, it equals PT + SL + CRS + PRS + CM + CTS + PZ.
@@ -669,60 +660,60 @@ Public Class Form8
                 ' proper-cased code and the full name from dersadi.
                 str = Split(Trim(Cesitler.Rows(i).Cells(0).Value), "|")
 
-                e.Graphics.DrawRectangle(Pens.Black, PL, YAno, 90, 15)
-                e.Graphics.DrawString(str(1), MyFont, Brush, PL, YAno)
-                e.Graphics.DrawRectangle(Pens.Black, PL + 90, YAno, 80, 15)
-                e.Graphics.DrawString(StrConv(str(0), VbStrConv.ProperCase), MyFont, Brush, PL + 90, YAno)
-                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80, YAno, 200, 15)
-                e.Graphics.DrawString(dersadi(Trim(str(0))), MyFont, Brush, PL + 90 + 80, YAno)
-                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200, YAno, 50, 15)
-                e.Graphics.DrawString(PTYazi, MyFont, Brush, PL + 90 + 80 + 200, YAno)
-                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50, YAno, 50, 15)
-                e.Graphics.DrawString(SLYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50, YAno)
-                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50, YAno, 50, 15)
-                e.Graphics.DrawString(CRSYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50, YAno)
-                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50, YAno, 50, 15)
-                e.Graphics.DrawString(PRSYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50, YAno)
-                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, YAno, 50, 15)
-                e.Graphics.DrawString(CMYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, YAno)
-                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
-                e.Graphics.DrawString(CTSYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, YAno)
-                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
-                e.Graphics.DrawString(PZYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, YAno)
+                e.Graphics.DrawRectangle(Pens.Black, PL, tablo_alti, 90, 15)
+                e.Graphics.DrawString(str(1), MyFont, Brush, PL, tablo_alti)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90, tablo_alti, 80, 15)
+                e.Graphics.DrawString(StrConv(str(0), VbStrConv.ProperCase), MyFont, Brush, PL + 90, tablo_alti)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80, tablo_alti, 200, 15)
+                e.Graphics.DrawString(dersadi(Trim(str(0))), MyFont, Brush, PL + 90 + 80, tablo_alti)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200, tablo_alti, 50, 15)
+                e.Graphics.DrawString(PTYazi, MyFont, Brush, PL + 90 + 80 + 200, tablo_alti)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50, tablo_alti, 50, 15)
+                e.Graphics.DrawString(SLYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50, tablo_alti)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50, tablo_alti, 50, 15)
+                e.Graphics.DrawString(CRSYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50, tablo_alti)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50, tablo_alti, 50, 15)
+                e.Graphics.DrawString(PRSYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50, tablo_alti)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+                e.Graphics.DrawString(CMYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, tablo_alti)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+                e.Graphics.DrawString(CTSYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, tablo_alti)
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+                e.Graphics.DrawString(PZYazi, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, tablo_alti)
 
-                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
-                e.Graphics.DrawString(HS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, YAno)
-                YAno = YAno + 15
+                e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+                e.Graphics.DrawString(HS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, tablo_alti)
+                tablo_alti = tablo_alti + 15
 
             Next
 
             ' The label box spans 370 (90 + 80 + 200), covering the class, code and name columns.
-            e.Graphics.DrawRectangle(Pens.Black, PL, YAno, 370, 15)
-            e.Graphics.DrawString("TOPLAM", MyFont, Brush, PL, YAno)
+            e.Graphics.DrawRectangle(Pens.Black, PL, tablo_alti, 370, 15)
+            e.Graphics.DrawString("TOPLAM", MyFont, Brush, PL, tablo_alti)
 
-            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200, YAno, 50, 15)
-            e.Graphics.DrawString(PT, MyFont, Brush, PL + 90 + 80 + 200, YAno)
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200, tablo_alti, 50, 15)
+            e.Graphics.DrawString(PT, MyFont, Brush, PL + 90 + 80 + 200, tablo_alti)
 
-            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50, YAno, 50, 15)
-            e.Graphics.DrawString(SL, MyFont, Brush, PL + 90 + 80 + 200 + 50, YAno)
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50, tablo_alti, 50, 15)
+            e.Graphics.DrawString(SL, MyFont, Brush, PL + 90 + 80 + 200 + 50, tablo_alti)
 
-            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50, YAno, 50, 15)
-            e.Graphics.DrawString(CRS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50, YAno)
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50, tablo_alti, 50, 15)
+            e.Graphics.DrawString(CRS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50, tablo_alti)
 
-            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50, YAno, 50, 15)
-            e.Graphics.DrawString(PRS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50, YAno)
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50, tablo_alti, 50, 15)
+            e.Graphics.DrawString(PRS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50, tablo_alti)
 
-            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, YAno, 50, 15)
-            e.Graphics.DrawString(CM, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, YAno)
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+            e.Graphics.DrawString(CM, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50, tablo_alti)
 
-            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
-            e.Graphics.DrawString(CTS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, YAno)
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+            e.Graphics.DrawString(CTS, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50, tablo_alti)
 
-            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
-            e.Graphics.DrawString(PZ, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, YAno)
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+            e.Graphics.DrawString(PZ, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50, tablo_alti)
 
-            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, YAno, 50, 15)
-            e.Graphics.DrawString(Toplam, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, YAno)
+            e.Graphics.DrawRectangle(Pens.Black, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, tablo_alti, 50, 15)
+            e.Graphics.DrawString(Toplam, MyFont, Brush, PL + 90 + 80 + 200 + 50 + 50 + 50 + 50 + 50 + 50 + 50, tablo_alti)
 
 
         End If
@@ -736,7 +727,7 @@ Public Class Form8
 
         If SiraTut <= Form5.DataGridView1.Rows.Count - 1 Then
             e.HasMorePages = True
-            PT1 = e.MarginBounds.Top - 60
+            UstMargin = e.MarginBounds.Top - 60
             SayfaNo = SayfaNo + 1
 
         Else

@@ -40,7 +40,7 @@ Public Class Form11
     ''' (weekdays) and hs (weekend).
     ''' </summary>
     Private Sub Form11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim i, a, s, d As Integer
+        Dim i, a, s As Integer
         Dim gun, ogretmen_id As String
         Me.OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter.Fill(Me.PeryodDataSet.OGRETMEN_HAFTALIK_DERS_PROGRAMI)
         Me.TABLO_SAATTableAdapter.Fill(Me.PeryodDataSet.TABLO_SAAT)
@@ -168,15 +168,10 @@ Public Class Form11
     ''' formats the sheet and hands it to the user.
     ''' </summary>
     Private Sub Label1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label1.Click
-        Dim ogretmen_id, ogretmen_adi, ogretmen_kodu, ogretmen_brans, unvan_id, nobet_gun_id As String
-        Dim max_saat_adedi, max_karnıyarik_adedi, kapali_saat_tablosu_1, kapali_saat_tablosu_2, kapali_saat_tablosu_3 As String
-        Dim kapali_saat_tablosu_4, kapali_saat_tablosu_5, kapali_saat_tablosu_6 As String
-        Dim a, i, adet, k As Integer
+        Dim ogretmen_id As String
+        Dim a, i, k As Integer
         Dim ders, sinif As String
         Dim gun As Integer
-        Dim hucre As Integer
-
-        hucre = 1
 
         ' Refresh forces the panel to paint now, because the Excel automation below runs on the UI
         ' thread and blocks message processing.
@@ -204,7 +199,7 @@ Public Class Form11
         ' Row 5 holds the slot headers (number, start and end time) and is made taller for them.
         execlUygulamasi.Rows("5").RowHeight = 45
         Dim j As Integer
-        Dim a1, n, toplam_ders As Integer
+        Dim n, toplam_ders As Integer
         Dim aralik As Integer
 
         ' Slot columns run from 4 to 3 plus the sum of the day maxima. This loop covers them plus

@@ -270,7 +270,6 @@ Public Class Form12
         Dim dgy_sayac, ilk_satir, son_satir, son_satir2 As Integer
         Dim sinifid, alt, ust As String
         Dim uygulama As Object
-        Dim excel_deger As Integer = 1
 
 
         BeklePanel.Visible = True
@@ -283,8 +282,8 @@ Public Class Form12
         ' complete.
         uygulama = CreateObject("Excel.Application")
 
-        Dim bilgi As Object = uygulama.Workbooks.Add
-        Dim sag_tarafa_yaz As Object = bilgi.Worksheets(1)
+        Dim Kitap As Object = uygulama.Workbooks.Add
+        Dim Sayfa As Object = Kitap.Worksheets(1)
 
         ' Columns and Rows on the application object act on the active sheet, which is the new
         ' workbook's first sheet.
@@ -507,22 +506,22 @@ Public Class Form12
 
         ' Page setup goes through the worksheet object kept from Workbooks.Add, not through the
         ' application.
-        sag_tarafa_yaz.PageSetup.Orientation = 2
-        sag_tarafa_yaz.PageSetup.TopMargin = 5
-        sag_tarafa_yaz.PageSetup.BottomMargin = 5
-        sag_tarafa_yaz.PageSetup.LeftMargin = 4
-        sag_tarafa_yaz.PageSetup.RightMargin = 4
+        Sayfa.PageSetup.Orientation = 2
+        Sayfa.PageSetup.TopMargin = 5
+        Sayfa.PageSetup.BottomMargin = 5
+        Sayfa.PageSetup.LeftMargin = 4
+        Sayfa.PageSetup.RightMargin = 4
 
         If CheckBox1.Checked Then ' Tüm Derslerin yatayda bir sayfaya sığdırmanın önemli bir koşulu sağ ve sol kenar boşluklarının ortak olması yoksa 2 sayfaya taşıyor
             ' Excel applies FitToPagesWide only while Zoom is False, and setting FitToPagesTall to
             ' False leaves the number of pages downward unlimited.
-            sag_tarafa_yaz.PageSetup.Zoom = False
-            sag_tarafa_yaz.PageSetup.FitToPagesWide = 1
-            sag_tarafa_yaz.PageSetup.FitToPagesTall = False
+            Sayfa.PageSetup.Zoom = False
+            Sayfa.PageSetup.FitToPagesWide = 1
+            Sayfa.PageSetup.FitToPagesTall = False
         End If
 
         ' Column C is fitted last, after the class names have been written and wrapped.
-        sag_tarafa_yaz.Columns("C").AutoFit()
+        Sayfa.Columns("C").AutoFit()
         BeklePanel.Visible = False
         ' Excel is shown only once the sheet is complete, and selecting A1 leaves the selection on
         ' A1 instead of on the last formatted range.

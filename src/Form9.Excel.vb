@@ -24,23 +24,23 @@ Partial Public Class Form9
 
 
         Dim j, i, k, tp, h, durum As Integer
-        Dim ogrt_id, ders_id, ana_id, ogrt_adi, ders_say, deger As String
+        Dim ogrt_id, ders_id, ilce, kurumadi, ogrt_ids, mudur As String
         Dim buldu As Boolean
         Dim ogr_satiri As String
         Dim ogr_adi As String
-        Dim oGTMP() As String
-        Dim tpi As Integer
-        Dim iss, ik, baslik As Integer
+        Dim parcalar() As String
+        Dim program_satiri As Integer
+        Dim saat, ik, baslik As Integer
         Dim sayfa_var, sayfa6_var, sayfa7_var, sayfa8_var As Boolean
         Dim saat_sayisi, satir, ders_bas As Integer
 
         ' Kullanıcının seçtiği sınıfların listesi çıkarılıyor.
-        Dim linelis As Integer
+        Dim sinif_satiri As Integer
 
         Dim secilen_sinif_sayisi As Integer = 0
-        For linelis = 0 To DataGridView3.Rows.Count - 1
-            If (DataGridView3.Rows(linelis).Cells(0).Value = True) Then
-                DataGridView1.Rows.Add(Trim(DataGridView3.Rows(linelis).Cells(2).Value), Trim(DataGridView3.Rows(linelis).Cells(1).Value))
+        For sinif_satiri = 0 To DataGridView3.Rows.Count - 1
+            If (DataGridView3.Rows(sinif_satiri).Cells(0).Value = True) Then
+                DataGridView1.Rows.Add(Trim(DataGridView3.Rows(sinif_satiri).Cells(2).Value), Trim(DataGridView3.Rows(sinif_satiri).Cells(1).Value))
                 secilen_sinif_sayisi = secilen_sinif_sayisi + 1
             End If
         Next
@@ -56,12 +56,11 @@ Partial Public Class Form9
         Label7.Text = "% 0"
         BeklePanel.Visible = True
         BeklePanel.Refresh()
-        ' bitti.
 
 
         Dim objExcel As Object
-        Dim newBooK As Object
-        Dim newSheEt As Object
+        Dim Kitap As Object
+        Dim Sayfa As Object
         Dim rowindex As Integer
 
         Dim ogretmen() As String
@@ -75,24 +74,24 @@ Partial Public Class Form9
         sayfa8_var = False
 
         ogretmen(0) = "-"
-        ogrt_adi = Trim(TextBox3.Text)
-        ana_id = Trim(TextBox2.Text)
-        deger = Trim(TextBox4.Text)
+        kurumadi = Trim(TextBox3.Text)
+        ilce = Trim(TextBox2.Text)
+        mudur = Trim(TextBox4.Text)
         ' Excel is late-bound through CreateObject, so every member call below is resolved at run
         ' time and needs no interop reference.
         objExcel = CreateObject("Excel.Application")
 
         'Yeni bir calisma kitabi yarat
 
-        newBooK = objExcel.Workbooks.Add
+        Kitap = objExcel.Workbooks.Add
 
         'Yeni bir calisma sayfasi seç
 
-        newSheEt = newBooK.Worksheets(1)
-        newSheEt.PageSetup.TopMargin = 5
-        newSheEt.PageSetup.BottomMargin = 5
+        Sayfa = Kitap.Worksheets(1)
+        Sayfa.PageSetup.TopMargin = 5
+        Sayfa.PageSetup.BottomMargin = 5
         ' Orientation 1 is the Excel value for portrait.
-        newSheEt.PageSetup.Orientation = 1
+        Sayfa.PageSetup.Orientation = 1
 
         With objExcel
             ' Column A is wider for the day names, and B to Q hold up to sixteen hour columns.
@@ -120,16 +119,16 @@ Partial Public Class Form9
             .Cells(1, 51).Value = "Ders"
 
 
-            For iss = 1 To max_saat
-                .Cells(1, 51 + iss).Value = iss
+            For saat = 1 To max_saat
+                .Cells(1, 51 + saat).Value = saat
             Next
 
             .Cells(2, 51).Value = "H.İÇİ"
-            For iss = 2 To max_saat + 1
-                ' Column iss+50 reads row iss-2 of hi and hs, so both grids need at least max_saat
+            For saat = 2 To max_saat + 1
+                ' Column saat+50 reads row saat-2 of hi and hs, so both grids need at least max_saat
                 ' rows. The trailing Chr(13) works with WrapText to put a line break in the cell.
-                .Cells(2, iss + 50).Value = hi.Rows(iss - 2).Cells(0).Value & " " & hi.Rows(iss - 2).Cells(1).Value & Chr(13)
-                .Cells(3, iss + 50).Value = hs.Rows(iss - 2).Cells(0).Value & " " & hs.Rows(iss - 2).Cells(1).Value & Chr(13)
+                .Cells(2, saat + 50).Value = hi.Rows(saat - 2).Cells(0).Value & " " & hi.Rows(saat - 2).Cells(1).Value & Chr(13)
+                .Cells(3, saat + 50).Value = hs.Rows(saat - 2).Cells(0).Value & " " & hs.Rows(saat - 2).Cells(1).Value & Chr(13)
             Next
 
             .Cells(3, 51).Value = "H.SONU"
@@ -146,18 +145,16 @@ Partial Public Class Form9
         tp = DataGridView1.Rows.Count
 
         durum = 1
-        Dim gsy As Integer
-        Dim kda As String
-        Dim ksy As String
+        Dim sinif_adi As String
+        Dim sinif_kodu As String
         ' Tüm sınıflara dağıtım yapılarak tablonun hepsi doldurulur.
 
         For k = 0 To tp - 1
             ' Cesitler is filled per class through Detay_Icin_Tabloya_Dagit and is read back below
             ' as the lesson list, with the key in cell 0 and the hour count in cell 1.
             Cesitler.Rows.Clear()
-            gsy = rowindex
-            kda = Trim(DataGridView1.Rows(k).Cells(1).Value)
-            ksy = Trim(DataGridView1.Rows(k).Cells(0).Value)
+            sinif_adi = Trim(DataGridView1.Rows(k).Cells(1).Value)
+            sinif_kodu = Trim(DataGridView1.Rows(k).Cells(0).Value)
 
             ' Me.Top, the form's vertical position, serves as this class's lesson counter: it is
             ' reset here, raised once per filled slot, and read for both totals, so the form
@@ -166,7 +163,7 @@ Partial Public Class Form9
 
             With objExcel
                 .Cells(rowindex, 1).Value = "T.C."
-                .Cells(rowindex + 1, 1).Value = UCase(ana_id) & " KAYMAKAMLIĞI"
+                .Cells(rowindex + 1, 1).Value = UCase(ilce) & " KAYMAKAMLIĞI"
 
                 ' The three title lines are each merged across A to N and centred.
                 .Range(.Cells(rowindex, 1), .Cells(rowindex, 14)).Merge()
@@ -177,11 +174,11 @@ Partial Public Class Form9
                 .Range(.Cells(rowindex + 1, 1), .Cells(rowindex + 1, 14)).Merge()
                 .Cells(rowindex + 1, 1).horizontalAlignment = 3
 
-                .Cells(rowindex + 2, 1).Value = UCase(ogrt_adi)
+                .Cells(rowindex + 2, 1).Value = UCase(kurumadi)
                 .Range(.Cells(rowindex + 2, 1), .Cells(rowindex + 2, 14)).Merge()
                 .Cells(rowindex + 2, 1).horizontalAlignment = 3
                 rowindex = rowindex + 3
-                .Cells(rowindex, 1).Value = "Sınıf : " & kda
+                .Cells(rowindex, 1).Value = "Sınıf : " & sinif_adi
 
 
                 rowindex = rowindex + 1
@@ -193,31 +190,31 @@ Partial Public Class Form9
                 ' uses the range selected just before as its target.
                 .Range(.Cells(1, 51), .Cells(10, 67)).Copy()
                 .Range(.Cells(rowindex, 1), .Cells(rowindex + 9, 17)).Select()
-                newSheEt.Paste()
+                Sayfa.Paste()
 
                 ' rowindex now points at the Monday row (baslik+3), matching template rows 4 to
                 ' 10.
                 rowindex = rowindex + 3
 
-                For tpi = 0 To SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows.Count - 1
+                For program_satiri = 0 To SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows.Count - 1
                     ' Cell 0 of a program row must equal the class key, cell 1 is the day number h
                     ' (1 = Monday), and cells 2 to 33 form sixteen pairs of lesson id and a second
                     ' value.
-                    If Trim(SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(tpi).Cells(0).Value) = ksy Then
-                        h = Trim(SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(tpi).Cells(1).Value)
+                    If Trim(SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(program_satiri).Cells(0).Value) = sinif_kodu Then
+                        h = Trim(SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(program_satiri).Cells(1).Value)
                         For ik = 2 To 32 Step 2
-                            ders_id = Trim(SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(tpi).Cells(ik).Value)
+                            ders_id = Trim(SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(program_satiri).Cells(ik).Value)
                             If Len(ders_id) > 0 Then
-                                ders_say = Trim(SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(tpi).Cells(ik + 1).Value)
+                                ogrt_ids = Trim(SINIF_HAFTALIK_DERS_PROGRAMIDataGridView.Rows(program_satiri).Cells(ik + 1).Value)
 
 
                                 ' For example, h=3 and ik=6 write to row baslik+5 (Wednesday) and
                                 ' column 4 (hour 3). The second value of the pair is split into
                                 ' teacher ids later on.
-                                .Cells(rowindex + (h - 1), (ik / 2) + 1).Value = ders_say & " " & ders_id
+                                .Cells(rowindex + (h - 1), (ik / 2) + 1).Value = ogrt_ids & " " & ders_id
 
 
-                                Detay_Icin_Tabloya_Dagit(ders_say + "|" + ders_id)
+                                Detay_Icin_Tabloya_Dagit(ogrt_ids + "|" + ders_id)
                                 Me.Top = Me.Top + 1
 
                                 ' ik 28, 30 and 32 are hours 14, 15 and 16.
@@ -247,7 +244,7 @@ Partial Public Class Form9
 
                 ' TextBox4's text sits two rows below the footer in merged K:N, directly above the
                 ' "Okul Müdürü" caption.
-                .Cells(rowindex + 2, 11).Value = deger
+                .Cells(rowindex + 2, 11).Value = mudur
                 .Range(.Cells(rowindex + 2, 11), .Cells(rowindex + 2, 14)).Select()
 
                 .Selection.Merge()
@@ -304,20 +301,20 @@ Partial Public Class Form9
 
                         saat_sayisi = Cesitler.Rows(satir).Cells(1).Value
 
-                        ' The key "teachers|lesson" is split so that oGTMP(1) is the lesson id and
-                        ' oGTMP(0) is the teacher id string.
-                        oGTMP = Split(Cesitler.Rows(satir).Cells(0).Value, "|")
+                        ' The key "teachers|lesson" is split so that parcalar(1) is the lesson id and
+                        ' parcalar(0) is the teacher id string.
+                        parcalar = Split(Cesitler.Rows(satir).Cells(0).Value, "|")
 
                         .Range(.Cells(rowindex, 1), .Cells(rowindex, 2)).Merge()
-                        .Cells(rowindex, 1).Value = oGTMP(1)
+                        .Cells(rowindex, 1).Value = parcalar(1)
 
                         .Range(.Cells(rowindex, 3), .Cells(rowindex, 7)).Merge()
-                        .Cells(rowindex, 3).Value = Ders_Adi_Bul(Trim(oGTMP(1)))
+                        .Cells(rowindex, 3).Value = Ders_Adi_Bul(Trim(parcalar(1)))
 
                         .Cells(rowindex, 8).Value = saat_sayisi
 
 
-                        ogr_satiri = Trim(oGTMP(0))
+                        ogr_satiri = Trim(parcalar(0))
 
                         Array.Clear(ogretmen, 0, ogretmen.Length)
                         ' Teacher ids are separated by eight spaces. Each id is looked up in
@@ -383,7 +380,7 @@ Partial Public Class Form9
                 rowindex = rowindex + 2
                 ' -4135 is xlPageBreakManual. The break goes above this row, which is also where
                 ' the next class block starts.
-                newSheEt.Rows(rowindex).PageBreak = -4135
+                Sayfa.Rows(rowindex).PageBreak = -4135
 
 
                 ' For example, the second of three classes shows Int(66.67) = 66.

@@ -13,12 +13,12 @@ Partial Public Class Form9
         ' inside the Try.
         If IsNumeric(e.CellValue1) Then
             Try
-                Dim yeni1, yeni2 As Decimal
-                yeni1 = CDec(e.CellValue1)
-                yeni2 = CDec(e.CellValue2)
-                If yeni1 = yeni2 Then
+                Dim sayi1, sayi2 As Decimal
+                sayi1 = CDec(e.CellValue1)
+                sayi2 = CDec(e.CellValue2)
+                If sayi1 = sayi2 Then
                     e.SortResult = 0
-                ElseIf yeni1 > yeni2 Then
+                ElseIf sayi1 > sayi2 Then
                     e.SortResult = 1
                 Else
                     e.SortResult = -1
@@ -54,15 +54,15 @@ Partial Public Class Form9
             ' Keeps only the digit characters of the class name. For example, "10-A" gives "10"
             ' and "9/B" gives "9". A name with no digits gives an empty key, which the numeric
             ' compare above does not handle.
-            Dim deneme As String = Trim(TABLO_SINIFDataGridView.Rows(sayac).Cells(1).Value)
-            Dim digitsarray() As Char = deneme.ToCharArray
-            Dim digitstr As String = ""
-            Dim tek As Char
-            For Each tek In digitsarray
-                If Char.IsDigit(tek) Then digitstr = digitstr & tek  ' It's a digit.
-            Next tek
+            Dim kelime As String = Trim(TABLO_SINIFDataGridView.Rows(sayac).Cells(1).Value)
+            Dim karakterler() As Char = kelime.ToCharArray
+            Dim sayiDeger As String = ""
+            Dim harf As Char
+            For Each harf In karakterler
+                If Char.IsDigit(harf) Then sayiDeger = sayiDeger & harf  ' It's a digit.
+            Next harf
 
-            DataGridView2.Rows.Add(TABLO_SINIFDataGridView.Rows(sayac).Cells(0).Value, TABLO_SINIFDataGridView.Rows(sayac).Cells(1).Value, digitstr)
+            DataGridView2.Rows.Add(TABLO_SINIFDataGridView.Rows(sayac).Cells(0).Value, TABLO_SINIFDataGridView.Rows(sayac).Cells(1).Value, sayiDeger)
         Next
         ' Sorting on the digit column sends each comparison through DataGridView2_SortCompare. The
         ' classes then come out in number order, not text order.
@@ -255,14 +255,9 @@ Partial Public Class Form9
     ''' the next time the form opens.
     ''' </summary>
     Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
-        Dim Sistem3, Sistem4, Sistem5 As String
-        Sistem3 = TextBox2.Text
-        Sistem4 = TextBox4.Text
-        Sistem5 = TextBox3.Text
-
-        SaveSetting("win_bing", "Module", "Sis3", Sistem3)
-        SaveSetting("win_bing", "Module", "Sis4", Sistem4)
-        SaveSetting("win_bing", "Module", "Sis5", Sistem5)
+        SaveSetting("win_bing", "Module", "Sis3", TextBox2.Text)
+        SaveSetting("win_bing", "Module", "Sis4", TextBox4.Text)
+        SaveSetting("win_bing", "Module", "Sis5", TextBox3.Text)
 
         MsgBox("Bilgileriniz Başarıyla Kaydedildi", , "İşlem Başarılı")
     End Sub

@@ -31,11 +31,11 @@ Partial Public Class Form14
         End Using
         irow = 0
         FileClose(1)
-        Dim sinif6 As String = ""
-        Dim sinif9 As String = ""
-        Dim sinif10 As String = ""
-        Dim sinif13 As String = ""
-        Dim sinif518 As String = ""
+        Dim pazartesi As String = ""
+        Dim sali As String = ""
+        Dim carsamba As String = ""
+        Dim persembe As String = ""
+        Dim cuma As String = ""
         ' The second pass reopens the file from the start and reads one byte per step, so that
         ' single-byte offsets inside each record can be picked out.
         Using readf = New BinaryReader(File.Open("C:\alfabe\Progmatic\01\teacher.prg", FileMode.Open))
@@ -43,294 +43,294 @@ Partial Public Class Form14
             Dim length As Integer = CType(readf.BaseStream.Length, Integer)
             Dim degers As Integer
             Dim hds As Integer = 0
-            sinif6 = ""
-            sinif9 = ""
-            sinif10 = ""
-            sinif13 = ""
-            sinif518 = ""
+            pazartesi = ""
+            sali = ""
+            carsamba = ""
+            persembe = ""
+            cuma = ""
             While (pos < length)
                 hds = readf.ReadByte()
-                ' Offsets 336 to 351 of each record go into sinif6. The other four strings take
+                ' Offsets 336 to 351 of each record go into pazartesi. The other four strings take
                 ' 354–369, 372–387, 390–405 and 408–423, so each block is 16 bytes with a two-byte
                 ' gap skipped before the next.
                 If (pos - 336) Mod 7060 = 0 Then
                     ' A byte is appended as its decimal number, not as a character. For example,
                     ' bytes 1, 0 and 12 give "1012", so a string grows past 16 characters whenever
                     ' a byte is above 9.
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 337) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 338) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 339) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 340) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 341) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 342) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 343) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 344) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 345) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 346) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 347) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 348) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 349) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 350) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 351) Mod 7060 = 0 Then
-                    sinif6 = sinif6 & hds
+                    pazartesi = pazartesi & hds
                 End If
                 If (pos - 354) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
 
                 If (pos - 355) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 356) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 357) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 358) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 359) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 360) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 361) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 362) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 363) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 364) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 365) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 366) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 367) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 368) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 369) Mod 7060 = 0 Then
-                    sinif9 = sinif9 & hds
+                    sali = sali & hds
                 End If
                 If (pos - 372) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 373) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 374) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 375) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 376) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 377) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 378) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 379) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 380) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 381) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 382) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 383) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 384) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 385) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 386) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 387) Mod 7060 = 0 Then
-                    sinif10 = sinif10 & hds
+                    carsamba = carsamba & hds
                 End If
                 If (pos - 390) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 391) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 392) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 393) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 394) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 395) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 396) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 397) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 398) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 399) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 400) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 401) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 402) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 403) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 404) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 405) Mod 7060 = 0 Then
-                    sinif13 = sinif13 & hds
+                    persembe = persembe & hds
                 End If
                 If (pos - 408) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 409) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 410) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 411) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 412) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 413) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 414) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 415) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 416) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 417) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 418) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 419) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 420) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 421) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 If (pos - 422) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
 
                 If (pos - 423) Mod 7060 = 0 Then
-                    sinif518 = sinif518 & hds
+                    cuma = cuma & hds
                 End If
                 ' pos is advanced before the boundary test, so the test fires right after a
                 ' record's last byte, once all five blocks of that record are complete.
                 pos = pos + 1
                 If pos Mod 7060 = 0 Then
-                    If Len(sinif6) < 16 Then
-                        sinif6 = "1111111111111111"
+                    If Len(pazartesi) < 16 Then
+                        pazartesi = "1111111111111111"
                     End If
-                    If Len(sinif9) < 16 Then
-                        sinif9 = "1111111111111111"
+                    If Len(sali) < 16 Then
+                        sali = "1111111111111111"
                     End If
-                    If Len(sinif10) < 16 Then
-                        sinif10 = "1111111111111111"
+                    If Len(carsamba) < 16 Then
+                        carsamba = "1111111111111111"
                     End If
-                    If Len(sinif13) < 16 Then
-                        sinif13 = "1111111111111111"
+                    If Len(persembe) < 16 Then
+                        persembe = "1111111111111111"
                     End If
-                    If Len(sinif518) < 16 Then
-                        sinif518 = "1111111111111111"
+                    If Len(cuma) < 16 Then
+                        cuma = "1111111111111111"
                     End If
                     ' Each complete 7060-byte record writes its five strings into row irow and
                     ' moves on to the next row; as in the first pass, that row must already exist.
-                    DataGridView1.Rows(irow).Cells(8).Value = sinif6
-                    DataGridView1.Rows(irow).Cells(9).Value = sinif9
-                    DataGridView1.Rows(irow).Cells(10).Value = sinif10
-                    DataGridView1.Rows(irow).Cells(11).Value = sinif13
-                    DataGridView1.Rows(irow).Cells(12).Value = sinif518
+                    DataGridView1.Rows(irow).Cells(8).Value = pazartesi
+                    DataGridView1.Rows(irow).Cells(9).Value = sali
+                    DataGridView1.Rows(irow).Cells(10).Value = carsamba
+                    DataGridView1.Rows(irow).Cells(11).Value = persembe
+                    DataGridView1.Rows(irow).Cells(12).Value = cuma
                     ' Clearing the strings here keeps one record's bytes from running into the
                     ' strings of the next record.
-                    sinif6 = ""
-                    sinif9 = ""
-                    sinif10 = ""
-                    sinif13 = ""
-                    sinif518 = ""
+                    pazartesi = ""
+                    sali = ""
+                    carsamba = ""
+                    persembe = ""
+                    cuma = ""
                     irow = irow + 1
                 End If
             End While
@@ -360,7 +360,7 @@ Partial Public Class Form14
         Dim otid As String = ""
         Dim sayaç As Integer = 0
         Dim says As Integer = 0
-        Dim hocaid As Integer = 0
+        Dim hds As Integer = 0
         ' 2764 is a multiple of 4, so every record start falls on an Int32 boundary. Each field
         ' offset below is matched as (pos - offset) Mod 2764 = 0.
         Using readf = New BinaryReader(File.Open("C:\alfabe\Progmatic\01\common.prg", FileMode.Open))
@@ -374,7 +374,7 @@ Partial Public Class Form14
             adi = ""
             sayaç = 0
             says = 0
-            hocaid = 0
+            hds = 0
             While (pos < length)
                 hucreverisi = readf.ReadInt32()
                 ' Every field test also requires a value above 0, so a 0 or negative value marks
@@ -386,10 +386,10 @@ Partial Public Class Form14
                     dersadi = dersadibul(hucreverisi)
                 End If
                 If (pos - 12) Mod 2764 = 0 And hucreverisi > 0 Then
-                    ' The value at offset 12 is kept in hocaid. It is read before offsets 260 to
+                    ' The value at offset 12 is kept in hds. It is read before offsets 260 to
                     ' 276 in the same record, and ogretmenhdsisle adds it to each teacher listed
                     ' there.
-                    hocaid = hucreverisi
+                    hds = hucreverisi
                 End If
                 If (pos - 52) Mod 2764 = 0 And hucreverisi > 0 Then
                     says = hucreverisi
@@ -459,10 +459,10 @@ Partial Public Class Form14
                     sayaç = hucreverisi
                 End If
                 ' Offsets 260 to 276 hold up to five teacher ids, handled like the class slots.
-                ' The teacher id goes to ogretmenhdsisle as ogretmenid and hocaid goes as hds,
+                ' The teacher id goes to ogretmenhdsisle as ogretmenid, together with hds,
                 ' then the id and name are joined with '~' into otid and adi.
                 If (pos - 260) Mod 2764 = 0 And hucreverisi > 0 Then
-                    ogretmenhdsisle(hucreverisi, hocaid)
+                    ogretmenhdsisle(hucreverisi, hds)
                     If otid = "" Then
                         otid = hucreverisi
                         adi = ogretmenadibul(hucreverisi)
@@ -473,7 +473,7 @@ Partial Public Class Form14
 
                 End If
                 If (pos - 264) Mod 2764 = 0 And hucreverisi > 0 Then
-                    ogretmenhdsisle(hucreverisi, hocaid)
+                    ogretmenhdsisle(hucreverisi, hds)
                     If otid = "" Then
                         otid = hucreverisi
                         adi = ogretmenadibul(hucreverisi)
@@ -484,7 +484,7 @@ Partial Public Class Form14
 
                 End If
                 If (pos - 268) Mod 2764 = 0 And hucreverisi > 0 Then
-                    ogretmenhdsisle(hucreverisi, hocaid)
+                    ogretmenhdsisle(hucreverisi, hds)
                     If otid = "" Then
                         otid = hucreverisi
                         adi = ogretmenadibul(hucreverisi)
@@ -495,7 +495,7 @@ Partial Public Class Form14
 
                 End If
                 If (pos - 272) Mod 2764 = 0 And hucreverisi > 0 Then
-                    ogretmenhdsisle(hucreverisi, hocaid)
+                    ogretmenhdsisle(hucreverisi, hds)
                     If otid = "" Then
                         otid = hucreverisi
                         adi = ogretmenadibul(hucreverisi)
@@ -506,7 +506,7 @@ Partial Public Class Form14
 
                 End If
                 If (pos - 276) Mod 2764 = 0 And hucreverisi > 0 Then
-                    ogretmenhdsisle(hucreverisi, hocaid)
+                    ogretmenhdsisle(hucreverisi, hds)
                     If otid = "" Then
                         otid = hucreverisi
                         adi = ogretmenadibul(hucreverisi)
@@ -530,7 +530,7 @@ Partial Public Class Form14
                     adi = ""
                     otid = ""
                     sayaç = 0
-                    hocaid = 0
+                    hds = 0
                     says = 0
 
                 End If

@@ -101,10 +101,9 @@ Partial Public Class Form14
         FileClose(2)
         FileClose(3)
         FileClose(4)
-        Dim unesk As Long = info.Length
         ' The record count is the file size divided by 292 with the fraction dropped, so a
         ' 2920-byte file gives 10 records and a trailing partial record is ignored.
-        uzunluk = Int((unesk) / 292)
+        uzunluk = Int(info.Length / Len(ders))
         For i = 1 To uzunluk
             FileGet(1, ders, i)
             ' Each fixed-width text field is cut to the length stored as a single character in its
@@ -232,8 +231,7 @@ Partial Public Class Form14
         Dim i As Integer
         Dim aranacaksinifgrubu As String
         Dim info As New FileInfo("C:\alfabe\Progmatic\01\clss.prg")
-        Dim unes As Long = info.Length
-        uzunluk = Int((unes) / 1364)
+        uzunluk = Int(info.Length / Len(clss))
 
         DataGridView3.Rows.Clear()
         FileOpen(1, "C:\alfabe\Progmatic\01\clss.prg", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(clss))
@@ -294,8 +292,7 @@ Partial Public Class Form14
             masdersadi = ""
             Dim yaziliadi As String
             yaziliadi = ""
-            Dim dogal As Integer = 0
-            Dim dogal2 As Integer = 0
+            Dim bayrak As Integer = 0
             Dim clss_id As Integer = 0
 
             Do While basilanMiktar < okunacakmiktar
@@ -304,7 +301,7 @@ Partial Public Class Form14
                 ' record whose flag is 1 is applied to a class. The class ID and the five strings
                 ' start empty with each record, so one record's values never reach another's.
                 If (basilanMiktar - 52) Mod 2764 = 0 Then
-                    dogal = deger
+                    bayrak = deger
                     clss_id = 0
                     dersgrupadi = ""
                     haftalikdersadi = ""
@@ -353,7 +350,7 @@ Partial Public Class Form14
                 ' The check runs right after the last integer of a record, when the offset reaches
                 ' a multiple of 2764, and then scans every DataGridView3 row for the record's
                 ' class ID.
-                If basilanMiktar > 0 AndAlso basilanMiktar Mod 2764 = 0 AndAlso dogal = 1 Then
+                If basilanMiktar > 0 AndAlso basilanMiktar Mod 2764 = 0 AndAlso bayrak = 1 Then
                     For sirino = 0 To DataGridView3.Rows.Count - 1
 
                         ' Column 0 holds the ID written by sinifidbul, or stays blank; Trim turns
@@ -381,10 +378,9 @@ Partial Public Class Form14
         Dim adsoyad, derskisaadi, brans As String
         Dim uzunluk, i As Integer
         Dim info As New FileInfo("C:\alfabe\Progmatic\01\teacher.prg")
-        Dim unes As Long = info.Length
         ' Each teacher record is 7060 bytes, and the count drops any fraction, as with the other
         ' files.
-        uzunluk = Int((unes) / 7060)
+        uzunluk = Int(info.Length / Len(ogret))
         DataGridView1.Rows.Clear()
 
         FileOpen(1, "C:\alfabe\Progmatic\01\teacher.prg", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ogret))

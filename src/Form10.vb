@@ -297,12 +297,12 @@ Public Class Form10
         Dim tablo_alti, sutun, bitis_y, px, yp As Integer
         ' Left and top are pulled 67 and 60 units outside the margins and the footer sits 75 below
         ' the bottom margin, so the layout uses more of the paper than MarginBounds allows.
-        Dim pageBoundsRect As Rectangle = e.MarginBounds
-        Dim leftMargin As Single = pageBoundsRect.Left - 67
-        Dim rightMargin As Single = pageBoundsRect.Right
-        Dim UstMargin As Single = pageBoundsRect.Top - 60
+        Dim marginRect As Rectangle = e.MarginBounds
+        Dim leftMargin As Single = marginRect.Left - 67
+        Dim rightMargin As Single = marginRect.Right
+        Dim UstMargin As Single = marginRect.Top - 60
 
-        Dim AltBilgiY As Single = pageBoundsRect.Bottom + 75
+        Dim AltBilgiY As Single = marginRect.Bottom + 75
         ' YarimSayfa is half the page width, used to centre the footer. A width of 827 gives 413.5,
         ' and Math.Round's round-half-to-even turns it into 414.
         YarimSayfa = Math.Round(e.PageBounds.Width / 2, 0) ' x yatay koordinatı olarak sayfanın tam ortası
@@ -618,8 +618,8 @@ Public Class Form10
         SiraTut = SiraTut + 1
         If SiraTut <= Form9.DataGridView1.Rows.Count - 1 Then
             e.HasMorePages = True
-            pageBoundsRect = e.MarginBounds
-            UstMargin = pageBoundsRect.Top - 60
+            marginRect = e.MarginBounds
+            UstMargin = marginRect.Top - 60
             SayfaNo = SayfaNo + 1
         Else
             PrintPreviewControl1.Rows = SayfaNo
